@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ParejasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ParejasTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.ParejasTableAdapter
+    Friend WithEvents PictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents largotexto As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NuevaAveToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem33 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator23 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents EliminarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator24 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ActualizarToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImprimirTodoElRegistroDAvesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImrimToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem54 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator25 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SalirToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RestablecerValoresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator26 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BorratripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UNOToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OtroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LíneasVerticalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SinLíneasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImagenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Buscarsdi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Criadorsdi As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox8 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PájaroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox9 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnillaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox10 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem35 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AñoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox11 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem36 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents VariedadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox12 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem37 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EstadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox13 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem39 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CostoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox14 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem42 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PadresToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox15 As System.Windows.Forms.ToolStripTextBox
+End Class

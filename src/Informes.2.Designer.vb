@@ -1,0 +1,56 @@
+Partial Class Informes
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton20 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton19 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton21 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton22 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton23 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TítuloToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DGráficoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem34 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreaToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BaseToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BordeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TítuloToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator27 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RestablecerToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X2ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X3ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X4ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents X5ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DGráficoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ColumnasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CilindrosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MarcasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ArosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DConcaboToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DLisoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DCóncavoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DLisoToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AreaToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PiramideToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LisoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BaseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem32 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LineaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,53 @@
+Partial Class facturas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AviCDatosDataSet As CuniCriav1.AviCDatosDataSet
+    Friend WithEvents ConcursosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ConcursosTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.ConcursosTableAdapter
+    Friend WithEvents TableAdapterManager As CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ConcursosBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ConcursoAvesTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.ConcursoAvesTableAdapter
+    Friend WithEvents ConcursosDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ConcursoAvesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ConcursoAvesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents NifTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Telefono_TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents LocalidadTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents MunicipioTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents DireccionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NumCriadorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ClienteTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FechaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalFacturaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NotaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Button18 As System.Windows.Forms.Button
+    Friend WithEvents Button16 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents ArchivoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripButton6 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents OpcionesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PonerLaFech2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AlCrearNu3 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,64 @@
+Partial Class gastos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ImpriItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImpItemcol As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tituloem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolTextBox3 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ImprimirColumnasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SeleItemz As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IDuItema As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Criadms As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Fechsemd As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ClientduItemf As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Varfem1g As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AnillgenuItemh As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Añohm1j As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents GastosBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents ToolStripComboBox2 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents VentasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents VentasTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.VentasTableAdapter
+    Friend WithEvents VentasDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents AxMonthView2 As AxMSComCtl2.AxMonthView
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripTextBox3 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem19 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SexjuItemk As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Imporkeml As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton2axs As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Impremx2 As System.Windows.Forms.ToolStripMenuItem
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class gastos
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents accesofechas As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TodasLasF As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoqueTo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MesPasadoT As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Ultimos3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Ultimos6Mese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Ultimos9Mese As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UnaSema As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DosSemanasA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TresSemanasAn As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoQueVaDeA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AñoPasadoToo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DosAñosAnteri As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TresAñosA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CuatroAñosA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MiFechaGuardadaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents copiarypegar As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CopiarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PegarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IDgastos As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Catergoria As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents SubCategoria As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn6 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopiarFilaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PegarFilaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton3 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button39 As System.Windows.Forms.Button
+    Friend WithEvents AnillaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents EdadTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AñoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NombreTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FechanacimientoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CriadorpropitarioTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NotaTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SexoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PadresTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FotoTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents VariedadTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents CriadorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents edaddelconejo As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents CalcularToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents BorrarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Sexo As System.Windows.Forms.ContextMenuStrip
+End Class

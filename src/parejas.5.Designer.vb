@@ -1,0 +1,56 @@
+Partial Class parejas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents AviCDatosDataSet As CuniCriav1.AviCDatosDataSet
+    Friend WithEvents TemporadaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TemporadaTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.temporadaTableAdapter
+    Friend WithEvents TableAdapterManager As CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
+    Friend WithEvents ParejasTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.ParejasTableAdapter
+    Friend WithEvents ParejasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PuestasTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.PuestasTableAdapter
+    Friend WithEvents PuestasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CriasTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.CriasTableAdapter
+    Friend WithEvents CriasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ImagenDelLaHembraUOtraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EliminarToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EliminarToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem73 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator38 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GuardarCambiosEnLasFotosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem68 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem47 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem72 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator41 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents Contextfotos As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents RestablecerCalidadDeImagenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MadreTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents AñoMadreTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents Button33 As System.Windows.Forms.Button
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents Label35 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar3 As System.Windows.Forms.TrackBar
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents TrackBar2 As System.Windows.Forms.TrackBar
+    Friend WithEvents TrackBar1 As System.Windows.Forms.TrackBar
+    Friend WithEvents fotodelamadre As System.Windows.Forms.PictureBox
+    Friend WithEvents fotodelpadre As System.Windows.Forms.PictureBox
+    Friend WithEvents Button22 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button19 As System.Windows.Forms.Button
+    Friend WithEvents Button20 As System.Windows.Forms.Button
+    Friend WithEvents Button23 As System.Windows.Forms.Button
+    Friend WithEvents PictureBox16 As System.Windows.Forms.PictureBox
+    Friend WithEvents AnillaMadreTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents N_madreTextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents CriadorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents NotaPadreTextBox1 As System.Windows.Forms.TextBox
+End Class

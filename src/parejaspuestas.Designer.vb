@@ -1,0 +1,51 @@
+Partial Class parejas
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ayudas As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel5 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents contarprogre As System.Windows.Forms.ToolStripProgressBar
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents ContextMenuStrip7 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem38 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DialogoVari As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator21 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator34 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem40 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator31 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RegistrarLasA As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator22 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip6 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents MachoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HembraToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IndeterminadoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents VacioToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog2 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PuestasDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents OtrodatomadreTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents OtrodatopadreTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Timer3 As System.Windows.Forms.Timer
+    Friend WithEvents ToolStripMenuItem74 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UtilizarMiNúmeroDeCriad As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UtilizarElNo As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UtilizarMiNom As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CambiaAveAdulta As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ModificarRegistroDeAveAdultaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button73 As System.Windows.Forms.Button
+    Friend WithEvents Label41 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox18 As System.Windows.Forms.PictureBox
+    Friend WithEvents Button75 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripMenuItem76 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Tratamiento2TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Tratamiento3TextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CorregirJaul As System.Windows.Forms.ToolStripMenuItem
+End Class
