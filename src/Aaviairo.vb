@@ -61,7 +61,7 @@ Public Class Aaviairo
             ' Day 0 of the following month is the last day of dInicio's own month, so the borrowed
             ' days are the length of the birth month. Month 12 plus 1 rolls over into January of
             ' the next year.
-            lDiasMes = Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
+            lDiasMes = DateAndTime.Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
             lD = lDiasMes - Microsoft.VisualBasic.Day(dInicio) + Microsoft.VisualBasic.Day(dFin)
             lM = lM - 1
         End If

@@ -471,7 +471,7 @@ Partial Public Class Ampliar
         Dim intMeses As Integer
         Dim intAños As Integer
         Dim intDias_Mes_Anterior As Integer
-        intDias = Day(dFin) - Day(dInicio)
+        intDias = DateAndTime.Day(dFin) - DateAndTime.Day(dInicio)
         intMeses = DatePart("m", dFin) - DatePart("m", dInicio)
         ' DateDiff with "yyyy" counts calendar-year boundaries crossed, not whole years. For
         ' 2019-12-15 to 2020-01-10 it returns 1, and the month borrow below brings it back to 0.
@@ -480,11 +480,11 @@ Partial Public Class Ampliar
             ' DateSerial with day 0 gives the last day of the month before, here the last day of
             ' dInicio's month, so this is the number of days in the start month. Month 13 rolls
             ' into January of the next year, so December gives 31.
-            intDias_Mes_Anterior = Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
+            intDias_Mes_Anterior = DateAndTime.Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
             ' Borrows one month: days left in the start month plus the days into the end month.
             ' For Jan 31 to Mar 1 this is 31 - 31 + 1 = 1 day, and the month count drops from 2 to
             ' 1.
-            intDias = intDias_Mes_Anterior - Day(dInicio) + Day(dFin)
+            intDias = intDias_Mes_Anterior - DateAndTime.Day(dInicio) + DateAndTime.Day(dFin)
             intMeses = intMeses - 1
         End If
         ' A negative month count means the end month falls earlier in its year than the start

@@ -174,7 +174,6 @@ Partial Class Ampliar
         '
         Me.PajarosBindingSource.DataMember = "Pajaros"
         Me.PajarosBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.PajarosBindingSource.Sort = "IDpajaros"
         '
         'PajarosTableAdapter
         '
@@ -1290,6 +1289,7 @@ Partial Class Ampliar
         Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PajarosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PajarosBindingSource.Sort = "IDpajaros"
         CType(Me.DPajarosBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.DPajarosBindingNavigator.ResumeLayout(False)
         Me.DPajarosBindingNavigator.PerformLayout()

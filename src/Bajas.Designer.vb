@@ -278,7 +278,6 @@ Partial Class Bajas
         '
         Me.NodrizasBindingSource.DataMember = "Nodrizas"
         Me.NodrizasBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.NodrizasBindingSource.Sort = "IDnodrizas"
         '
         'NodrizasTableAdapter
         '
@@ -1092,6 +1091,7 @@ Partial Class Bajas
         Me.Text = "Registro de Bajas"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.NodrizasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.NodrizasBindingSource.Sort = "IDnodrizas"
         CType(Me.NodrizasBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.NodrizasBindingNavigator.ResumeLayout(False)
         Me.NodrizasBindingNavigator.PerformLayout()

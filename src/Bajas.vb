@@ -700,7 +700,7 @@ Public Class Bajas
     ''' </summary>
     Function TuEdad(ByVal dInicio As Date, ByVal dFin As Date) As String
         Dim iDias, iMeses, iAños, iUltMesesCD As Integer
-        iDias = Day(dFin) - Day(dInicio)
+        iDias = DateAndTime.Day(dFin) - DateAndTime.Day(dInicio)
         iMeses = DatePart("m", dFin) - DatePart("m", dInicio)
         ' DateDiff "yyyy" counts calendar-year boundaries, not whole years. The month correction
         ' below takes one year back when the end month falls before the start month: in the
@@ -711,8 +711,8 @@ Public Class Bajas
             ' over to month 13, which still resolves to 31 December. Borrowed days always use the
             ' length of the start month. In the example above, March has 31 days, so 31 - 15 + 10
             ' = 26 days and one month less.
-            iUltMesesCD = Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
-            iDias = iUltMesesCD - Day(dInicio) + Day(dFin)
+            iUltMesesCD = DateAndTime.Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
+            iDias = iUltMesesCD - DateAndTime.Day(dInicio) + DateAndTime.Day(dFin)
             iMeses = iMeses - 1
         End If
         If iMeses < 0 Then

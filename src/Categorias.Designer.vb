@@ -254,6 +254,7 @@ Partial Class Categorias
         '
         'CategoriasDataGridView
         '
+        Me.CategoriasDataGridView.AllowUserToAddRows = False
         DataGridViewCellStyle7.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
         Me.CategoriasDataGridView.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle7
         Me.CategoriasDataGridView.AutoGenerateColumns = False

@@ -129,7 +129,7 @@ Public Class Categorias
             TextBox2.ReadOnly = True
             ' Validate and EndEdit commit the bound value into the row. Without them UpdateAll
             ' would save the row still empty.
-            Me.Validate()
+            Me.ValidateChildren()
             Me.CategoriasBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
 
@@ -360,7 +360,7 @@ Public Class Categorias
     ''' </summary>
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         ToolStripButton5.Enabled = False
-        Me.Validate()
+        Me.ValidateChildren()
         Me.CategoriasBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
         If Form1.ActivaSonido.Checked = True Then

@@ -189,7 +189,6 @@ Partial Class Clientes
         '
         Me.CientesBindingSource.DataMember = "Cientes"
         Me.CientesBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.CientesBindingSource.Sort = "IDclientes"
         '
         'CientesTableAdapter
         '
@@ -636,6 +635,7 @@ Partial Class Clientes
         Me.Text = "Clientes"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CientesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CientesBindingSource.Sort = "IDclientes"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)

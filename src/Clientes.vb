@@ -276,7 +276,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             'Diabling save button
             Me.ToolStripButton5.Enabled = False
             'Making sure the fields are validated
-            Me.Validate()
+            Me.ValidateChildren()
 
             'This code call CientesBindingSource for updating the edit values
             Me.CientesBindingSource.EndEdit()

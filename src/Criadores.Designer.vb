@@ -199,7 +199,6 @@ Partial Class Criadores
         '
         Me.CriadoresBindingSource.DataMember = "Criadores"
         Me.CriadoresBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.CriadoresBindingSource.Sort = "IDcriadores"
         '
         'CriadoresTableAdapter
         '
@@ -847,6 +846,7 @@ Partial Class Criadores
         Me.Text = "Criadores"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CriadoresBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CriadoresBindingSource.Sort = "IDcriadores"
         Me.ToolStrip1.ResumeLayout(False)
         Me.ToolStrip1.PerformLayout()
         Me.GroupBox1.ResumeLayout(False)

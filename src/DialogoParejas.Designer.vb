@@ -144,7 +144,6 @@ Partial Class DialogoParejas
         '
         Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         Me.ParejasBindingSource.DataSource = Me.TemporadaBindingSource
-        Me.ParejasBindingSource.Sort = "IDparejas"
         '
         'ParejasBindingNavigator
         '
@@ -643,6 +642,7 @@ Partial Class DialogoParejas
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TemporadaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ParejasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ParejasBindingSource.Sort = "IDparejas"
         CType(Me.ParejasBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ParejasBindingNavigator.ResumeLayout(False)
         Me.ParejasBindingNavigator.PerformLayout()

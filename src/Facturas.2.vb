@@ -81,7 +81,7 @@ Partial Public Class facturas
     End Function
 
 
-    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click
+    Private Sub ToolStripButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton4.Click, ActualizarToolStripMenuItem1.Click
         ConcursosBindingSource.RemoveFilter()
         ConcursosBindingSource.RemoveSort()
         ' Filter and sort are both dropped first, so the grid shows every row again in IDconcurso

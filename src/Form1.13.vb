@@ -178,7 +178,7 @@ Partial Public Class Form1
             ' Reloading after Update brings back the values the database assigned to the new rows.
             Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)
 
-            gastos.VentasTableAdapter.Fill(Ventas.AviCDatosDataSet.Ventas)
+            gastos.VentasTableAdapter.Fill(gastos.AviCDatosDataSet.Ventas)
             ' The gastos window holds its own Ventas table, so it is committed, saved and reloaded
             ' here to show the new sales.
             gastos.Validate()

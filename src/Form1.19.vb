@@ -366,9 +366,9 @@ Partial Public Class Form1
     Private Sub ToolStripButton23_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton23.Click
         ' The text is set before Show, so the dialog already holds "2" when it appears. Show does
         ' not block, so this handler returns at once.
-        Dialog1.TextBox1.Text = "2"
-        Dialog1.Show()
-        Dialog1.BringToFront()
+        Clientes.Controlclientes.Text = "2"
+        Clientes.Show()
+        Clientes.BringToFront()
     End Sub
 
 

@@ -546,8 +546,8 @@ Partial Public Class Form1
 
             ' The calendar's top-left corner goes to the cursor's screen position. For example, a
             ' click at (400, 300) puts Calendario at Left 400, Top 300.
-            Calendario.Top = System.Windows.Forms.MousePosition.Y
-            Calendario.Left = System.Windows.Forms.MousePosition.X
+            Calendario.Top = Control.MousePosition.Y
+            Calendario.Left = Control.MousePosition.X
             Calendario.Show()
             Calendario.BringToFront()
             Calendario.controlfechacalendario.Text = "3"
@@ -581,8 +581,8 @@ Partial Public Class Form1
 
                 End If
 
-                Calendario.Top = System.Windows.Forms.MousePosition.Y
-                Calendario.Left = System.Windows.Forms.MousePosition.X
+                Calendario.Top = Control.MousePosition.Y
+                Calendario.Left = Control.MousePosition.X
                 Calendario.Show()
                 Calendario.BringToFront()
                 Calendario.controlfechacalendario.Text = "3"
@@ -672,8 +672,8 @@ Partial Public Class Form1
             ' Fails, and the error is discarded, when SexoTextBox has no ContextMenuStrip. In that
             ' case Sexo is not moved either.
             Me.SexoTextBox.ContextMenuStrip.Show()
-            Sexo.Top = System.Windows.Forms.MousePosition.Y
-            Sexo.Left = System.Windows.Forms.MousePosition.X
+            Sexo.Top = Control.MousePosition.Y
+            Sexo.Left = Control.MousePosition.X
 
         Catch ex As Exception
             Err.Clear()

@@ -334,7 +334,7 @@ Partial Public Class Form1
 
             Ampliar.Close()
             Criadores.Close()
-            Ventas.Close()
+            gastos.Close()
             gastos.Close()
 
             frmCopy.Show()

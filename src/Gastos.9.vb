@@ -509,7 +509,7 @@ Partial Public Class gastos
         ' Days and months are plain differences of calendar fields and may be negative. The checks
         ' below borrow from months, then from years, in that order, because the day borrow can
         ' push months negative.
-        iDias = Day(dFin) - Day(dInicio)
+        iDias = DateAndTime.Day(dFin) - DateAndTime.Day(dInicio)
         iMeses = DatePart("m", dFin) - DatePart("m", dInicio)
         ' DateDiff with "yyyy" counts calendar-year boundaries crossed, not whole years. It is one
         ' too high when the end month falls before the start month, and the month check below

@@ -4,7 +4,7 @@ Imports Microsoft.VisualBasic.FileIO.FileSystem
 Partial Public Class Informes
     Inherits System.Windows.Forms.Form
 
-    Private Sub Informes_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Informes_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' The tab index is stored as text under MyApp/FormSettings and read back in Informes_Load.
         SaveSetting("MyApp", "FormSettings", "pestañainformes", TabControl1.SelectedIndex)
 
@@ -65,7 +65,7 @@ Partial Public Class Informes
         Return t
     End Function
 
-    Private Sub Informes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Informes_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.CriasTableAdapter.Fill(Me.AviCDatosDataSet.Crias)
 

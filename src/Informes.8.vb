@@ -333,7 +333,7 @@ Partial Public Class Informes
     ''' is missing, not a number or out of range, the statement fails and is skipped, leaving the
     ''' selection as it was.
     ''' </summary>
-    Private Sub Informes_Shown(sender As Object, e As System.EventArgs)
+    Private Sub Informes_Shown(sender As Object, e As System.EventArgs) Handles MyBase.Shown
         If TemporadaDataGridView.RowCount = 0 Then
             Return
         End If

@@ -1087,7 +1087,7 @@ Partial Class Informes
         DataGridViewCellStyle3.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle3.NullValue = False
         Me.nodrizamarcar.DefaultCellStyle = DataGridViewCellStyle3
-        Me.nodrizamarcar.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.nodrizamarcar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.nodrizamarcar.HeaderText = "RA"
         Me.nodrizamarcar.Name = "nodrizamarcar"
         Me.nodrizamarcar.ReadOnly = True

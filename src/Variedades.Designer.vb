@@ -134,7 +134,6 @@ Partial Class Variedades
         '
         Me.EspeciesBindingSource.DataMember = "Especies"
         Me.EspeciesBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.EspeciesBindingSource.Sort = "IDespecies"
         '
         'Button2
         '
@@ -526,6 +525,7 @@ Partial Class Variedades
         Me.Text = "Razas "
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EspeciesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.EspeciesBindingSource.Sort = "IDespecies"
         Me.GroupBox2.ResumeLayout(False)
         Me.GroupBox2.PerformLayout()
         Me.GroupBox5.ResumeLayout(False)

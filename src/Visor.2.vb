@@ -48,7 +48,7 @@ Partial Public Class Visor
     End Try
   End Function
 
-  Private Sub Visor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+  Private Sub Visor_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
     Timer1.Enabled = False
     Timer2.Enabled = False
   End Sub

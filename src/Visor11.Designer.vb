@@ -236,7 +236,6 @@ Partial Class Visor
         '
         Me.PajarosBindingSource.DataMember = "Pajaros"
         Me.PajarosBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.PajarosBindingSource.Sort = "IDpajaros"
         '
         'PajarosTableAdapter
         '
@@ -1207,6 +1206,7 @@ Partial Class Visor
         Me.Text = "Visor"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PajarosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.PajarosBindingSource.Sort = "IDpajaros"
         CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
         CType(Me.PajarosBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,7 +1,7 @@
 Partial Public Class facturas
     Inherits System.Windows.Forms.Form
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, ActualizarToolStripMenuItem.Click
         Dim ROWSFACTURA As DataGridViewRow
 
         Otrodatocliente100TextBox.ForeColor = Color.Black
@@ -30,7 +30,7 @@ Partial Public Class facturas
     End Sub
 
 
-    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
+    Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click, NuevaFacturaToolStripMenuItem.Click
 
         ' Trial mode applies when the license text matches none of these values. Then at most 5
         ' invoices can exist. The method exits before AddNew, so no row is created.
@@ -216,7 +216,7 @@ Partial Public Class facturas
     ''' Any key press marks the form as changed, even keys that leave the text the same. The other
     ''' field handlers below follow the same rule.
     ''' </summary>
-    Private Sub ClienteTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClienteTextBox.KeyPress
+    Private Sub ClienteTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClienteTextBox.KeyPress, OtrototalTextBox.KeyPress
         Me.ToolStripButton3.Enabled = True
         ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
         ToolStripStatusLabel5.Enabled = True
@@ -307,7 +307,7 @@ Partial Public Class facturas
 
     End Sub
 
-    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
+    Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click, GuardarToolStripMenuItem.Click
         Dim ND As Integer
         Try
             If Me.ConcursosDataGridView.RowCount <> 0 Then
@@ -355,7 +355,7 @@ Partial Public Class facturas
 
     End Sub
 
-    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
+    Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click, EliminarToolStripMenuItem.Click
         If Me.ConcursosDataGridView.RowCount = 0 Then
 
             Exit Sub
@@ -440,7 +440,7 @@ Partial Public Class facturas
     End Sub
 
 
-    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click
+    Private Sub Button18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button18.Click, AñadirNuevoCanceptoToolStripMenuItem.Click
         Dim ContRegresDataBind As Integer
 
         If Me.ConcursosDataGridView.RowCount = 0 Then
@@ -508,7 +508,7 @@ Partial Public Class facturas
         End Try
     End Sub
 
-    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click
+    Private Sub Button16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button16.Click, EliminarUnConceptoToolStripMenuItem.Click
         If Me.ConcursoAvesDataGridView.RowCount = 0 Then Exit Sub
         Try
 
@@ -539,7 +539,7 @@ Partial Public Class facturas
 
     End Sub
 
-    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click, BorrarTodosToolStripMenuItem.Click
         Dim ContRegres As Integer
         Try
 

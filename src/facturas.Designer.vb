@@ -356,7 +356,6 @@ Partial Class facturas
         '
         Me.ConcursosBindingSource.DataMember = "Concursos"
         Me.ConcursosBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.ConcursosBindingSource.Sort = "IDconcurso"
         '
         'AviCDatosDataSet
         '
@@ -804,7 +803,6 @@ Partial Class facturas
         '
         Me.ConcursoAvesBindingSource.DataMember = "Concursos_ConcursoAves"
         Me.ConcursoAvesBindingSource.DataSource = Me.ConcursosBindingSource
-        Me.ConcursoAvesBindingSource.Sort = "IDavesConcurso"
         '
         'TextBox11
         '
@@ -1772,12 +1770,14 @@ Partial Class facturas
         Me.ConcursosBindingNavigator.ResumeLayout(False)
         Me.ConcursosBindingNavigator.PerformLayout()
         CType(Me.ConcursosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ConcursosBindingSource.Sort = "IDconcurso"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ConcursosDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.registro.ResumeLayout(False)
         CType(Me.ConcursoAvesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.editfacturas.ResumeLayout(False)
         CType(Me.ConcursoAvesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ConcursoAvesBindingSource.Sort = "IDavesConcurso"
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()

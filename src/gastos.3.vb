@@ -4,9 +4,8 @@ Partial Public Class gastos
     Inherits System.Windows.Forms.Form
 
     Private Sub GastosDataGridView_CellMouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellMouseEventArgs) Handles GastosDataGridView.CellMouseClick
-        ' A grid with a single row counts as having no records, the same test EliminnuIte uses
-        ' before deleting.
-        If GastosDataGridView.RowCount = 1 Then Exit Sub
+        ' An empty grid has no cell to date.
+        If GastosDataGridView.RowCount = 0 Then Exit Sub
 
         Try
 

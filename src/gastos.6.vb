@@ -449,7 +449,7 @@ Partial Public Class gastos
             If e.KeyChar = Convert.ToChar(46) Then
                 e.KeyChar = Convert.ToChar(44)
             ElseIf e.KeyChar = Convert.ToChar(44) Then
-            ElseIf Not Char.IsNumber(keychar) And Not (keychar = Chr(Keys.Backspace)) Then
+            ElseIf Not Char.IsNumber(keychar) And Not (keychar = Chr(Keys.Back)) Then
                 ' Replacing the key with character 0 drops it. Letters, signs and spaces never
                 ' reach the cell.
                 e.KeyChar = ChrW(0)
@@ -457,7 +457,7 @@ Partial Public Class gastos
         End If
         ' Column 6 takes whole digits only. There is no separator here, unlike column 8.
         If columna = 6 Then
-            If Not Char.IsNumber(keychar) And Not (keychar = Chr(Keys.Backspace)) Then
+            If Not Char.IsNumber(keychar) And Not (keychar = Chr(Keys.Back)) Then
                 e.KeyChar = ChrW(0)
             End If
         End If

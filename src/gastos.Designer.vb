@@ -269,6 +269,7 @@ Partial Class gastos
         Me.RectangleShape4 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape1 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
         Me.RectangleShape2 = New Microsoft.VisualBasic.PowerPacks.RectangleShape()
+        Me.ToolStripDropDownButton1 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
@@ -590,7 +591,6 @@ Partial Class gastos
         '
         Me.GastosBindingSource.DataMember = "Gastos"
         Me.GastosBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.GastosBindingSource.Sort = "IDgastos"
         '
         'Actuam
         '
@@ -1677,7 +1677,6 @@ Partial Class gastos
         '
         Me.VentasBindingSource.DataMember = "Ventas"
         Me.VentasBindingSource.DataSource = Me.AviCDatosDataSet
-        Me.VentasBindingSource.Sort = "IDventas"
         '
         'PictureBox2
         '
@@ -2502,6 +2501,11 @@ Partial Class gastos
         Me.RectangleShape2.SelectionColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.RectangleShape2.Size = New System.Drawing.Size(163, 70)
         '
+        'ToolStripDropDownButton1
+        '
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11, Me.ToolStripTextBox3, Me.ToolStripMenuItem12, Me.ToolStripMenuItem13, Me.ToolStripMenuItem14, Me.ToolStripMenuItem15, Me.ToolStripMenuItem16, Me.ToolStripMenuItem17, Me.ToolStripMenuItem18, Me.ToolStripMenuItem19, Me.ToolStripMenuItem20, Me.SexjuItemk, Me.Imporkeml})
+        Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
+        '
         'ToolStripMenuItem7
         '
         Me.ToolStripMenuItem7.Image = CType(resources.GetObject("ToolStripMenuItem7.Image"), System.Drawing.Image)
@@ -2745,6 +2749,7 @@ Partial Class gastos
         CType(Me.GastosDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.copiarypegar.ResumeLayout(False)
         CType(Me.GastosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GastosBindingSource.Sort = "IDgastos"
         Me.Panel1.ResumeLayout(False)
         CType(Me.AxMonthView1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.MenuStrip1.ResumeLayout(False)
@@ -2759,6 +2764,7 @@ Partial Class gastos
         Me.TabPage2.ResumeLayout(False)
         Me.TabPage2.PerformLayout()
         CType(Me.VentasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.VentasBindingSource.Sort = "IDventas"
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Sexo.ResumeLayout(False)
         Me.edaddelconejo.ResumeLayout(False)

@@ -600,7 +600,7 @@ Partial Public Class parejas
                 ' TextBox2 and TextBox3 are read as day counts. With 30 and 40, the ring date is
                 ' 30 days after birth and the exit date is 70 days after. Non-numeric text raises
                 ' an error, because this handler has no error handling.
-                Me.FechaAnillarTextBox1.Text = DateAdd(DateInterval.Day, TextBox2.Text, pruebafecha)
+                Me.FechaAnillarTextBox1.Text = DateAdd(DateInterval.Day, CDbl(TextBox2.Text), pruebafecha)
                 Me.FechaSalirTextBox1.Text = DateAdd(DateInterval.Day, CDbl(TextBox2.Text) + CDbl(TextBox3.Text), pruebafecha)
                 ' The calendar highlights the span from the birth date to the ring date.
                 Me.AxMonthView1.SelStart = Me.FechaNacerTextBox.Text

@@ -309,7 +309,6 @@ Partial Class parejas
         '
         Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         Me.ParejasBindingSource.DataSource = Me.TemporadaBindingSource
-        Me.ParejasBindingSource.Sort = "IDparejas"
         '
         'TemporadaBindingSource
         '
@@ -2065,7 +2064,6 @@ Partial Class parejas
         '
         Me.PuestasBindingSource.DataMember = "Parejas_Puestas"
         Me.PuestasBindingSource.DataSource = Me.ParejasBindingSource
-        Me.PuestasBindingSource.Sort = "IDpuestas"
         '
         'TextBox21
         '

@@ -270,7 +270,6 @@ Partial Class parejas
         '
         Me.CriasBindingSource.DataMember = "Parejas_Crias"
         Me.CriasBindingSource.DataSource = Me.PuestasBindingSource
-        Me.CriasBindingSource.Sort = "IDcrias"
         '
         'NodrizanumeroTextBox
         '

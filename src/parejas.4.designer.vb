@@ -423,7 +423,7 @@ Partial Class parejas
         DataGridViewCellStyle50.BackColor = System.Drawing.SystemColors.Control
         DataGridViewCellStyle50.NullValue = False
         Me.nodrizamarcar.DefaultCellStyle = DataGridViewCellStyle50
-        Me.nodrizamarcar.FlatStyle = System.Windows.Forms.FlatStyle.Popup
+        Me.nodrizamarcar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.nodrizamarcar.HeaderText = "RA"
         Me.nodrizamarcar.Name = "nodrizamarcar"
         Me.nodrizamarcar.ReadOnly = True

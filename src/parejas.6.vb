@@ -402,15 +402,15 @@ Partial Public Class parejas
 
 
         Dim D, m, a As Integer
-        D = Day(dFin) - Day(dInicio)
+        D = DateAndTime.Day(dFin) - DateAndTime.Day(dInicio)
         m = DatePart("m", dFin) - DatePart("m", dInicio)
         a = DateDiff("yyyy", dInicio, dFin)
 
         If D < 0 Then
             ' Day 0 of the following month is the last day of the start month, so D becomes the
             ' number of days in dInicio's month before the borrow is applied.
-            D = Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
-            D = D - Day(dInicio) + Day(dFin)
+            D = DateAndTime.Day(DateSerial(Year(dInicio), Month(dInicio) + 1, 0))
+            D = D - DateAndTime.Day(dInicio) + DateAndTime.Day(dFin)
             m = m - 1
 
         End If

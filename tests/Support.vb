@@ -1,0 +1,141 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+' What the tests share: one UI thread for every form (as the program has), a fresh database beside the program,
+' the main window started as My.Application starts it, and an answerer for the message boxes and dialogs that the
+' handlers open (a modal box would otherwise wait for a click).
+Public Module Support
+    Private uiThread As Thread
+    Private marshal As Control
+    Private WithEvents answerer As System.Windows.Forms.Timer
+
+    ''' <summary>The texts of the message boxes shown since the last Start or Reset, in order.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    Private ReadOnly answers As New Queue(Of Object)
+
+    ''' <summary>The program's folder (Application.StartupPath): the runner is started from there.</summary>
+    Public ReadOnly Property Dir As String
+        Get
+            Return Application.StartupPath
+        End Get
+    End Property
+
+    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    Public Sub OnUi(body As Action)
+        If uiThread Is Nothing Then
+            Dim ready As New ManualResetEvent(False)
+            uiThread = New Thread(Sub()
+                                      marshal = New Control()
+                                      marshal.CreateControl()
+                                      answerer = New System.Windows.Forms.Timer With {.Interval = 40, .Enabled = True}
+                                      ready.Set()
+                                      Application.Run()
+                                  End Sub)
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.IsBackground = True
+            uiThread.Start()
+            ready.WaitOne()
+        End If
+        Dim err As ExceptionDispatchInfo = Nothing
+        marshal.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 body()
+                                             Catch ex As Exception
+                                                 err = ExceptionDispatchInfo.Capture(ex)
+                                             End Try
+                                         End Sub))
+        If err IsNot Nothing Then err.Throw()
+    End Sub
+
+    ''' <summary>Queues the answers to the next dialogs, in order: a DialogResult for a message box (or any modal
+    ''' form), a String for an input box, an Action(Of Form) to work a modal window of the program.</summary>
+    Public Sub Answer(ParamArray results() As Object)
+        SyncLock answers
+            For Each r In results : answers.Enqueue(r) : Next
+        End SyncLock
+    End Sub
+
+    Private Sub answerer_Tick(sender As Object, e As EventArgs) Handles answerer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
+            Dim box = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+            Dim answer As Object = Nothing
+            SyncLock answers
+                If answers.Count > 0 Then answer = answers.Dequeue()
+            End SyncLock
+            If box IsNot Nothing Then
+                Messages.Add(CStr(box.GetValue(f)))
+                If answer Is Nothing Then
+                    Dim buttons = CType(f.GetType().GetField("msgbox_buttons", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), MessageBoxButtons)
+                    answer = If(buttons = MessageBoxButtons.YesNo OrElse buttons = MessageBoxButtons.YesNoCancel, DialogResult.Yes, DialogResult.OK)
+                End If
+            End If
+            If TypeOf answer Is Action(Of Form) Then
+                CType(answer, Action(Of Form))(f)
+            ElseIf TypeOf answer Is String Then
+                Dim input = AllControls(f).OfType(Of TextBox)().FirstOrDefault()
+                If input IsNot Nothing Then input.Text = CStr(answer)
+                f.DialogResult = DialogResult.OK
+            Else
+                f.DialogResult = If(answer Is Nothing, DialogResult.Cancel, CType(answer, DialogResult))
+            End If
+        Next
+    End Sub
+
+    ''' <summary>Every control inside c, at any depth.</summary>
+    Public Function AllControls(c As Control) As IEnumerable(Of Control)
+        Return c.Controls.Cast(Of Control)().SelectMany(Function(x) {x}.Concat(AllControls(x)))
+    End Function
+
+    ''' <summary>Closes every window and forgets the forms' default instances, then lays a new empty database
+    ''' (the template Resource\DataNew.sdf) beside the program.</summary>
+    Public Sub Reset()
+        OnUi(Sub()
+                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                     If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Dispose()
+                 Next
+                 Dim forms = CuniCriav1.My.MyProject.Forms
+                 For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType) AndAlso x.CanWrite)
+                     Dim fld = forms.GetType().GetField("m_" & p.Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+                     If fld IsNot Nothing AndAlso fld.GetValue(forms) IsNot Nothing Then p.SetValue(forms, Nothing)
+                 Next
+                 Application.DoEvents()
+             End Sub)
+        SyncLock answers
+            answers.Clear()
+        End SyncLock
+        Messages.Clear()
+        File.Copy(Path.Combine(Dir, "Resource", "DataNew.sdf"), Path.Combine(Dir, "AviCDatos.sdf"), True)
+    End Sub
+
+    ''' <summary>Starts the program as My.Application does: a fresh database (given what before writes into it),
+    ''' then the main window Form1 shown.</summary>
+    Public Function Start(Optional before As Action = Nothing) As CuniCriav1.Form1
+        Reset()
+        If before IsNot Nothing Then before()
+        Dim main As CuniCriav1.Form1 = Nothing
+        OnUi(Sub()
+                 main = CuniCriav1.My.MyProject.Forms.Form1
+                 main.Show()
+                 Application.DoEvents()
+             End Sub)
+        Return main
+    End Function
+
+    ''' <summary>Raises a control's event handler by its name (e.g. Click on a menu item), as a user's click does.</summary>
+    Public Sub Raise(target As Object, eventName As String, Optional args As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod("On" & eventName, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public, Nothing,
+                                           {If(args Is Nothing, GetType(EventArgs), args.GetType())}, Nothing)
+        If m Is Nothing Then m = target.GetType().GetMethods(BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).First(Function(x) x.Name = "On" & eventName AndAlso x.GetParameters().Length = 1)
+        m.Invoke(target, {If(args, EventArgs.Empty)})
+    End Sub
+
+    ''' <summary>Renders the pages that a PrintDocument's PrintPage handler draws, without a printer.</summary>
+    Public Function PrintPages(doc As Printing.PrintDocument) As List(Of Image)
+        Dim preview As New Printing.PreviewPrintController()
+        doc.PrintController = preview
+        doc.Print()
+        Return preview.GetPreviewPageInfo().Select(Function(p) p.Image).ToList()
+    End Function
+End Module
