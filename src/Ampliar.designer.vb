@@ -650,7 +650,7 @@ Partial Class Ampliar
         Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
         Me.PictureBox1.ContextMenuStrip = Me.Imagen
         Me.PictureBox1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("Image", Me.PajarosBindingSource, "Canto", True))
+        Me.PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("ImageLocation", Me.PajarosBindingSource, "Canto", True))
         Me.PictureBox1.Location = New System.Drawing.Point(6, 39)
         Me.PictureBox1.Name = "PictureBox1"
         Me.PictureBox1.Size = New System.Drawing.Size(183, 136)

@@ -301,7 +301,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
 
     End Sub
 
-    Private Sub ClienteTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub ClienteTextBox_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ClienteTextBox.KeyPress
         If ClienteTextBox.TextLength > "90" Then
             On Error Resume Next
             MsgBox("Muchos caracteres para la etiqueta clientes", MsgBoxStyle.Information)

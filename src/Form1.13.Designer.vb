@@ -4720,11 +4720,12 @@ Partial Class Form1
         '
         'Button56
         '
-        Me.Button56.Location = New System.Drawing.Point(184, 6)
+        Me.Button56.Enabled = False
+        Me.Button56.Location = New System.Drawing.Point(6, 174)
         Me.Button56.Name = "Button56"
-        Me.Button56.Size = New System.Drawing.Size(110, 24)
+        Me.Button56.Size = New System.Drawing.Size(110, 26)
         Me.Button56.TabIndex = 1
-        Me.Button56.Text = "Fecha de inicio"
+        Me.Button56.Text = "Guardar"
         Me.Button56.UseVisualStyleBackColor = True
         '
         'TextBox4
@@ -4736,11 +4737,11 @@ Partial Class Form1
         '
         'Button57
         '
-        Me.Button57.Location = New System.Drawing.Point(184, 34)
+        Me.Button57.Location = New System.Drawing.Point(234, 174)
         Me.Button57.Name = "Button57"
-        Me.Button57.Size = New System.Drawing.Size(110, 24)
+        Me.Button57.Size = New System.Drawing.Size(110, 26)
         Me.Button57.TabIndex = 3
-        Me.Button57.Text = "Fecha final"
+        Me.Button57.Text = "Borrar todo"
         Me.Button57.UseVisualStyleBackColor = True
         '
         'TextBox3
@@ -4779,20 +4780,21 @@ Partial Class Form1
         '
         'Button58
         '
-        Me.Button58.Location = New System.Drawing.Point(6, 174)
+        Me.Button58.Enabled = False
+        Me.Button58.Location = New System.Drawing.Point(120, 174)
         Me.Button58.Name = "Button58"
         Me.Button58.Size = New System.Drawing.Size(110, 26)
         Me.Button58.TabIndex = 8
-        Me.Button58.Text = "Guardar"
+        Me.Button58.Text = "Deshacer"
         Me.Button58.UseVisualStyleBackColor = True
         '
         'Button61
         '
-        Me.Button61.Location = New System.Drawing.Point(120, 174)
+        Me.Button61.Location = New System.Drawing.Point(348, 174)
         Me.Button61.Name = "Button61"
-        Me.Button61.Size = New System.Drawing.Size(110, 26)
+        Me.Button61.Size = New System.Drawing.Size(98, 26)
         Me.Button61.TabIndex = 9
-        Me.Button61.Text = "Borrar"
+        Me.Button61.Text = "Borrar fechas"
         Me.Button61.UseVisualStyleBackColor = True
         '
         'TabPage14

@@ -149,7 +149,7 @@ Partial Public Class Form1
 
     End Function
 
-    Private Sub AlternarCol_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub AlternarCol_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles AlternarCol.MouseMove
         Cursor = Cursors.Hand
     End Sub
 

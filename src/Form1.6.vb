@@ -80,7 +80,7 @@ Partial Public Class Form1
     Private Sub AñoTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AñoTextBox.TextChanged
     End Sub
 
-    Private Sub UsuarFmoneda_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UsuarFmoneda_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles UsuarFmoneda.MouseMove
 
 
         ' The currency box and the currency menu items are usable only while UsuarFmoneda is

@@ -79,6 +79,14 @@ Partial Public Class Informes
         Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)
         Me.PajarosTableAdapter.Fill(Me.AviCDatosDataSet.Pajaros)
         Me.PajarosTableAdapter.Fill(Me.AviCDatosDataSet.Pajaros)
+        ' Mono drops these chained DataMembers when the designer sets them before any row exists, and
+        ' it throws while a parent list is still empty; a grid binds its columns only once, so the
+        ' three grids are bound again after the members are set on the filled tables.
+        Try
+            ParejasBindingSource.DataMember = "temporada_Parejas" : PuestasBindingSource.DataMember = "Parejas_Puestas" : CriasBindingSource.DataMember = "Parejas_Crias"
+        Catch ex As Exception
+        End Try
+        For Each g In {ParejasDataGridView, PuestasDataGridView, CriasDataGridView} : g.BindingContext = New BindingContext() : Next
 
         ' Clearing first makes Series("Gastos") and Titles(0) point to the items added here, and
         ' keeps a repeated load from adding duplicates.

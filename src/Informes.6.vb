@@ -45,9 +45,9 @@ Partial Public Class Informes
         etiqueinfo.Text = "Informe textual y gráfico de ventas"
         ToolStripStatusLabel6.Text = "Informes de ventas"
 
-        ' The code treats the grid as holding one row more than it has records, so a count of 1
-        ' means no sales, and the loop below runs RowCount - 1 times.
-        If VentasDataGridView.RowCount = 1 Then
+        ' The hidden grid has no new-row line (Mono adds a pending row to a bound grid that shows
+        ' one), so a count of 0 means no sales, and the loop below runs once per sale.
+        If VentasDataGridView.RowCount = 0 Then
             DataGridView5.Rows.Add()
             DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(1)
             DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
@@ -103,7 +103,7 @@ Partial Public Class Informes
         ' current entry is written. Example with two entries of 100 and 50 in year A and one of 30
         ' in year B: header A, two entries, Total 150, header B, one entry, Total 30, Sum. Total
         ' 180, and chart points "Año: A" = 150 and "Año: B" = 30.
-        For counter3 = 1 To VentasDataGridView.RowCount - 1
+        For counter3 = 1 To VentasDataGridView.RowCount
 
             VentasDataGridView.CurrentCell = VentasDataGridView.CurrentRow.Cells(2)
             On Error Resume Next
@@ -248,8 +248,8 @@ Partial Public Class Informes
         GastosBindingSource.RemoveFilter()
         GastosBindingSource.RemoveSort()
 
-        ' Same as the sales check, a count of 1 means no expense records.
-        If GastosDataGridView.RowCount = 1 Then
+        ' Same as the sales check, a count of 0 means no expense records.
+        If GastosDataGridView.RowCount = 0 Then
             DataGridView5.Rows.Add()
             DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(1)
             DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
@@ -301,7 +301,7 @@ Partial Public Class Informes
 
 
         ' Same per-year control break as in the sales report.
-        For counter3 = 1 To GastosDataGridView.RowCount - 1
+        For counter3 = 1 To GastosDataGridView.RowCount
 
             GastosDataGridView.CurrentCell = GastosDataGridView.CurrentRow.Cells(1)
             On Error Resume Next

@@ -255,6 +255,8 @@ Partial Public Class Informes
 
                 On Error Resume Next
                 ' On the last pair this step fails and is skipped, leaving the last pair current.
+                ' Back to the first litter before the next pair, so the young follow the new pair's litters.
+                PuestasDataGridView.CurrentCell = PuestasDataGridView.Rows(0).Cells(0)
                 ParejasDataGridView.CurrentCell = ParejasDataGridView.Rows(ParejasDataGridView.CurrentCell.RowIndex + 1).Cells(0)
                 ContarProgre.Value = ContarProgre.Value + 1
             End With

@@ -244,6 +244,8 @@ Partial Public Class Informes
                 contcamIN = 0
 
                 On Error Resume Next
+                ' Back to the first litter before the next pair, so the young follow the new pair's litters.
+                PuestasDataGridView.CurrentCell = PuestasDataGridView.Rows(0).Cells(0)
                 ParejasDataGridView.CurrentCell = ParejasDataGridView.Rows(ParejasDataGridView.CurrentCell.RowIndex + 1).Cells(0)
                 Me.contarprogre.Value = Me.contarprogre.Value + 1
             Next

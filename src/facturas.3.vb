@@ -71,7 +71,7 @@ Partial Public Class facturas
             ' with the highest IDconcurso.
             ConcursosBindingSource.Sort = "IDconcurso ASC"
 
-            ConcursosBindingSource.AddNew()
+            ConcursosBindingSource.AddNew() : ConcursosBindingSource.MoveLast()
 
             OtrototalTextBox.Text = ToolStripTextBox1.Text
             ' An empty toolbar value is stored as "0", so this field never ends up holding an

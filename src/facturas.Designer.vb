@@ -801,8 +801,8 @@ Partial Class facturas
         '
         'ConcursoAvesBindingSource
         '
-        Me.ConcursoAvesBindingSource.DataMember = "Concursos_ConcursoAves"
         Me.ConcursoAvesBindingSource.DataSource = Me.ConcursosBindingSource
+        Me.ConcursoAvesBindingSource.DataMember = "Concursos_ConcursoAves"
         '
         'TextBox11
         '
@@ -1770,14 +1770,13 @@ Partial Class facturas
         Me.ConcursosBindingNavigator.ResumeLayout(False)
         Me.ConcursosBindingNavigator.PerformLayout()
         CType(Me.ConcursosBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ConcursosBindingSource.Sort = "IDconcurso"
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ConcursosBindingSource.Sort = "IDconcurso"
         CType(Me.ConcursosDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.registro.ResumeLayout(False)
         CType(Me.ConcursoAvesDataGridView, System.ComponentModel.ISupportInitialize).EndInit()
         Me.editfacturas.ResumeLayout(False)
         CType(Me.ConcursoAvesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ConcursoAvesBindingSource.Sort = "IDavesConcurso"
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.StatusStrip1.ResumeLayout(False)
         Me.StatusStrip1.PerformLayout()

@@ -349,7 +349,7 @@ Partial Public Class gastos
 
         If TabControl1.SelectedIndex = "0" Then
 
-            If GastosDataGridView.RowCount = 1 Then
+            If GastosDataGridView.RowCount = 0 Then
                 MsgBox("No hay registros para eliminar", 64)
                 Exit Sub
             End If
@@ -366,7 +366,7 @@ Partial Public Class gastos
 
         If TabControl1.SelectedIndex = "1" Then
 
-            If VentasDataGridView.RowCount = 1 Then
+            If VentasDataGridView.RowCount = 0 Then
                 MsgBox("No hay registros para eliminar", 64)
                 Exit Sub
             End If

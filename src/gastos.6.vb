@@ -347,8 +347,8 @@ Partial Public Class gastos
     Private Sub VentasDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles VentasDataGridView.CellContentClick
     End Sub
     Private Sub VentasDataGridView_CellMouseClick(sender As Object, e As DataGridViewCellMouseEventArgs) Handles VentasDataGridView.CellMouseClick
-        ' A grid with a single row is skipped entirely.
-        If VentasDataGridView.RowCount = 1 Then Exit Sub
+        ' An empty grid is skipped entirely.
+        If VentasDataGridView.RowCount = 0 Then Exit Sub
         Try
             If VentasDataGridView.CurrentCell.ColumnIndex = 2 Then
                 ' An empty date opens the calendar on today.

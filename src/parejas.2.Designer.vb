@@ -307,8 +307,8 @@ Partial Class parejas
         '
         'ParejasBindingSource
         '
-        Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         Me.ParejasBindingSource.DataSource = Me.TemporadaBindingSource
+        Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         '
         'TemporadaBindingSource
         '
@@ -2062,8 +2062,8 @@ Partial Class parejas
         '
         'PuestasBindingSource
         '
-        Me.PuestasBindingSource.DataMember = "Parejas_Puestas"
         Me.PuestasBindingSource.DataSource = Me.ParejasBindingSource
+        Me.PuestasBindingSource.DataMember = "Parejas_Puestas"
         '
         'TextBox21
         '

@@ -85,7 +85,7 @@ Partial Class parejas
         '
         'Marcar2CheckBox
         '
-        Me.Marcar2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.ParejasBindingSource, "marcar2", True))
+        Me.Marcar2CheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.ParejasBindingSource, "marcar2", True, System.Windows.Forms.DataSourceUpdateMode.OnValidation, False))
         Me.Marcar2CheckBox.Location = New System.Drawing.Point(26, 12)
         Me.Marcar2CheckBox.Name = "Marcar2CheckBox"
         Me.Marcar2CheckBox.Size = New System.Drawing.Size(183, 24)
@@ -268,8 +268,8 @@ Partial Class parejas
         '
         'CriasBindingSource
         '
-        Me.CriasBindingSource.DataMember = "Parejas_Crias"
         Me.CriasBindingSource.DataSource = Me.PuestasBindingSource
+        Me.CriasBindingSource.DataMember = "Parejas_Crias"
         '
         'NodrizanumeroTextBox
         '

@@ -76,7 +76,7 @@ Partial Public Class parejas
             ' long as new rows get the largest IDparejas.
             Me.ParejasBindingSource.RemoveSort()
             Me.ParejasBindingSource.Sort = "IDparejas ASC"
-            Me.ParejasBindingSource.AddNew()
+            Me.ParejasBindingSource.AddNew() : Me.ParejasBindingSource.MoveLast()
             If ActivarNu.Checked = True Then
                 ' This rewrites the first cell of every row, not only the new one, to its position
                 ' plus one. Five rows get 1 to 5 in the current ID order.
@@ -86,7 +86,7 @@ Partial Public Class parejas
             End If
             If ToolStripMenuItem67.Checked = True Then
                 ' AddNew made the new row current, so only that row gets today's date.
-                ParejasDataGridView.CurrentRow.Cells(3).Value = Today
+                ParejasBindingSource.Current("FechaEmparjamiento") = Today
             End If
 
             ' If more than one source option is checked, the later one wins. A setting never saved

@@ -36,6 +36,7 @@ Public Module Support
             uiThread.IsBackground = True
             uiThread.Start()
             ready.WaitOne()
+            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() marshal.Invoke(New MethodInvoker(AddressOf CloseAll))
         End If
         Dim err As ExceptionDispatchInfo = Nothing
         marshal.Invoke(New MethodInvoker(Sub()
@@ -91,22 +92,32 @@ Public Module Support
     ''' <summary>Closes every window and forgets the forms' default instances, then lays a new empty database
     ''' (the template Resource\DataNew.sdf) beside the program.</summary>
     Public Sub Reset()
-        OnUi(Sub()
-                 For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                     If f IsNot Nothing AndAlso Not f.IsDisposed Then f.Dispose()
-                 Next
-                 Dim forms = CuniCriav1.My.MyProject.Forms
-                 For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType) AndAlso x.CanWrite)
-                     Dim fld = forms.GetType().GetField("m_" & p.Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
-                     If fld IsNot Nothing AndAlso fld.GetValue(forms) IsNot Nothing Then p.SetValue(forms, Nothing)
-                 Next
-                 Application.DoEvents()
-             End Sub)
+        OnUi(AddressOf CloseAll)
         SyncLock answers
             answers.Clear()
         End SyncLock
         Messages.Clear()
         File.Copy(Path.Combine(Dir, "Resource", "DataNew.sdf"), Path.Combine(Dir, "AviCDatos.sdf"), True)
+    End Sub
+
+    ''' Mono disposes no ToolStripTextBox that sits in a drop-down when its form is disposed, and finalizing one at
+    ''' exit crashes the process; so each form's tool strip items are disposed with it.
+    Private Sub CloseAll()
+        Dim forms = CuniCriav1.My.MyProject.Forms
+        Dim instances = Application.OpenForms.Cast(Of Form)().ToList()
+        For Each p In forms.GetType().GetProperties().Where(Function(x) GetType(Form).IsAssignableFrom(x.PropertyType) AndAlso x.CanWrite)
+            Dim fld = forms.GetType().GetField("m_" & p.Name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            Dim f = If(fld Is Nothing, Nothing, CType(fld.GetValue(forms), Form))
+            If f IsNot Nothing Then instances.Add(f) : p.SetValue(forms, Nothing)
+        Next
+        For Each f In instances.Distinct()
+            For Each item In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).
+                              Where(Function(x) GetType(ToolStripItem).IsAssignableFrom(x.FieldType)).Select(Function(x) x.GetValue(f))
+                If item IsNot Nothing Then CType(item, ToolStripItem).Dispose()
+            Next
+            f.Dispose()
+        Next
+        Application.DoEvents()
     End Sub
 
     ''' <summary>Starts the program as My.Application does: a fresh database (given what before writes into it),
