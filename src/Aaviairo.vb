@@ -582,7 +582,7 @@ Public Class Aaviairo
                     ReDim Preserve Dato(2)
                     Dato(0) = Me.CantoTextBox.Text
                     parejas.fotodelpadre.ImageLocation = Dato(0)
-                    parejas.Tratamiento1TextBox.Lines = Dato
+                    parejas.Tratamiento1TextBox.Text = Join(Dato, vbNewLine)
                 End If
 
             End If
@@ -745,7 +745,7 @@ Public Class Aaviairo
                     ReDim Preserve Dato(2)
                     Dato(1) = Me.CantoTextBox.Text
                     parejas.fotodelamadre.ImageLocation = Dato(1)
-                    parejas.Tratamiento1TextBox.Lines = Dato
+                    parejas.Tratamiento1TextBox.Text = Join(Dato, vbNewLine)
                 End If
 
             End If

@@ -21,7 +21,7 @@ Partial Public Class Ampliar
                 Else
                     ' Errors from the binding, such as a binding for the same property that
                     ' already exists, are caught and discarded.
-                    PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("IMAGE", Me.PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(Me.PajarosBindingSource, "Foto"))
                 End If
 
             Catch ex As Exception
@@ -52,7 +52,7 @@ Partial Public Class Ampliar
                 Else
                     ' formattingEnabled True lets the binding convert the stored Foto value into
                     ' an image.
-                    PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("IMAGE", Me.PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(Me.PajarosBindingSource, "Foto"))
                 End If
 
             Catch ex As Exception

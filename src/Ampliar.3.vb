@@ -201,7 +201,7 @@ Partial Public Class Ampliar
                 ' Clear comes before Add because a second binding on the same property of one
                 ' control raises ArgumentException.
                 PictureBox1.DataBindings.Clear()
-                PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
             End If
             If Form1.Lgenecarpeta.Checked Then
                 ' In folder mode the photo is not bound, so it is loaded from the path held in
@@ -446,7 +446,7 @@ Partial Public Class Ampliar
             ' source, or, in folder mode, from the path in CantoTextBox.
             If Me.GroupBox1.Visible = True Then
                 If Form1.Lgenecarpeta.Checked = False Then
-                    PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 Else
                     PictureBox1.DataBindings.Clear()
                 End If
@@ -479,7 +479,7 @@ Partial Public Class Ampliar
             PajarosDataGridView.Columns(9).Width = Me.Width / 11
             If Me.GroupBox1.Visible = True Then
                 If Form1.Lgenecarpeta.Checked = False Then
-                    PictureBox1.DataBindings.Add(New System.Windows.Forms.Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 Else
                     PictureBox1.DataBindings.Clear()
                 End If

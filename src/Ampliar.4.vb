@@ -21,9 +21,9 @@ Partial Public Class Ampliar
                 Timer3.Enabled = False
             Else
                 Try
-                    ' Formatting is enabled by the True argument so the stored Foto value can be
+                    ' Formatting is enabled (ImagenEnlace) so the stored Foto value can be
                     ' converted to an Image. A duplicate binding throws and is absorbed here.
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 Catch ex As Exception
                     Err.Clear()
                 End Try
@@ -147,7 +147,7 @@ Partial Public Class Ampliar
                 If Form1.Lgenecarpeta.Checked = True Then
                     PictureBox1.ImageLocation = CantoTextBox.Text
                 Else
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 End If
             Catch ex As Exception
                 Err.Clear()
@@ -160,7 +160,7 @@ Partial Public Class Ampliar
                 If Form1.Lgenecarpeta.Checked = True Then
                     PictureBox1.ImageLocation = CantoTextBox.Text
                 Else
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 End If
             Catch ex As Exception
                 Err.Clear()
@@ -173,7 +173,7 @@ Partial Public Class Ampliar
                 If Form1.Lgenecarpeta.Checked = True Then
                     PictureBox1.ImageLocation = CantoTextBox.Text
                 Else
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 End If
             Catch ex As Exception
                 Err.Clear()
@@ -186,7 +186,7 @@ Partial Public Class Ampliar
                 If Form1.Lgenecarpeta.Checked = True Then
                     PictureBox1.ImageLocation = CantoTextBox.Text
                 Else
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 End If
             Catch ex As Exception
                 Err.Clear()
@@ -220,7 +220,7 @@ Partial Public Class Ampliar
                 If Form1.Lgenecarpeta.Checked = True Then
                     PictureBox1.ImageLocation = CantoTextBox.Text
                 Else
-                    PictureBox1.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    PictureBox1.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
                 End If
             Catch ex As Exception
                 Err.Clear()
@@ -567,8 +567,9 @@ salir:
             End If
 
             ' This is reached for every contrPedrigri value. For values outside 1 to 6, nothing is
-            ' copied and the form stays open, but the save still runs.
-            Me.Validate()
+            ' copied and the form stays open, but the save still runs. Mono's EndEdit reads no control, so
+            ' what Form1's bound boxes show is written into the row first, as .NET's EndEdit does.
+            EscribirEnlaces(Form1.BindingContext(Form1.PajarosBindingSource))
             ' EndEdit must come before Update. Otherwise a row still being edited through Form1's
             ' binding source is not written.
             Form1.PajarosBindingSource.EndEdit()

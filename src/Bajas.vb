@@ -206,7 +206,7 @@ Public Class Bajas
             End If
         End If
         If NodrizasDataGridView.RowCount = 0 Then Exit Sub
-        If NodrizasDataGridView.CurrentCell.ColumnIndex = 2 Then
+        If NodrizasDataGridView.CurrentCell.ColumnIndex = 4 Then
             If Control.MouseButtons = MouseButtons.Right Then
                 Variedades.TextBox1.Text = "9"
                 Variedades.Show()

@@ -93,7 +93,7 @@ Public Class Calendario
             End If
             If controlfechacalendario.Text = "6" Then
                 facturas.FechaTextBox.Text = AxMonthView1.Value
-                facturas.Validate()
+                facturas.FechaTextBox.DataBindings("Text").WriteValue()
                 facturas.ConcursosBindingSource.EndEdit()
                 facturas.ConcursosTableAdapter.Update(facturas.AviCDatosDataSet.Concursos)
                 controlfechacalendario.Text = "0"

@@ -115,6 +115,7 @@ Public Class Categorias
             ' sort is left as set.
             CategoriasBindingSource.RemoveFilter()
             CategoriasBindingSource.AddNew()
+            CategoriasBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
 
             Button7.Text = "    Nueva categoría"
             TextBox2.BackColor = Color.White
@@ -360,7 +361,7 @@ Public Class Categorias
     ''' </summary>
     Private Sub ToolStripButton5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton5.Click
         ToolStripButton5.Enabled = False
-        Me.ValidateChildren()
+        Me.Validate()
         Me.CategoriasBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
         If Form1.ActivaSonido.Checked = True Then

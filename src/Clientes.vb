@@ -330,6 +330,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             Me.CientesBindingSource.Sort = "IDclientes ASC"
             'Adding a new row for writing a new client
             Me.CientesBindingSource.AddNew()
+            Me.CientesBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
 
             'Validating fields
             Me.Validate()

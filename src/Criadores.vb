@@ -310,8 +310,10 @@ testerror:
     Private Sub CriadoresDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CriadoresDataGridView.DoubleClick
         ' Double-click selects only when the select button is enabled, which means the mode is not
         ' "0".
+        ' The choice is applied once the event is over: Mono's grid still reads the mouse position
+        ' after it, which fails once the choice has closed this window.
         If Button7.Enabled Then
-            Button7_Click(sender, e)
+            BeginInvoke(New EventHandler(AddressOf Button7_Click), sender, e)
         End If
     End Sub
 

@@ -142,8 +142,8 @@ Partial Class DialogoParejas
         '
         'ParejasBindingSource
         '
-        Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         Me.ParejasBindingSource.DataSource = Me.TemporadaBindingSource
+        Me.ParejasBindingSource.DataMember = "temporada_Parejas"
         '
         'ParejasBindingNavigator
         '
@@ -197,7 +197,6 @@ Partial Class DialogoParejas
         '
         Me.BindingNavigatorPositionItem.AccessibleName = "Posición"
         Me.BindingNavigatorPositionItem.AutoSize = False
-        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BindingNavigatorPositionItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BindingNavigatorPositionItem.ForeColor = System.Drawing.Color.Green
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
@@ -642,7 +641,6 @@ Partial Class DialogoParejas
         CType(Me.AviCDatosDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TemporadaBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.ParejasBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.ParejasBindingSource.Sort = "IDparejas"
         CType(Me.ParejasBindingNavigator, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ParejasBindingNavigator.ResumeLayout(False)
         Me.ParejasBindingNavigator.PerformLayout()

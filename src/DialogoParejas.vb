@@ -283,7 +283,7 @@ Public Class DialogoParejas
 
                             parejas.fotodelpadre.ImageLocation = tratam1(0)
                             parejas.fotodelamadre.ImageLocation = tratam1(1)
-                            parejas.Tratamiento1TextBox.Lines = tratam1
+                            parejas.Tratamiento1TextBox.Text = Join(tratam1, vbNewLine)
                         End If
 
                     End If
@@ -369,21 +369,21 @@ Public Class DialogoParejas
                 Form1.FMadreAbueloTextBox.Text = Me.ParejasDataGridView.CurrentRow.Cells(12).Value.ToString
                 Form1.FMadreOtro500TextBox.Text = Me.ParejasDataGridView.CurrentRow.Cells(15).Value.ToString
 
-                ReDim Preserve Form1.Texmpadre.Lines(2)
+                Dim lp = Form1.Texmpadre.Lines : ReDim Preserve lp(2) : Form1.Texmpadre.Text = Join(lp, vbNewLine)
                 Form1.Texmpadre.Text = ""
                 ' Each value is followed by a new line, so the text ends with an empty line.
                 Form1.Texmpadre.Text = Form1.Texmpadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(5).Value.ToString & vbNewLine
                 Form1.Texmpadre.Text = Form1.Texmpadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(7).Value.ToString & vbNewLine
                 Form1.Texmpadre.Text = Form1.Texmpadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(8).Value.ToString & vbNewLine
 
-                ReDim Preserve Form1.Texmadre.Lines(2)
+                Dim lm = Form1.Texmadre.Lines : ReDim Preserve lm(2) : Form1.Texmadre.Text = Join(lm, vbNewLine)
                 Form1.Texmadre.Text = ""
                 Form1.Texmadre.Text = Form1.Texmadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(11).Value.ToString & vbNewLine
                 Form1.Texmadre.Text = Form1.Texmadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(13).Value.ToString & vbNewLine
                 Form1.Texmadre.Text = Form1.Texmadre.Text & Me.ParejasDataGridView.CurrentRow.Cells(14).Value.ToString & vbNewLine
 
 
-                ReDim Preserve Tratamiento2TextBox.Lines(5)
+                Dim l2 = Tratamiento2TextBox.Lines : ReDim Preserve l2(5) : Tratamiento2TextBox.Text = Join(l2, vbNewLine)
                 Dim separado As String() = Split(Tratamiento2TextBox.Text, vbNewLine, , vbBinaryCompare)
                 Form1.Campo3TextBox.Text = ""
                 Form1.Campo3TextBox.Text = Form1.Campo3TextBox.Text & separado(0) & vbNewLine
@@ -394,7 +394,7 @@ Public Class DialogoParejas
                 Form1.FCriadorTextBox.Text = Form1.FCriadorTextBox.Text & separado(4) & vbNewLine
                 Form1.FCriadorTextBox.Text = Form1.FCriadorTextBox.Text & separado(5)
 
-                ReDim Preserve Tratamiento3TextBox.Lines(5)
+                Dim l3 = Tratamiento3TextBox.Lines : ReDim Preserve l3(5) : Tratamiento3TextBox.Text = Join(l3, vbNewLine)
                 separado = Split(Tratamiento3TextBox.Text, vbNewLine, , vbBinaryCompare)
                 Form1.FMadre2Otro100TextBox.Text = ""
                 Form1.FMadre2Otro100TextBox.Text = Form1.FMadre2Otro100TextBox.Text & separado(0) & vbNewLine

@@ -32,6 +32,7 @@ Partial Public Class facturas
     Private Sub facturas_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.ConcursoAvesTableAdapter.Fill(Me.AviCDatosDataSet.ConcursoAves)
         Me.ConcursosTableAdapter.Fill(Me.AviCDatosDataSet.Concursos)
+        ConcursoAvesDataGridView.BindingContext = New BindingContext() ' lines grid bound again (Mono), as in ToolStripButton1_Click
         'This line of code loads data into the 'AviCDatosDataSet.Concursos' table. You can move, or remove it, as needed.
         'This line of code loads data into the 'AviCDatosDataSet.ConcursoAves' table. You can move, or remove it, as needed.
 

@@ -16,7 +16,7 @@ Partial Public Class Form1
         Try
             ' Each selected row counts once only if its column 1 cell is selected, so this equals
             ' the number of selected animals, not the number of selected cells.
-            scount = PajarosDataGridView.GetCellCount(DataGridViewElementStates.Selected)
+            scount = PajarosDataGridView.SelectedCells.Count
             'sol en la columna 1 estado tambien seleccionada
             If scount > 0 Then
                 Dim i As Integer 'contador

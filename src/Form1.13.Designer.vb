@@ -8,7 +8,7 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Me.AviCDatosDataSet = New CuniCriav1.AviCDatosDataSet()
-        Me.PajarosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PajarosBindingSource = New RegistroBindingSource(Me.components)
         Me.PajarosTableAdapter = New CuniCriav1.AviCDatosDataSetTableAdapters.PajarosTableAdapter()
         Me.TableAdapterManager = New CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager()
         Me.ParejasBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -1476,7 +1476,6 @@ Partial Class Form1
         '
         Me.UsuarFmoneda.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TextBox12, Me.ToolStripSeparator22, Me.EuroToolStripMenuItem, Me.DolarToolStripMenuItem, Me.ToolStripSeparator21, Me.Guasimmoneda})
         Me.UsuarFmoneda.Checked = True
-        Me.UsuarFmoneda.CheckOnClick = True
         Me.UsuarFmoneda.CheckState = System.Windows.Forms.CheckState.Checked
         Me.UsuarFmoneda.Name = "UsuarFmoneda"
         Me.UsuarFmoneda.Text = "Usar formato de moneda"
@@ -2582,6 +2581,7 @@ Partial Class Form1
     End Sub
 
     Private Sub InitializeComponentPart3()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
         Dim IDpajarosLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label()
         Dim PajaroLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label()
         Dim JaulaLabel As System.Windows.Forms.Label = New System.Windows.Forms.Label()
@@ -4200,6 +4200,7 @@ Partial Class Form1
         'PictureBox8
         '
         Me.PictureBox8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox8.Image = CType(resources.GetObject("PictureBox8.Image"), System.Drawing.Image)
         Me.PictureBox8.Location = New System.Drawing.Point(424, 8)
         Me.PictureBox8.Name = "PictureBox8"
         Me.PictureBox8.Size = New System.Drawing.Size(120, 80)

@@ -174,10 +174,10 @@ Partial Public Class Form1
 
     Private Sub Texmpadre_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Texmpadre.TextChanged
         Try
-            ' Lines is passed ByRef as a property, so the shortened array is written back. That
-            ' rewrites Text and raises this event again. On that second pass there are at most
-            ' three lines, so it stops. A fourth line typed by the user is dropped.
-            If CType(sender, TextBox).Lines.Length > 3 Then Array.Resize(Texmpadre.Lines, 3)
+            ' Keeps the first three lines, joined with vbCrLf as the Split calls expect (the Lines
+            ' setter would join them with the platform's newline). That rewrites Text and raises
+            ' this event again; with three lines it stops. A fourth line typed by the user is dropped.
+            If CType(sender, TextBox).Lines.Length > 3 Then Texmpadre.Text = String.Join(vbCrLf, Texmpadre.Lines, 0, 3)
 
         Catch ex As Exception
             Err.Clear()
@@ -259,7 +259,7 @@ Partial Public Class Form1
 
     Private Sub Campo3TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Campo3TextBox.TextChanged
         Try
-            If CType(sender, TextBox).Lines.Length > 3 Then Array.Resize(Campo3TextBox.Lines, 3)
+            If CType(sender, TextBox).Lines.Length > 3 Then Campo3TextBox.Text = String.Join(vbCrLf, Campo3TextBox.Lines, 0, 3)
 
         Catch ex As Exception
             Err.Clear()
@@ -335,7 +335,7 @@ Partial Public Class Form1
 
     Private Sub FCriadorTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FCriadorTextBox.TextChanged
         Try
-            If CType(sender, TextBox).Lines.Length > 3 Then Array.Resize(FCriadorTextBox.Lines, 3)
+            If CType(sender, TextBox).Lines.Length > 3 Then FCriadorTextBox.Text = String.Join(vbCrLf, FCriadorTextBox.Lines, 0, 3)
 
         Catch ex As Exception
             Err.Clear()
@@ -414,7 +414,7 @@ Partial Public Class Form1
 
     Private Sub FMadre2Otro100TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FMadre2Otro100TextBox.TextChanged
         Try
-            If CType(sender, TextBox).Lines.Length > 3 Then Array.Resize(FMadre2Otro100TextBox.Lines, 3)
+            If CType(sender, TextBox).Lines.Length > 3 Then FMadre2Otro100TextBox.Text = String.Join(vbCrLf, FMadre2Otro100TextBox.Lines, 0, 3)
 
         Catch ex As Exception
             Err.Clear()
@@ -499,7 +499,7 @@ Partial Public Class Form1
 
     Private Sub FPadre2Otro100TextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles FPadre2Otro100TextBox.TextChanged
         Try
-            If CType(sender, TextBox).Lines.Length > 3 Then Array.Resize(FPadre2Otro100TextBox.Lines, 3)
+            If CType(sender, TextBox).Lines.Length > 3 Then FPadre2Otro100TextBox.Text = String.Join(vbCrLf, FPadre2Otro100TextBox.Lines, 0, 3)
 
         Catch ex As Exception
             Err.Clear()

@@ -85,10 +85,10 @@ Partial Public Class Form1
         Try
             ' The sender is Texmadre, the only control this handler serves.
             If (CType(sender, TextBox).Lines.Length > 3) Then
-                ' Passing the Lines property ByRef makes Visual Basic write the resized array
-                ' back, so the label is cut to its first three lines. That assignment raises
-                ' TextChanged again, but the length is then three and nothing more happens.
-                Array.Resize(Texmadre.Lines, 3)
+                ' The label is cut to its first three lines, joined with vbCrLf as the Split
+                ' calls expect. That assignment raises TextChanged again, but the length is then
+                ' three and nothing more happens.
+                Texmadre.Text = String.Join(vbCrLf, Texmadre.Lines, 0, 3)
             End If
         Catch ex As Exception
             Err.Clear()

@@ -193,7 +193,7 @@ Partial Public Class Form1
                 SaveSetting("MyApp", "FormSettings", "guaencarpetax", Lgenecarpeta.Checked)
 
                 If ToolStripMenuItem2.Checked = True Then
-                    fotoAve.DataBindings.Add(New Binding("IMAGE", Me.PajarosBindingSource, "Foto", True))
+                    fotoAve.DataBindings.Add(New ImagenBinding(Me.PajarosBindingSource, "Foto"))
                     If TabControl2.SelectedIndex = "6" Then
                         ' Cleared first because adding a second binding for the same property
                         ' throws.

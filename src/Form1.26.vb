@@ -58,7 +58,6 @@ Partial Public Class Form1
     ''' current record is loaded again as selecting the first tab does; turned off, it is taken away.
     ''' </summary>
     Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
-        OpcionesToolStripMenuItem.ShowDropDown()
         ToolStripMenuItem20.ShowDropDown()
         SaveSetting("MyApp", "FormSettings", "imagenactivadax", ToolStripMenuItem2.Checked)
         PictureBox5.Visible = ToolStripMenuItem2.Checked
@@ -138,7 +137,11 @@ Partial Public Class Form1
         PajarosBindingSource.ResetCurrentItem()
     End Sub
 
+    ''' <summary>
+    ''' The item has a submenu, on which Mono does not apply CheckOnClick, so the click checks it here.
+    ''' </summary>
     Private Sub UsuarFmoneda_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UsuarFmoneda.Click
+        UsuarFmoneda.Checked = Not UsuarFmoneda.Checked
         OpcionesToolStripMenuItem.ShowDropDown()
         SaveSetting("MyApp", "FormSettings", "useformmoney2x", UsuarFmoneda.Checked)
         UsuarFmoneda_MouseMove(sender, Nothing)
@@ -342,17 +345,29 @@ Partial Public Class Form1
 
 #Region "Genética"
 
+    ''' <summary>
+    ''' The genetics box pressed last is the one the genetics menu acts on, as contrPedrigri does for
+    ''' the pedigree menu.
+    ''' </summary>
+    Private etiquetagenetica As TextBox
+
+    Private Sub PlumajeTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlumajeTextBox.MouseDown, FisicoTextBox.MouseDown, HabitoTextBox.MouseDown, AlimentacionTextBox.MouseDown, TratamientoTextBox.MouseDown
+        etiquetagenetica = sender
+    End Sub
+
     Private Sub MenuGenetica_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles MenuGenetica.Opening
         MenuGenetica.Cursor = Cursors.Hand
     End Sub
 
-    ' The genetics menu acts on the box it was opened on.
     Private Sub BorrarLaEtiquetaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarLaEtiquetaToolStripMenuItem.Click
-        Dim etiqueta As TextBox = MenuGenetica.SourceControl
-        etiqueta.Text = ""
-        ToolStripButton21.Enabled = True
-        ToolStripStatusLabel5.Enabled = True
-        ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
+        Try
+            etiquetagenetica.Text = ""
+            ToolStripButton21.Enabled = True
+            ToolStripStatusLabel5.Enabled = True
+            ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
+        Catch ex As Exception
+            Err.Clear()
+        End Try
     End Sub
 
     Private Sub BorrarTodasLasEtiquetasToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BorrarTodasLasEtiquetasToolStripMenuItem.Click
@@ -371,17 +386,23 @@ Partial Public Class Form1
     ''' available once something has been copied.
     ''' </summary>
     Private Sub CopiarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopiarToolStripMenuItem.Click
-        Dim etiqueta As TextBox = MenuGenetica.SourceControl
-        portapapelesgenetica = etiqueta.Text
-        PegarToolStripMenuItem.Enabled = True
+        Try
+            portapapelesgenetica = etiquetagenetica.Text
+            PegarToolStripMenuItem.Enabled = True
+        Catch ex As Exception
+            Err.Clear()
+        End Try
     End Sub
 
     Private Sub PegarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PegarToolStripMenuItem.Click
-        Dim etiqueta As TextBox = MenuGenetica.SourceControl
-        etiqueta.Text = portapapelesgenetica
-        ToolStripButton21.Enabled = True
-        ToolStripStatusLabel5.Enabled = True
-        ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
+        Try
+            etiquetagenetica.Text = portapapelesgenetica
+            ToolStripButton21.Enabled = True
+            ToolStripStatusLabel5.Enabled = True
+            ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
+        Catch ex As Exception
+            Err.Clear()
+        End Try
     End Sub
 
     ' Typing in a field of the current record marks it as changed, as the other record fields do.

@@ -127,7 +127,7 @@ Partial Public Class Form1
 
             If Laágenesdatos.Checked = False Then
                 If ToolStripMenuItem2.Checked = True Then
-                    fotoAve.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                    fotoAve.DataBindings.Add(New ImagenBinding(PajarosBindingSource, "Foto"))
                 End If
             End If
 

@@ -55,9 +55,7 @@ Partial Public Class Form1
         ToolStripMenuItem60.Checked = GetSetting("MyApp", "FormSettings", "preciocomprax", ToolStripMenuItem60.Checked)
         AlIniciar.Checked = GetSetting("MyApp", "FormSettings", "aliniciarultimox", AlIniciar.Checked)
         TextBox12.Text = GetSetting("MyApp", "FormSettings", "SimboloMoneda2x", TextBox12.Text)
-        ' This key lives in section "FormSettingsx", not "FormSettings". The code that saves it
-        ' has to use the same section and store a number.
-        PajarosDataGridView.CellBorderStyle = CInt(GetSetting("MyApp", "FormSettingsx", "estiloinforme2", PajarosDataGridView.CellBorderStyle))
+        PajarosDataGridView.CellBorderStyle = CInt(GetSetting("MyApp", "FormSettings", "estiloinforme2x", PajarosDataGridView.CellBorderStyle))
         ToolStripTextBox6.Text = GetSetting("MyApp", "FormSettings", "eventopersonalpajarosx", ToolStripTextBox6.Text)
         UsuarFmoneda.Checked = GetSetting("MyApp", "FormSettings", "useformmoney2x", UsuarFmoneda.Checked)
         ToolStripestaña.Checked = GetSetting("MyApp", "FormSettings", "pestañpajarosx", ToolStripestaña.Checked)

@@ -2,7 +2,7 @@ Partial Class Form1
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents AviCDatosDataSet As CuniCriav1.AviCDatosDataSet
-    Friend WithEvents PajarosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PajarosBindingSource As RegistroBindingSource
     Friend WithEvents PajarosTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.PajarosTableAdapter
     Friend WithEvents TableAdapterManager As CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
     Friend WithEvents BindingNavigator1 As System.Windows.Forms.BindingNavigator

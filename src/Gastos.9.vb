@@ -317,6 +317,7 @@ Partial Public Class gastos
                 ' That holds only while new IDs are the largest.
                 GastosBindingSource.Sort = "IDgastos ASC"
                 GastosBindingSource.AddNew()
+                GastosBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
                 Me.Validate()
                 ' EndEdit commits the row added by AddNew; until then Update does not send it.
                 GastosBindingSource.EndEdit()
@@ -336,6 +337,7 @@ Partial Public Class gastos
 
                 VentasBindingSource.Sort = "IDventas ASC"
                 VentasBindingSource.AddNew()
+                VentasBindingSource.MoveLast() ' Mono's AddNew leaves the position on the old row.
                 Me.Validate()
                 VentasBindingSource.EndEdit()
                 VentasTableAdapter.Update(Me.AviCDatosDataSet.Ventas)

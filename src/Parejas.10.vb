@@ -116,7 +116,7 @@ Partial Public Class parejas
                     Exit Sub
 
                 End If
-                Tratamiento1TextBox.Lines = nombrearchivos
+                Tratamiento1TextBox.Text = Join(nombrearchivos, vbNewLine)
                 fotodelpadre.ImageLocation = nombrearchivos(0)
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True

@@ -249,6 +249,7 @@ Partial Class Variedades
         Me.EspeciesDataGridView.ColumnHeadersDefaultCellStyle = DataGridViewCellStyle1
         Me.EspeciesDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.EspeciesDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.Otrodato, Me.DataGridViewTextBoxColumn2})
+        Me.EspeciesDataGridView.AllowUserToAddRows = False
         Me.EspeciesDataGridView.Cursor = System.Windows.Forms.Cursors.Hand
         Me.EspeciesDataGridView.DataSource = Me.EspeciesBindingSource
         DataGridViewCellStyle2.Alignment = System.Windows.Forms.DataGridViewContentAlignment.MiddleLeft
@@ -392,7 +393,6 @@ Partial Class Variedades
         '
         Me.BindingNavigatorPositionItem.AccessibleName = "Posición"
         Me.BindingNavigatorPositionItem.AutoSize = False
-        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BindingNavigatorPositionItem.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BindingNavigatorPositionItem.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
@@ -489,7 +489,7 @@ Partial Class Variedades
         Me.TableAdapterManager.Connection = Nothing
         Me.TableAdapterManager.CriadoresTableAdapter = Nothing
         Me.TableAdapterManager.CriasTableAdapter = Nothing
-        Me.TableAdapterManager.EspeciesTableAdapter = Nothing
+        Me.TableAdapterManager.EspeciesTableAdapter = Me.EspeciesTableAdapter
         Me.TableAdapterManager.GastosTableAdapter = Nothing
         Me.TableAdapterManager.logotipoTableAdapter = Nothing
         Me.TableAdapterManager.NodrizasTableAdapter = Nothing

@@ -310,8 +310,8 @@ Public Class Variedades
             If Me.TextBox1.Text = "9" Then
 
                 For Each fila As DataGridViewRow In Bajas.NodrizasDataGridView.Rows
-                    If Val(fila.Cells(2).Selected) = -1 Then
-                        fila.Cells(2).Value = EspeciesTextBox.Text
+                    If Val(fila.Cells(4).Selected) = -1 Then
+                        fila.Cells(4).Value = EspeciesTextBox.Text
 
                     End If
                 Next
@@ -357,7 +357,7 @@ Public Class Variedades
         End If
 
         ' Removing the grid row deletes the bound row, and Update then sends the deletion.
-        EspeciesDataGridView.Rows.Remove(EspeciesDataGridView.CurrentRow)
+        Quitar(EspeciesDataGridView.CurrentRow)
         Me.Validate()
         EspeciesBindingSource.EndEdit()
         EspeciesTableAdapter.Update(AviCDatosDataSet.Especies)
@@ -370,8 +370,9 @@ Public Class Variedades
     End Sub
 
     Private Sub EspeciesDataGridView_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles EspeciesDataGridView.DoubleClick
-        ' Double-clicking a row does the same as Aplicar.
-        Button2_Click(sender, e)
+        ' Double-clicking a row does the same as Aplicar, once the event is over: Mono's grid still
+        ' reads the mouse position after it, which fails once Aplicar has closed this window.
+        BeginInvoke(New EventHandler(AddressOf Button2_Click), sender, e)
 
 
     End Sub

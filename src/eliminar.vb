@@ -8,7 +8,7 @@ Public Class eliminar
         Dim puntos() As String
         Try
             If control.Text = "1" Then
-                parejas.ParejasDataGridView.Rows.Remove(parejas.ParejasDataGridView.CurrentRow)
+                Quitar(parejas.ParejasDataGridView.CurrentRow)
                 ' Saves run from Crias up through Parejas, so rows under a pair are written before
                 ' the pair itself. Keep this order.
                 parejas.Validate()
@@ -44,7 +44,7 @@ Public Class eliminar
             End If
 
             If control.Text = "2" Then
-                parejas.PuestasDataGridView.Rows.Remove(parejas.PuestasDataGridView.CurrentRow)
+                Quitar(parejas.PuestasDataGridView.CurrentRow)
                 parejas.Validate()
                 parejas.CriasBindingSource.EndEdit()
                 parejas.CriasTableAdapter.Update(parejas.AviCDatosDataSet.Crias)
@@ -60,12 +60,12 @@ Public Class eliminar
                 ' when it started. Every pass removes whichever row has become current.
                 For i = 0 To parejas.ParejasDataGridView.RowCount - 1
                     For o = 0 To parejas.PuestasDataGridView.RowCount - 1
-                        parejas.PuestasDataGridView.Rows.Remove(parejas.PuestasDataGridView.CurrentRow)
+                        Quitar(parejas.PuestasDataGridView.CurrentRow)
                     Next
-                    parejas.ParejasDataGridView.Rows.Remove(parejas.ParejasDataGridView.CurrentRow)
+                    Quitar(parejas.ParejasDataGridView.CurrentRow)
                 Next
 
-                parejas.TemporadaDataGridView.Rows.Remove(parejas.TemporadaDataGridView.CurrentRow)
+                Quitar(parejas.TemporadaDataGridView.CurrentRow)
 
                 parejas.Validate()
                 parejas.CriasBindingSource.EndEdit()
@@ -84,7 +84,7 @@ Public Class eliminar
                 parejas.TemporadaTableAdapter.Update(parejas.AviCDatosDataSet.temporada)
             End If
             If control.Text = "4" Then
-                Form1.PajarosDataGridView.Rows.Remove(Form1.PajarosDataGridView.CurrentRow)
+                Quitar(Form1.PajarosDataGridView.CurrentRow)
 
                 Form1.Validate()
                 Form1.PajarosBindingSource.EndEdit()
@@ -100,14 +100,14 @@ Public Class eliminar
                 End If
             End If
             If control.Text = "6" Then
-                Form1.PajarosDataGridView.Rows.Remove(Form1.PajarosDataGridView.CurrentRow)
+                Quitar(Form1.PajarosDataGridView.CurrentRow)
                 ' The current row is removed first. The remaining selected rows are then counted
                 ' and removed one at a time through SelectedRows(0), since that collection shrinks
                 ' on every removal.
                 Dim num As Integer = Form1.PajarosDataGridView.Rows.GetRowCount(DataGridViewElementStates.Selected)
                 Dim nume As Integer
                 For nume = 0 To num - 1
-                    Form1.PajarosDataGridView.Rows.Remove(Form1.PajarosDataGridView.SelectedRows(0))
+                    Quitar(Form1.PajarosDataGridView.SelectedRows(0))
                 Next
 
                 Form1.Validate()
@@ -122,7 +122,7 @@ Public Class eliminar
                 End If
             End If
             If control.Text = "7" Then
-                facturas.ConcursosDataGridView.Rows.Remove(facturas.ConcursosDataGridView.CurrentRow)
+                Quitar(facturas.ConcursosDataGridView.CurrentRow)
 
                 facturas.Validate()
                 facturas.ConcursosBindingSource.EndEdit()

@@ -79,12 +79,14 @@ Partial Public Class facturas
             If OtrototalTextBox.Text.ToString = "" Then
                 OtrototalTextBox.Text = "0"
             End If
+            ' Mono's Validate and EndEdit do not carry a text set in code into the row; this does.
+            OtrototalTextBox.DataBindings("Text").WriteValue()
 
 
             If Me.PonerLaFech2.Checked = True Then
                 ' After AddNew the current row is the new one, so only the new invoice gets
                 ' today's date.
-                Me.ConcursosDataGridView.CurrentRow.Cells(1).Value = Today
+                ConcursosBindingSource.Current("Fecha") = Today
 
             End If
 
@@ -96,6 +98,9 @@ Partial Public Class facturas
 
             Me.ConcursosTableAdapter.Fill(Me.AviCDatosDataSet.Concursos)
             Me.ConcursosBindingSource.MoveLast()
+            ' Mono binds the lines grid's columns only when it is bound, so it is bound again now that the
+            ' lines follow an invoice.
+            ConcursoAvesDataGridView.BindingContext = New BindingContext()
 
             If Form1.ActivaSonido.Checked = True Then
 

@@ -396,7 +396,6 @@ Partial Class facturas
         '
         Me.BindingNavigatorPositionItem.AccessibleName = "Posición"
         Me.BindingNavigatorPositionItem.AutoSize = False
-        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 21)
         Me.BindingNavigatorPositionItem.Text = "0"
@@ -945,6 +944,7 @@ Partial Class facturas
         'TotalFacturaTextBox
         '
         Me.TotalFacturaTextBox.BackColor = System.Drawing.Color.SeaShell
+        Me.TotalFacturaTextBox.CausesValidation = False
         Me.TotalFacturaTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ConcursosBindingSource, "TotalFactura", True))
         Me.TotalFacturaTextBox.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TotalFacturaTextBox.ForeColor = System.Drawing.Color.Black

@@ -13,11 +13,12 @@ Public Class frmCopy
     Private guardadirectorio As Boolean 'comprobar si se va a guardar el directorio
 
     ''' <summary>
-    ''' Runs on CopyThread but sets form controls directly. That only works because frmCopy_Load
-    ''' turns off CheckForIllegalCrossThreadCalls. Before starting the thread, the caller must set
+    ''' Started on CopyThread, it passes itself to the UI thread, since it sets form controls
+    ''' (Mono paints them badly from another thread). Before starting the thread, the caller must set
     ''' sourcepath, destpath, buffersize and TextBox2.
     ''' </summary>
     Sub Copy()
+        If InvokeRequired Then Invoke(New MethodInvoker(AddressOf Copy)) : Exit Sub
         'cambia el cursor y desactiva la barra de botones
         If Me.Cursor <> Cursors.WaitCursor Then Me.Cursor = Cursors.WaitCursor
         BindingNavigator1.Enabled = False
@@ -392,7 +393,7 @@ Public Class frmCopy
             Label3.Text = GetSetting("MyApp", "FormSettings", "UltimaRutax", Label3.Text)
             TextBox2.Text = "1"
             'para abrir la base de datos
-            OpenFileDialog1.InitialDirectory = Label3.Text 'ultima copia
+            OpenFileDialog1.InitialDirectory = IO.Path.GetDirectoryName(Label3.Text) 'ultima copia
             OpenFileDialog1.Title = "Abrir"
             OpenFileDialog1.Filter = "Tipo de archivo (*.sdf)|*.sdf"
             OpenFileDialog1.FileName = TextBox1.Text

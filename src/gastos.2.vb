@@ -135,7 +135,7 @@ Partial Public Class gastos
             ToolStripButton21.Enabled = False
             ToolStripStatusLabel5.Text = "Sin cambios"
             ToolStripStatusLabel5.Enabled = False
-            Me.Validate()
+            Me.ValidateChildren()
             Me.VentasBindingSource.EndEdit()
             Me.VentasTableAdapter.Update(Me.AviCDatosDataSet.Ventas)
             Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)

@@ -352,7 +352,7 @@ Partial Public Class gastos
                 ToolStripStatusLabel5.Enabled = False
                 ' Validate commits the cell being edited before EndEdit, so the change reaches the
                 ' DataSet before Update.
-                Me.Validate()
+                Me.ValidateChildren()
                 Me.VentasBindingSource.EndEdit()
                 Me.VentasTableAdapter.Update(Me.AviCDatosDataSet.Ventas)
                 Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)

@@ -1354,7 +1354,6 @@ Partial Class gastos
         '
         Me.BindingNavigatorPositionItem.AccessibleName = "Posición"
         Me.BindingNavigatorPositionItem.AutoSize = False
-        Me.BindingNavigatorPositionItem.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.BindingNavigatorPositionItem.Name = "BindingNavigatorPositionItem"
         Me.BindingNavigatorPositionItem.Size = New System.Drawing.Size(50, 21)
         Me.BindingNavigatorPositionItem.Text = "0"
@@ -2705,7 +2704,7 @@ Partial Class gastos
         Me.TableAdapterManager.CriadoresTableAdapter = Nothing
         Me.TableAdapterManager.CriasTableAdapter = Nothing
         Me.TableAdapterManager.EspeciesTableAdapter = Nothing
-        Me.TableAdapterManager.GastosTableAdapter = Nothing
+        Me.TableAdapterManager.GastosTableAdapter = Me.GastosTableAdapter
         Me.TableAdapterManager.logotipoTableAdapter = Nothing
         Me.TableAdapterManager.NodrizasTableAdapter = Nothing
         Me.TableAdapterManager.NuevaTableAdapter = Nothing

@@ -131,7 +131,7 @@ Public Class genotipos
             ' The entry text is used verbatim as the image file name, spaces and brackets
             ' included. Editing an entry's wording therefore needs the matching .jpg under
             ' Resource\genotipos to be renamed too.
-            PictureBox9.ImageLocation = Application.StartupPath + "\Resource\genotipos\" + ListBox1.Text + ".jpg"
+            PictureBox9.ImageLocation = IO.Path.Combine(Application.StartupPath, "Resource", "genotipos", ListBox1.Text + ".jpg")
             Me.ToolStripStatusLabel1.Text = ListBox1.Text
             ' Addition binds tighter than &, so the index is incremented before joining. The first
             ' of 94 entries shows "1  de  94", and no selection (-1) shows "0  de  94".

@@ -47,16 +47,16 @@ Partial Public Class parejas
 
         Dim lineas As String()
         With Tratamiento2TextBox
-            ' Passing Lines ByRef makes VB write the resized array back through the property, so
+            ' The lines are resized and written back as text (Mono's Lines refuses a missing last line), so
             ' the text is padded or cut to six lines and the Split results below have indexes 0 to
             ' 5.
-            Array.Resize(.Lines, 6)
+            Dim l = .Lines : Array.Resize(l, 6) : .Text = Join(l, vbNewLine)
         End With
         With Tratamiento3TextBox
-            Array.Resize(.Lines, 6)
+            Dim l = .Lines : Array.Resize(l, 6) : .Text = Join(l, vbNewLine)
         End With
         With Tratamiento1TextBox
-            Array.Resize(.Lines, 2)
+            Dim l = .Lines : Array.Resize(l, 2) : .Text = Join(l, vbNewLine)
         End With
 
         ' Moving the current cell ends any open cell edit before the rows are read.
@@ -69,7 +69,7 @@ Partial Public Class parejas
                 If r.Cells(10).Value = False Then
                     If r.Cells(1).Value = True Then
                         r.Cells(10).Value = True
-                        Form1.PajarosBindingSource.AddNew()
+                        Form1.PajarosBindingSource.EndEdit() : Form1.PajarosBindingSource.AddNew() : Form1.PajarosBindingSource.MoveLast()
                         Form1.CriadorTextBox.Text = pepero
                         Form1.FechaNacimientoTextBox.Text = r.Cells(3).Value.ToString
                         Form1.PajaroTextBox.Text = r.Cells(7).Value.ToString
@@ -137,7 +137,7 @@ Partial Public Class parejas
                             ' Only reached after the user confirms, for rabbits already flagged as
                             ' registered.
                             r.Cells(10).Value = True
-                            Form1.PajarosBindingSource.AddNew()
+                            Form1.PajarosBindingSource.EndEdit() : Form1.PajarosBindingSource.AddNew() : Form1.PajarosBindingSource.MoveLast()
                             Form1.CriadorTextBox.Text = pepero
                             Form1.FechaNacimientoTextBox.Text = r.Cells(3).Value.ToString
                             Form1.PajaroTextBox.Text = r.Cells(7).Value.ToString

@@ -385,7 +385,7 @@ Partial Public Class parejas
                 CriasBindingSource.RemoveFilter()
                 CriasBindingSource.RemoveSort()
                 CriasBindingSource.Sort = "IDcrias ASC"
-                Me.CriasBindingSource.AddNew()
+                Me.CriasBindingSource.AddNew() : Me.CriasBindingSource.MoveLast()
                 ' Renumbering happens before the save, so the new numbers are stored together with
                 ' the new kit.
                 If ActivaParaP.Checked Then
@@ -423,9 +423,9 @@ Partial Public Class parejas
                 CriasBindingSource.RemoveFilter()
                 CriasBindingSource.RemoveSort()
                 CriasBindingSource.Sort = "IDcrias ASC"
-                Me.CriasBindingSource.AddNew()
+                Me.CriasBindingSource.AddNew() : Me.CriasBindingSource.MoveLast()
                 ' Column 3 of the kit gets the litter date from column 1 of the litter.
-                CriasDataGridView.CurrentRow.Cells(3).Value = PuestasDataGridView.CurrentRow.Cells(1).Value
+                CriasBindingSource.Current("FechaNacer") = PuestasBindingSource.Current("FechaPuesta")
 
                 If ActivaParaP.Checked Then
                     For Each fil As DataGridViewRow In CriasDataGridView.Rows
@@ -455,8 +455,8 @@ Partial Public Class parejas
                 CriasBindingSource.RemoveFilter()
                 CriasBindingSource.RemoveSort()
                 CriasBindingSource.Sort = "IDcrias ASC"
-                Me.CriasBindingSource.AddNew()
-                CriasDataGridView.CurrentRow.Cells(3).Value = Today
+                Me.CriasBindingSource.AddNew() : Me.CriasBindingSource.MoveLast()
+                CriasBindingSource.Current("FechaNacer") = Today
 
 
                 If ActivaParaP.Checked Then
@@ -487,7 +487,7 @@ Partial Public Class parejas
                 CriasBindingSource.RemoveFilter()
                 CriasBindingSource.RemoveSort()
                 CriasBindingSource.Sort = "IDcrias ASC"
-                Me.CriasBindingSource.AddNew()
+                Me.CriasBindingSource.AddNew() : Me.CriasBindingSource.MoveLast()
 
                 If ActivaParaP.Checked Then
                     For Each fil As DataGridViewRow In CriasDataGridView.Rows

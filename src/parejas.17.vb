@@ -212,7 +212,7 @@ Partial Public Class parejas
 
                             ' AddNew makes the new Nodrizas row current, so every
                             ' NodrizasDataGridView.CurrentRow below refers to it.
-                            NodrizasBindingSource.AddNew()
+                            NodrizasBindingSource.AddNew() : NodrizasBindingSource.MoveLast()
                             If TextBox41.Text.ToString = "" Then
 
                             Else

@@ -335,7 +335,7 @@ Partial Public Class parejas
                 Me.Label41.Text = "X Y - Mb/Kb"
                 _escurs(0) = ""
                 TextBox24.Text = "1"
-                Tratamiento1TextBox.Lines = _escurs
+                Tratamiento1TextBox.Text = Join(_escurs, vbNewLine)
                 fotodelpadre.Image = Nothing
                 Me.PictureBox5.Visible = False
                 Me.PictureBox16.Visible = True

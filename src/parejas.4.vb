@@ -35,7 +35,7 @@ Partial Public Class parejas
                     Exit Sub
                 End If
 
-                Tratamiento1TextBox.Lines = dire4
+                Tratamiento1TextBox.Text = Join(dire4, vbNewLine)
                 ' The picture points at the chosen file itself; no copy or re-encoding is made in
                 ' this mode.
                 fotodelamadre.ImageLocation = dire4(1)
@@ -254,7 +254,7 @@ Partial Public Class parejas
                 Label41.Text = "X Y - Mb/Kb"
                 dire8(1) = ""
                 TextBox24.Text = "2"
-                Tratamiento1TextBox.Lines = dire8
+                Tratamiento1TextBox.Text = Join(dire8, vbNewLine)
                 fotodelamadre.Image = Nothing
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True

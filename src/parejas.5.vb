@@ -159,7 +159,7 @@ Partial Public Class parejas
             Me.PuestasBindingSource.RemoveFilter()
             Me.PuestasBindingSource.RemoveSort()
             Me.PuestasBindingSource.Sort = "IDpuestas ASC"
-            Me.PuestasBindingSource.AddNew()
+            Me.PuestasBindingSource.AddNew() : Me.PuestasBindingSource.MoveLast()
             If ToolStripMenuItem2.Checked = True Then
                 ' Dates derive from the chosen birth day D. Ringing is D plus the TextBox2 days,
                 ' and leaving is D plus the TextBox2 and TextBox3 days. With 10 and 20 these are
@@ -488,7 +488,7 @@ Partial Public Class parejas
         ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
     End Sub
 
-    Private Sub NodrizanotaTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub NodrizanotaTextBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles NodrizanotaTextBox.KeyPress
         ToolStripButton2.Enabled = True
         ToolStripStatusLabel5.Enabled = True
         ToolStripStatusLabel5.Text = "Hay cambios sin guardar"

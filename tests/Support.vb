@@ -13,6 +13,7 @@ Public Module Support
     ''' <summary>The texts of the message boxes shown since the last Start or Reset, in order.</summary>
     Public ReadOnly Messages As New List(Of String)
     Private ReadOnly answers As New Queue(Of Object)
+    Private ReadOnly seen As New Dictionary(Of Form, Date)
 
     ''' <summary>The program's folder (Application.StartupPath): the runner is started from there.</summary>
     Public ReadOnly Property Dir As String
@@ -21,9 +22,11 @@ Public Module Support
         End Get
     End Property
 
-    ''' <summary>Runs body on the UI thread and rethrows what it throws.</summary>
+    ''' <summary>Runs body on the UI thread and rethrows what it throws. A UI thread that died (Mono ends the message
+    ''' loop after an error it can't show) is started anew, and a body still running after three minutes fails the test
+    ''' (its thread is left behind and the next test gets a new one).</summary>
     Public Sub OnUi(body As Action)
-        If uiThread Is Nothing Then
+        If uiThread Is Nothing OrElse Not uiThread.IsAlive Then
             Dim ready As New ManualResetEvent(False)
             uiThread = New Thread(Sub()
                                       marshal = New Control()
@@ -36,16 +39,26 @@ Public Module Support
             uiThread.IsBackground = True
             uiThread.Start()
             ready.WaitOne()
-            AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() marshal.Invoke(New MethodInvoker(AddressOf CloseAll))
+            Static exitHooked As Boolean
+            If Not exitHooked Then AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() If uiThread IsNot Nothing AndAlso uiThread.IsAlive Then marshal.BeginInvoke(New MethodInvoker(AddressOf CloseAll)).AsyncWaitHandle.WaitOne(10000)
+            exitHooked = True
         End If
         Dim err As ExceptionDispatchInfo = Nothing
-        marshal.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 body()
-                                             Catch ex As Exception
-                                                 err = ExceptionDispatchInfo.Capture(ex)
-                                             End Try
-                                         End Sub))
+        Dim done = marshal.BeginInvoke(New MethodInvoker(Sub()
+                                                             Try
+                                                                 body()
+                                                             Catch ex As Exception
+                                                                 err = ExceptionDispatchInfo.Capture(ex)
+                                                             End Try
+                                                         End Sub))
+        Dim deadline = Date.Now.AddMinutes(3)
+        Do Until done.AsyncWaitHandle.WaitOne(200)
+            If Not uiThread.IsAlive Then Throw New InvalidOperationException("The UI thread ended (an error closed every window).")
+            If Date.Now > deadline Then
+                uiThread = Nothing ' left stuck; the next test gets a new UI thread
+                Throw New TimeoutException("The UI thread is still busy after three minutes.")
+            End If
+        Loop
         If err IsNot Nothing Then err.Throw()
     End Sub
 
@@ -60,6 +73,10 @@ Public Module Support
     Private Sub answerer_Tick(sender As Object, e As EventArgs) Handles answerer.Tick
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             If Not f.Modal OrElse f.IsDisposed OrElse Not f.Visible Then Continue For
+            ' A window is answered once it has been up for a while: Mono's file dialog hangs if it is answered before it
+            ' has listed its folder.
+            If Not seen.ContainsKey(f) Then seen(f) = Date.Now
+            If Date.Now - seen(f) < TimeSpan.FromMilliseconds(600) Then Continue For
             Dim box = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
             Dim answer As Object = Nothing
             SyncLock answers
