@@ -198,9 +198,9 @@ Partial Public Class Form1
                 Dim myEncoderParameter2 As New EncoderParameter(myEncoder2, CLng(TrackBar1ave.Value))
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
-                bm2.Save(Application.StartupPath & "\Provisional.Jpeg", myImageCodecInfo2, myEncoderParameters2)
+                bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
 
-                fotoAve.ImageLocation = (Application.StartupPath & "\Provisional.Jpeg")
+                fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True
 
@@ -255,9 +255,9 @@ Partial Public Class Form1
                 Dim myEncoderParameter2 As New EncoderParameter(myEncoder2, nCompression2)
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
-                bm2.Save(Application.StartupPath & "\Provisional.Jpeg", myImageCodecInfo2, myEncoderParameters2)
+                bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
 
-                fotoAve.ImageLocation = (Application.StartupPath & "\Provisional.Jpeg")
+                fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True
 
@@ -322,9 +322,9 @@ Partial Public Class Form1
                 Dim myEncoderParameter2 As New EncoderParameter(myEncoder2, nCompression2)
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
-                bm2.Save(Application.StartupPath & "\Provisional.Jpeg", myImageCodecInfo2, myEncoderParameters2)
+                bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
 
-                fotoAve.ImageLocation = (Application.StartupPath & "\Provisional.Jpeg")
+                fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 Cursor = Cursors.Default
             End If
 

@@ -61,7 +61,10 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub J2_EditABirdThenSaveOrUndo()
-        Dim main = Support.Start(Sub() Seed("A/M"))
+        Dim main = Support.Start(Sub()
+                                     Seed("A/M")
+                                     SetField("A", "Anilla", "724-001")
+                                 End Sub)
         Support.OnUi(Sub()
                          TypeInto(main, main.PajaroTextBox, "Copo")
                          Assert.Equal("Hay cambios sin guardar", main.ToolStripStatusLabel5.Text)
@@ -71,10 +74,12 @@ Public Class Form1Tests
                          main.ToolStripButton21.PerformClick()
                          Assert.Equal("1", main.JaulaTextBox.Text)
                          Assert.Equal("Sin cambios", main.ToolStripStatusLabel5.Text)
+                         main.Button9.PerformClick()
                      End Sub)
         Dim row = Birds().Single()
         Assert.Equal("Copo", row.Pajaro)
         Assert.Equal("1", row.Jaula)
+        Assert.Equal("", row.Anilla)
     End Sub
 
     <Fact>
@@ -200,9 +205,12 @@ Public Class Form1Tests
                          grid.CurrentCell = grid.Rows(2).Cells(2)
                          main.ToolStripMenuItem3.PerformClick()
                          copied = Clipboard.GetText()
+                         main.ToolStripMenuItem25.PerformClick()
+                         copied &= "|" & Clipboard.GetText()
                      End Sub)
         Assert.Equal({"1", "1", "1"}, Birds().Select(Function(r) r.Jaula))
-        Assert.Equal("Bruno", copied)
+        Assert.StartsWith("Bruno|", copied)
+        Assert.Contains("Ana", copied)
     End Sub
 
     <Fact>
@@ -265,6 +273,15 @@ Public Class Form1Tests
         Next
     End Sub
 
+    ''' <summary>Lets the window work until the photo box shows a picture of the given size (it loads in the background).</summary>
+    Private Shared Sub WaitForPhoto(main As Form1, size As Size)
+        For k = 1 To 200
+            If main.fotoAve.Image IsNot Nothing AndAlso main.fotoAve.Image.Size = size Then Return
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
+    End Sub
+
     ''' <summary>Works a file dialog of the program: types the file name and clicks Open (or Save).</summary>
     Private Shared Function Pick(file As String) As Action(Of Form)
         Return Sub(d)
@@ -282,7 +299,7 @@ Public Class Form1Tests
                          main.TabControl2.SelectedTab = main.TabPage16
                          Support.Answer(Pick(file))
                          main.Button20.PerformClick()
-                         Pump()
+                         WaitForPhoto(main, New Size(200, 100))
                          Assert.Equal(New Size(200, 100), main.fotoAve.Image.Size)
                          Assert.True(main.PictureBox16.Visible)
                          Support.Raise(main.PictureBox16, "Click")
@@ -296,7 +313,7 @@ Public Class Form1Tests
         Assert.Equal("", Birds().Single().Canto)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub J10_InsertACompressedHalfSizePhotoIntoTheDatabase()
         Dim main = Support.Start(Sub() Seed("Ana/H"))
         Dim file = PhotoFile()
@@ -305,7 +322,7 @@ Public Class Form1Tests
                          main.TabControl2.SelectedTab = main.TabPage16
                          Support.Answer(Pick(file))
                          main.Button20.PerformClick()
-                         Pump()
+                         WaitForPhoto(main, New Size(100, 50))
                          Support.Raise(main.PictureBox16, "Click")
                      End Sub)
         Using stored = Image.FromStream(New MemoryStream(Birds().Single().Foto))
@@ -717,11 +734,28 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub LongNotesPedigreeJumpsWithoutAnIdAndCertificateWithoutClientAreRefused()
+    Public Sub TooLongNotesAndPhotoPathsAreRefused()
         Dim main = Support.Start(Sub() Seed("Copo/M"))
+        Dim folder = Path.Combine(Path.GetTempPath(), New String("d"c, 120), New String("e"c, 120))
+        Directory.CreateDirectory(folder)
+        Dim file = Path.Combine(folder, "foto.png")
+        IO.File.Copy(PhotoFile(), file, True)
         Support.OnUi(Sub()
                          main.NotaTextBox.Text = New String("x"c, 491)
                          Support.Raise(main.NotaTextBox, "KeyPress", New KeyPressEventArgs("x"c))
+                         main.TabControl2.SelectedTab = main.TabPage16
+                         Support.Answer(Pick(file))
+                         main.Button20.PerformClick()
+                         Assert.Equal("", main.CantoTextBox.Text)
+                     End Sub)
+        Assert.Equal("La nota es solo para 490 caracteres", Support.Messages(0))
+        Assert.StartsWith("La dirección de la imagen supera el máximo de caracteres permitidos", Support.Messages(1))
+    End Sub
+
+    <Fact>
+    Public Sub PedigreeJumpWithoutAnIdAndCertificateWithoutClientDataAreRefused()
+        Dim main = Support.Start(Sub() Seed("Copo/M"))
+        Support.OnUi(Sub()
                          main.TabControl1.SelectedIndex = 2
                          Support.Raise(main.Texmadre, "DoubleClick")
                          main.VerDesendenciaToolStripMenuItem.PerformClick()
@@ -731,8 +765,7 @@ Public Class Form1Tests
                          main.Button5.PerformClick()
                          ToggleCertificateTab(main)
                      End Sub)
-        Assert.Equal({"La nota es solo para 490 caracteres",
-                      "No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle",
+        Assert.Equal({"No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle",
                       "Selecciona la pestaña <Cliente> para obtener los datos del cliente o desactiva la opcion <Utilizar datos de criador y cliente>"},
                      Support.Messages)
     End Sub
