@@ -509,6 +509,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
                 facturas.NumCriadorTextBox.Text = CriaderoTextBox.Text
                 facturas.Telefono_TextBox.Text = TelefonoTextBox.Text
                 facturas.NifTextBox.Text = NifTextBox.Text
+                EscribirEnlaces(facturas.BindingContext(facturas.ConcursosBindingSource)) ' Mono's bindings don't carry these into the row.
                 facturas.ToolStripButton3.Enabled = True
                 facturas.ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
                 facturas.ToolStripStatusLabel5.Enabled = True

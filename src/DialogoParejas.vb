@@ -38,11 +38,11 @@ Public Class DialogoParejas
     Private Sub ToolStripButton6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton6.Click
 
         ' Clears a Jaula or name filter left by a search and puts the grid back in IDparejas
-        ' order.
+        ' order. With no season the list is empty and cannot be sorted (Mono throws), so it is left as is.
         ParejasBindingSource.RemoveFilter()
-        ParejasBindingSource.RemoveSort()
+        If ParejasBindingSource.SupportsSorting Then ParejasBindingSource.RemoveSort()
 
-        ParejasBindingSource.Sort = "IDparejas ASC"
+        If ParejasBindingSource.SupportsSorting Then ParejasBindingSource.Sort = "IDparejas ASC"
 
         ' Undoes column moves the user made, since AllowUserToOrderColumns is on.
         ParejasDataGridView.Columns(0).DisplayIndex = 0

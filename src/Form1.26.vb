@@ -117,6 +117,10 @@ Partial Public Class Form1
         SkinToolStripMenuItem.DropDown.Cursor = Cursors.Hand
     End Sub
 
+    Private Sub ToolStripTextBox7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox7.Click
+
+    End Sub
+
 #End Region
 
 #Region "Moneda"
@@ -341,6 +345,19 @@ Partial Public Class Form1
         ImageLogoPictureBox.Image = Nothing
     End Sub
 
+    ' Typing in the breeder boxes needs nothing: Guardar and Deshacer of LogoCriador are always available.
+    Private Sub TextBox13_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox13.KeyPress, TextBox14.KeyPress, TextBox15.KeyPress, TextBox16.KeyPress, TextBox17.KeyPress, TextBox18.KeyPress, TextBox19.KeyPress, TextBox20.KeyPress, TextBox21.KeyPress, TextBox22.KeyPress
+
+    End Sub
+
+    Private Sub TextBox22_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox22.TextChanged
+
+    End Sub
+
+    Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
+        LogoCriador.Close()
+    End Sub
+
 #End Region
 
 #Region "Genética"
@@ -418,6 +435,24 @@ Partial Public Class Form1
 
     Private Sub TabPage14_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TabPage14.MouseMove
         ayudas.Text = "Genética del conejo"
+    End Sub
+
+    Private Sub TabPage14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage14.Click
+
+    End Sub
+
+    Private Sub PlumajeTextBox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlumajeTextBox.Click
+
+    End Sub
+
+    Private Sub PlumajeTextBox_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PlumajeTextBox.MouseClick
+
+    End Sub
+
+    ' The bound fields also change on every move between records; what writes into them (genotipos,
+    ' Variedades, the genetics menu, typing) marks the unsaved changes itself.
+    Private Sub PlumajeTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PlumajeTextBox.TextChanged, FisicoTextBox.TextChanged, HabitoTextBox.TextChanged, AlimentacionTextBox.TextChanged, TratamientoTextBox.TextChanged, VariedadTextBox.TextChanged
+
     End Sub
 
 #End Region
@@ -636,6 +671,19 @@ Partial Public Class Form1
         Button58.Enabled = True
     End Sub
 
+    Private Sub TextBox6_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox6.TextChanged
+
+    End Sub
+
+    ' As on the treatment page of parejas, a single click on the calendar does nothing; the double click sets the date.
+    Private Sub AxMonthView1_DateClick(ByVal sender As Object, ByVal e As AxMSComCtl2.DMonthViewEvents_DateClickEvent) Handles AxMonthView1.DateClick
+
+    End Sub
+
+    Private Sub TabPage15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage15.Click
+
+    End Sub
+
 #End Region
 
 #Region "Registro"
@@ -760,6 +808,26 @@ Partial Public Class Form1
         PajarosDataGridView_KeyUp(sender, tecla)
     End Sub
 
+    Private Sub EstadoTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EstadoTextBox.MouseDown
+
+    End Sub
+
+    Private Sub Button12_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Button12.Layout
+
+    End Sub
+
+    Private Sub BindingNavigator1_RefreshItems(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigator1.RefreshItems
+
+    End Sub
+
+    Private Sub PajarosBindingNavigator_RefreshItems(ByVal sender As Object, ByVal e As System.EventArgs) Handles PajarosBindingNavigator.RefreshItems
+
+    End Sub
+
+    Private Sub ToolStripTextBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.Click, ToolStripTextBox3.Click, ToolStripTextBox4.Click
+
+    End Sub
+
 #End Region
 
 #Region "Venta"
@@ -791,6 +859,15 @@ Partial Public Class Form1
         Catch ex As Exception
             Err.Clear()
         End Try
+    End Sub
+
+    ' Typing in the sale values needs nothing: Button3 saves them at any time.
+    Private Sub TextBox23_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox23.KeyPress, TextBox24.KeyPress
+
+    End Sub
+
+    Private Sub TextBox9_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox9.TextChanged
+
     End Sub
 
 #End Region

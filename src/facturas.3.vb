@@ -227,7 +227,7 @@ Partial Public Class facturas
         ToolStripStatusLabel5.Enabled = True
     End Sub
 
-    Private Sub ClienteTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClienteTextBox.TextChanged
+    Private Sub ClienteTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClienteTextBox.TextChanged, OtrototalTextBox.TextChanged, Otrodatocliente100TextBox.TextChanged, TotalFacturaTextBox.TextChanged, TextBox11.TextChanged
 
     End Sub
 

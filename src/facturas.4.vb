@@ -15,7 +15,7 @@ Partial Public Class facturas
     ''' Draws one invoice page: business header, customer box, one 20 px row per line item, then
     ''' subtotal, tax and total at fixed positions.
     ''' </summary>
-    Private Sub pDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pDoc.PrintPage
+    Private Sub pDoc_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles pDoc.PrintPage, PrintDocument1.PrintPage
         Dim FormatoBase As New StringFormat(StringFormatFlags.NoClip)
         Dim TablaStringformat As New StringFormat(StringFormatFlags.NoClip)
         ' Replaces the format created above with a copy of FormatoBase (also NoClip). Cell text is
@@ -187,7 +187,7 @@ Partial Public Class facturas
 
 #End Region
 
-    Private Sub ToolStripTextBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox5.Click
+    Private Sub ToolStripTextBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox5.Click, ToolStripTextBox1.Click, ToolStripTextBox2.Click, ToolStripTextBox3.Click, ToolStripTextBox4.Click, ToolStripTextBox7.Click, ToolStripTextBox8.Click, ToolStripTextBox9.Click
 
     End Sub
 

@@ -1,6 +1,6 @@
 ' Stand-in for Microsoft.VisualBasic.PowerPacks (the Visual Basic Power Packs shapes: ShapeContainer,
 ' RectangleShape, LineShape), which does not exist on Mono. The ShapeContainer is a Control that keeps its
-' shapes and draws them itself; a shape's Cursor and ContextMenuStrip apply when the mouse is over it.
+' shapes and draws them itself; a shape's Cursor, ContextMenuStrip and Click apply when the mouse is over it.
 Imports System.Collections.ObjectModel
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
@@ -64,6 +64,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
             Dim s = ShapeAt(e.Location)
             If s IsNot Nothing AndAlso s.ContextMenuStrip IsNot Nothing Then s.ContextMenuStrip.Show(Me, e.Location)
         End Sub
+
+        Protected Overrides Sub OnMouseClick(e As MouseEventArgs)
+            MyBase.OnMouseClick(e)
+            Dim s = ShapeAt(e.Location)
+            If s IsNot Nothing Then s.OnClick(EventArgs.Empty)
+        End Sub
     End Class
 
     Public Class ShapeCollection
@@ -107,6 +113,12 @@ Namespace Microsoft.VisualBasic.PowerPacks
         Public Property Name As String
         Public Property Cursor As Cursor
         Public Property ContextMenuStrip As ContextMenuStrip
+
+        Public Event Click As EventHandler
+
+        Friend Sub OnClick(e As EventArgs)
+            RaiseEvent Click(Me, e)
+        End Sub
 
         Public Property Parent As ShapeContainer
             Get

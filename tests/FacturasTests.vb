@@ -1,5 +1,4 @@
 Imports System.Drawing.Printing
-Imports System.Reflection
 Imports CuniCriav1
 Imports CuniCriav1.AviCDatosDataSetTableAdapters
 
@@ -160,7 +159,11 @@ Public Class FacturasTests
                  f.TextBox4.Text = "7"
                  Assert.Equal(0, grid.RowCount)
 
-                 ClicEnElDia(f.AxMonthView3, Today)
+                 ' The box "Ver por año, mes o día" shows its calendar; a day there shows that day's invoices.
+                 f.TabControl1.SelectedTab = f.TabPage2
+                 Support.Raise(f.ShapeContainer1, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 100, 450, 0))
+                 Assert.True(f.AxMonthView2.Visible)
+                 ClicEnElDia(f.AxMonthView2, Today)
                  Assert.Equal("Luisa", grid.Rows(0).Cells(2).Value)
 
                  f.ComboBox2.SelectedItem = "Todo"
@@ -253,10 +256,52 @@ Public Class FacturasTests
         Next
     End Sub
 
-    ''' <summary>A click on a day of a month view (the stand-in raises DateClick from its calendar).</summary>
-    Private Sub ClicEnElDia(vista As AxMSComCtl2.AxMonthView, dia As Date)
+    <Fact>
+    Public Sub ElClienteYLaFechaElegidosEnOtrasVentanasSeGuardanEnLaFactura()
+        Dim f = Abrir()
+        Dim clientes As New AviCDatosDataSet.CientesDataTable()
+        Dim c = clientes.NewCientesRow()
+        c("Cliente") = "Granja Sol" : c("Direccion") = "Camino 2" : c("municipio") = "Golmayo" : c("localidad") = "Soria"
+        c("criadero") = "C-7" : c("Telefono") = "975 123 456" : c("nif") = "12345678Z"
+        clientes.AddCientesRow(c)
+        Call New CientesTableAdapter().Update(clientes)
+        Dim dia = Today.AddDays(-3)
+        OnUi(Sub()
+                 f.ToolStripButton1.PerformClick()
+                 f.Button4.PerformClick()
+                 CuniCriav1.My.MyProject.Forms.Clientes.ToolStripButton9.PerformClick()
+                 f.ToolStripButton6.PerformClick()
+             End Sub)
+        Dim factura = Guardado().Concursos.Single()
+        Assert.Equal({"Granja Sol", "Camino 2", "Golmayo", "Soria", "C-7", "975 123 456", "12345678Z"},
+                     {factura("Cliente"), factura("Direccion"), factura("Municipio"), factura("Localidad"), factura("NumCriador"),
+                      factura("Telefono "), factura("Nif")})
+
+        ' A double click on the date opens the calendar; a day double-clicked there is the invoice's date, saved.
+        OnUi(Sub()
+                 Support.Raise(f.FechaTextBox, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                 ClicEnElDia(CuniCriav1.My.MyProject.Forms.Calendario.AxMonthView1, dia, 2)
+                 Assert.False(CuniCriav1.My.MyProject.Forms.Calendario.Visible)
+             End Sub)
+        Assert.Equal(dia, Guardado().Concursos.Single()("Fecha"))
+    End Sub
+
+    ''' <summary>Clicks a day of a month view (the stand-in of the MonthView control) as a user does; twice is a
+    ''' double click.</summary>
+    Private Sub ClicEnElDia(vista As AxMSComCtl2.AxMonthView, dia As Date, Optional veces As Integer = 1)
+        Dim cal = CType(vista.Controls(0), MonthCalendar)
         vista.Value = dia
-        Dim evento = CType(GetType(AxMSComCtl2.AxMonthView).GetField("DateClickEvent", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(vista), [Delegate])
-        evento.DynamicInvoke(vista, New AxMSComCtl2.DMonthViewEvents_DateClickEvent(dia))
+        For y = 0 To cal.Height - 1 Step 3
+            For x = 0 To cal.Width - 1 Step 3
+                Dim hit = cal.HitTest(x, y)
+                If hit.HitArea = MonthCalendar.HitArea.Date AndAlso hit.Time.Date = dia Then
+                    For i = 1 To veces
+                        Support.Raise(cal, "MouseUp", New MouseEventArgs(MouseButtons.Left, 1, x, y, 0))
+                    Next
+                    Return
+                End If
+            Next
+        Next
+        Assert.Fail("no se ve el día " & dia)
     End Sub
 End Class
