@@ -14,30 +14,13 @@ Partial Public Class facturas
     End Sub
 
     ''' <summary>
-    ''' Each item puts the cursor in its box with the text selected, so the next keystrokes replace it.
+    ''' Each item puts the cursor in the box of its drop-down with the text selected, so the next keystrokes replace it.
     ''' </summary>
-    Private Sub CambiarElValorDelImpuestoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CambiarElValorDelImpuestoToolStripMenuItem.Click
-        ToolStripTextBox1.Focus()
-        ToolStripTextBox1.SelectionStart = 0
-        ToolStripTextBox1.SelectionLength = Len(ToolStripTextBox1.Text)
-    End Sub
-
-    Private Sub NúmeroDeFacturaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NúmeroDeFacturaToolStripMenuItem.Click
-        ToolStripTextBox6.Focus()
-        ToolStripTextBox6.SelectionStart = 0
-        ToolStripTextBox6.SelectionLength = Len(ToolStripTextBox6.Text)
-    End Sub
-
-    Private Sub ClienteToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClienteToolStripMenuItem.Click
-        ToolStripTextBox8.Focus()
-        ToolStripTextBox8.SelectionStart = 0
-        ToolStripTextBox8.SelectionLength = Len(ToolStripTextBox8.Text)
-    End Sub
-
-    Private Sub TotalToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TotalToolStripMenuItem1.Click
-        ToolStripTextBox9.Focus()
-        ToolStripTextBox9.SelectionStart = 0
-        ToolStripTextBox9.SelectionLength = Len(ToolStripTextBox9.Text)
+    Private Sub CambiarElValorDelImpuestoToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CambiarElValorDelImpuestoToolStripMenuItem.Click, NúmeroDeFacturaToolStripMenuItem.Click, ClienteToolStripMenuItem.Click, TotalToolStripMenuItem1.Click
+        Dim caja As ToolStripTextBox = CType(sender, ToolStripMenuItem).DropDownItems(0)
+        caja.Focus()
+        caja.SelectionStart = 0
+        caja.SelectionLength = Len(caja.Text)
     End Sub
 
     Private Sub BindingNavigatorPositionItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorPositionItem.Click
