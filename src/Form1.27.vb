@@ -55,16 +55,20 @@ Partial Public Class Form1
             Dim row As DataRowView = TryCast(Current, DataRowView)
             If row IsNot Nothing Then
                 ' A box still showing the saved value is left alone (the grid may have changed that value).
+                ' All boxes are compared before any is written: Mono does not refresh a second box bound to
+                ' the same field (Padres) after the first one's write, which the stale box would undo.
                 Dim version As DataRowVersion = If(row.Row.HasVersion(DataRowVersion.Original), DataRowVersion.Original, DataRowVersion.Default)
+                Dim changed As New List(Of Binding)
                 For Each b As Binding In CurrencyManager.Bindings
                     Dim shown As Object = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName).GetValue(b.Control)
-                    If Not (TypeOf shown Is String AndAlso CStr(shown) = Convert.ToString(row.Row(b.BindingMemberInfo.BindingField, version))) Then
-                        Try
-                            b.WriteValue()
-                        Catch ex As Exception
-                            ' A value that does not convert to the column's type is left out, as Windows Forms does.
-                        End Try
-                    End If
+                    If Not (TypeOf shown Is String AndAlso CStr(shown) = Convert.ToString(row.Row(b.BindingMemberInfo.BindingField, version))) Then changed.Add(b)
+                Next
+                For Each b As Binding In changed
+                    Try
+                        b.WriteValue()
+                    Catch ex As Exception
+                        ' A value that does not convert to the column's type is left out, as Windows Forms does.
+                    End Try
                 Next
             End If
             MyBase.EndEdit()

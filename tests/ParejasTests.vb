@@ -279,12 +279,14 @@ Public Class ParejasTests
                          p.Button24.PerformClick()
                          Dim kit = p.CriasDataGridView.Rows(0)
                          kit.Cells(1).Value = True : kit.Cells(2).Value = "3" : kit.Cells(7).Value = "Chispa" : kit.Cells(8).Value = "H"
+                         p.ParejasDataGridView.Rows(0).Cells(2).Value = "Rayo x Luna"
                          p.ToolStripButton1.PerformClick()
                          p.Button1.PerformClick()
                      End Sub)
         Dim bird = Tabla(Of AviCDatosDataSet.PajarosDataTable)().Single()
         Assert.Equal({"Chispa", "3", "H", "Propio"}, {bird.Pajaro, bird.Jaula, bird.Sexo, bird.Estado})
         Assert.Equal(Today, bird.FechaNacimiento)
+        Assert.Equal("Rayo x Luna - " & Today.Year, bird.Padres)
         Assert.True(Tabla(Of AviCDatosDataSet.CriasDataTable)().Single().nodrizamarcar)
         Assert.StartsWith("Finalizado", Support.Messages.Single())
     End Sub
@@ -389,23 +391,38 @@ Public Class ParejasTests
                End Sub
     End Function
 
-    ''' <summary>Lets the window's pending work run for a moment (a file dialog's folder list, a picture loading).</summary>
+    ''' <summary>Lets the window's pending work run for a moment (a picture loading).</summary>
     Private Shared Sub Esperar()
         For k = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(30) : Next
     End Sub
 
-    ''' <summary>Works a file dialog of the program: types the file name and clicks Open.</summary>
+    ''' <summary>Works a file dialog of the program: types the file name and clicks Open. Mono's dialog lists its folder
+    ''' on a thread (waited for here), then makes the pictures' thumbnails on another that holds a lock while it waits for
+    ''' the window, a lock that closing the window waits for: a deadlock, so the thumbnails are stopped without waiting.</summary>
     Private Shared Function Elegir(archivo As String) As Action(Of Form)
         Return Sub(d)
-                   Esperar()
+                   Dim vista = Support.AllControls(d).First(Function(c) c.GetType().Name = "MWFFileView")
+                   Dim vfs = Campo(vista, "vfs").GetValue(vista)
+                   For k = 1 To 500
+                       Application.DoEvents()
+                       If Not CType(Campo(vfs, "worker").GetValue(vfs), Threading.Thread).IsAlive Then Exit For
+                       Threading.Thread.Sleep(20)
+                   Next
+                   Application.DoEvents()
+                   Dim miniaturas = Campo(vista, "thumbCreator").GetValue(vista)
+                   If miniaturas IsNot Nothing Then Campo(miniaturas, "stopped").SetValue(miniaturas, True) : Campo(vista, "thumbCreator").SetValue(vista, Nothing)
                    Support.AllControls(d).OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
                    Support.AllControls(d).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
                End Sub
     End Function
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    Private Shared Function Campo(o As Object, nombre As String) As Reflection.FieldInfo
+        Return o.GetType().GetField(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+    End Function
+
+    <Fact>
     Public Sub J70_ThePairsPhotosKeptInAFolder()
-        Dim foto = Path.Combine(Path.GetTempPath(), "parejastests-foto.png")
+        Dim foto = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "parejastests-foto.png")
         Using bmp As New Bitmap(60, 40) : bmp.Save(foto, Imaging.ImageFormat.Png) : End Using
         Dim p = ConParejas(1)
         Support.OnUi(Sub()
