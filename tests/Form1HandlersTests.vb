@@ -31,14 +31,6 @@ Public Class Form1HandlersTests
         Return GetSetting("MyApp", "FormSettings", clave, "")
     End Function
 
-    ''' <summary>Answers the next file dialog by typing the path and pressing Open.</summary>
-    Private Sub ElegirArchivo(ruta As String)
-        Support.Answer(New Action(Of Form)(Sub(w)
-                                               Support.AllControls(w).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = ruta
-                                               Support.AllControls(w).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                           End Sub))
-    End Sub
-
     '''<summary>A double click on a day of a month view (the stand-in raises DateDblClick from its calendar).</summary>
     Private Sub DobleClicEnElDia(vista As AxMSComCtl2.AxMonthView, dia As Date)
         vista.Value = dia
@@ -92,7 +84,7 @@ Public Class Form1HandlersTests
                              main.TextBox13.Text = "Granja Ana"
                              main.TextBox22.Text = "ES-77"
                              main.GuardarToolStripMenuItem.PerformClick()
-                             ElegirArchivo(logo)
+                             Support.Answer(Support.PickFile(logo))
                              main.InsertarLogoToolStripMenuItem.PerformClick()
                              Assert.NotNull(main.ImageLogoPictureBox.Image)
 

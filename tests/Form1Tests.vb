@@ -265,14 +265,6 @@ Public Class Form1Tests
         Return file
     End Function
 
-    ''' <summary>Lets the windows' pending work run for a moment (a file dialog's folder list, a picture loading).</summary>
-    Private Shared Sub Pump()
-        For k = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(30)
-        Next
-    End Sub
-
     ''' <summary>Lets the window work until the photo box shows a picture of the given size (it loads in the background).</summary>
     Private Shared Sub WaitForPhoto(main As Form1, size As Size)
         For k = 1 To 200
@@ -282,22 +274,13 @@ Public Class Form1Tests
         Next
     End Sub
 
-    ''' <summary>Works a file dialog of the program: types the file name and clicks Open (or Save).</summary>
-    Private Shared Function Pick(file As String) As Action(Of Form)
-        Return Sub(d)
-                   Pump()
-                   Support.AllControls(d).OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   Support.AllControls(d).OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
-               End Sub
-    End Function
-
     <Fact>
     Public Sub J10_InsertAndRemoveABirdsPhotoKeptInAFolder()
         Dim main = Support.Start(Sub() Seed("Ana/H"))
         Dim file = PhotoFile()
         Support.OnUi(Sub()
                          main.TabControl2.SelectedTab = main.TabPage16
-                         Support.Answer(Pick(file))
+                         Support.Answer(Support.PickFile(file))
                          main.Button20.PerformClick()
                          WaitForPhoto(main, New Size(200, 100))
                          Assert.Equal(New Size(200, 100), main.fotoAve.Image.Size)
@@ -320,7 +303,7 @@ Public Class Form1Tests
         Support.OnUi(Sub()
                          main.Laágenesdatos.PerformClick()
                          main.TabControl2.SelectedTab = main.TabPage16
-                         Support.Answer(Pick(file))
+                         Support.Answer(Support.PickFile(file))
                          main.Button20.PerformClick()
                          WaitForPhoto(main, New Size(100, 50))
                          Support.Raise(main.PictureBox16, "Click")
@@ -744,7 +727,7 @@ Public Class Form1Tests
                          main.NotaTextBox.Text = New String("x"c, 491)
                          Support.Raise(main.NotaTextBox, "KeyPress", New KeyPressEventArgs("x"c))
                          main.TabControl2.SelectedTab = main.TabPage16
-                         Support.Answer(Pick(file))
+                         Support.Answer(Support.PickFile(file))
                          main.Button20.PerformClick()
                          Assert.Equal("", main.CantoTextBox.Text)
                      End Sub)

@@ -23,7 +23,7 @@ Public Class FrmCopyTests
     Public Sub BackupCopiesTheDatabaseToTheNamedFile()
         Dim w = Open(Sub() AddBird("Canela"))
         Dim target = Path.Combine(folder, "copia.sdf")
-        Support.Answer(Pick(target))
+        Support.Answer(Support.PickFile(target))
         Run(w, Sub() w.ToolStripButton32.PerformClick())
         Assert.Equal(File.ReadAllBytes(database), File.ReadAllBytes(target))
         Assert.Equal(target, GetSetting("MyApp", "FormSettings", "UltimaRutax"))
@@ -40,7 +40,7 @@ Public Class FrmCopyTests
                      End Sub)
         Assert.Equal({"Canela", "Lola"}, Shown())
         Dim previous = File.ReadAllBytes(database)
-        Support.Answer(Pick(backup))
+        Support.Answer(Support.PickFile(backup))
         Run(w, Sub() w.ToolStripButton30.PerformClick())
         Assert.Equal({"Canela"}, Birds())
         Assert.Equal({"Canela"}, Shown())
@@ -50,7 +50,7 @@ Public Class FrmCopyTests
     <Fact>
     Public Sub LastCopyRestoresTheBackupFromItsFolder()
         Dim w = Open(Sub() AddBird("Canela"))
-        Support.OnUi(Sub() Support.Answer(Pick(Path.Combine(folder, w.TextBox1.Text))))
+        Support.OnUi(Sub() Support.Answer(Support.PickFile(Path.Combine(folder, w.TextBox1.Text))))
         Run(w, Sub() w.ToolStripButton32.PerformClick())
         AddBird("Lola")
         Support.Answer(New Action(Of Form)(Sub(f) CType(f.AcceptButton, Button).PerformClick()))
@@ -144,7 +144,7 @@ Public Class FrmCopyTests
         Dim w = Open(Sub() AddBird("Canela"))
         Dim notes = Path.Combine(folder, "notas.txt")
         File.WriteAllText(notes, "x")
-        Support.Answer(Pick(notes))
+        Support.Answer(Support.PickFile(notes))
         Support.OnUi(Sub()
                          w.ToolStripButton30.PerformClick()
                          Assert.Equal("Error de archivo", w.EstadoCopia.Text)
@@ -198,14 +198,6 @@ Public Class FrmCopyTests
                          Loop
                      End Sub)
     End Sub
-
-    ''' <summary>Works Mono's file dialog: types the file name and presses Save/Open.</summary>
-    Private Shared Function Pick(file As String) As Action(Of Form)
-        Return Sub(f)
-                   Support.AllControls(f).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
-                   CType(f.AcceptButton, Button).PerformClick()
-               End Sub
-    End Function
 
     Private Shared Sub AddBird(name As String, Optional photo As Byte() = Nothing)
         Dim ds As New AviCDatosDataSet()

@@ -59,23 +59,6 @@ Public Class InformesTests
         Return main
     End Function
 
-    ''' <summary>Lets the window's pending work run for a moment (a file dialog's folder list, an image loading).</summary>
-    Private Shared Sub Pump()
-        For k = 1 To 10
-            Application.DoEvents()
-            Threading.Thread.Sleep(30)
-        Next
-    End Sub
-
-    ''' <summary>Works a file dialog of the program: types the file name and clicks Save or Open.</summary>
-    Private Shared Function FileDialogAnswer(fileName As String) As Action(Of Form)
-        Return Sub(d)
-                   Pump()
-                   Support.AllControls(d).OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                   Support.AllControls(d).OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-               End Sub
-    End Function
-
     ''' <summary>Opens the reports from Form1's menu "Ver > Informes del criadero".</summary>
     Private Shared Function OpenInformes(main As Form1) As Informes
         Dim f As Informes = Nothing
@@ -99,8 +82,14 @@ Public Class InformesTests
         Return f.Chart1.Series(0).Points.Select(Function(p) p.AxisLabel & "=" & p.YValues(0)).ToList()
     End Function
 
-    ''' <summary>The size of the image a picture box shows (empty when it shows none).</summary>
+    ''' <summary>The size of the image a picture box shows (empty when it shows none), once it has loaded it: a box
+    ''' given an ImageLocation shows its 16x16 InitialImage until the file is read on another thread.</summary>
     Private Shared Function Size(box As PictureBox) As Size
+        For k = 1 To 400
+            If box.Image IsNot Nothing AndAlso box.Image IsNot box.InitialImage Then Exit For
+            Application.DoEvents()
+            Threading.Thread.Sleep(25)
+        Next
         Return If(box.Image Is Nothing, Drawing.Size.Empty, box.Image.Size)
     End Function
 
@@ -140,7 +129,7 @@ Public Class InformesTests
                      End Sub)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub J58_MoneyReportsTotalSalesAndExpensesByYear()
         Dim main = Support.Start()
         Save("Ventas", "Fecha", #5/1/2024#, "Cliente", "Ana", "Importe", 100D)
@@ -162,7 +151,7 @@ Public Class InformesTests
                      End Sub)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub MoneyReports_ListASingleExpenseAndShowALossInRed()
         Dim main = Support.Start()
         Save("Ventas", "Fecha", #5/1/2024#, "Cliente", "Ana", "Importe", 20D)
@@ -196,7 +185,7 @@ Public Class InformesTests
                      End Sub)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub J59_ExportPrintAndStyleAReport()
         Dim main = Support.Start()
         Save("Ventas", "Fecha", #5/1/2024#, "Cliente", "Ana", "Importe", 100D)
@@ -217,7 +206,7 @@ Public Class InformesTests
                          f.ToolStripMenuItem7.PerformClick()
                          f.AreasToolStripMenuItem.PerformClick()
                          f.ToolStripTextBox1.Text = "Ventas por año"
-                         Support.Answer(FileDialogAnswer(png))
+                         Support.Answer(Support.PickFile(png))
                          f.ToolStripMenuItem4.PerformClick()
                      End Sub)
         Assert.Single(pages)
@@ -226,40 +215,37 @@ Public Class InformesTests
         Using img = Image.FromFile(png)
             Assert.Equal(Imaging.ImageFormat.Png, img.RawFormat)
         End Using
-        Support.OnUi(Sub()
-                         f.Close()
-                         Assert.Equal(DataGridViewCellBorderStyle.Single, OpenInformes(main).DataGridView5.CellBorderStyle)
-                     End Sub)
+        Support.OnUi(Sub() f.Close())
+        Assert.Equal(DataGridViewCellBorderStyle.Single, OpenInformes(main).DataGridView5.CellBorderStyle)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub ChartImage_RefusesTheSvgFormat()
         Dim main = Support.Start()
         Dim svg = IO.Path.Combine(Support.Dir, "grafico.svg")
         IO.File.Delete(svg)
         Dim f = OpenInformes(main)
-        Support.Answer(FileDialogAnswer(svg))
+        Support.Answer(Support.PickFile(svg))
         Support.OnUi(Sub() f.ToolStripMenuItem4.PerformClick())
         Assert.Equal({"No es valido el formato"}, Support.Messages)
         Assert.False(IO.File.Exists(svg))
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub J75_ViewAndSlideshowPhotosAndImageFiles()
         Dim main = StartWithPhotos()
         Dim v As Visor = Nothing
         Support.OnUi(Sub()
                          main.VisorDeImagenesToolStripMenuItem.PerformClick()
                          v = CuniCriav1.My.MyProject.Forms.Visor
-                         Pump()
+                         Assert.Equal(New Size(30, 60), Size(v.FotoPictureBox))
                          v.ToolStripButton2.PerformClick()
                          v.ToolStripButton1.PerformClick()
-                         Pump()
                          Assert.Equal(New Size(40, 20), Size(v.FotoPictureBox))
                          Assert.True(v.Timer1.Enabled)
                      End Sub)
         Dim running = True
-        For k = 1 To 100
+        For k = 1 To 300
             Threading.Thread.Sleep(100)
             Support.OnUi(Sub() running = v.Timer1.Enabled)
             If Not running Then Exit For
@@ -267,20 +253,19 @@ Public Class InformesTests
         Dim a = PngFile("a.png", 10, 10), b = PngFile("b.png", 20, 30)
         Dim pages As List(Of Image) = Nothing
         Support.OnUi(Sub()
-                         Pump()
-                         Assert.Equal("Finalizado", v.ToolStripStatusLabel3.Text)
+                         ' Stopped at the last record: the blinking label stays shown (the status text is the loaded picture's once it loads).
+                         Assert.False(v.Timer3.Enabled)
+                         Assert.True(v.Label3.Visible)
                          Assert.Equal(New Size(30, 60), Size(v.FotoPictureBox))
                          v.ToolStripButton14.PerformClick()
                          Assert.Equal(New Size(60, 30), Size(v.FotoPictureBox))
                          For Each file In {a, b}
-                             Support.Answer(FileDialogAnswer(file))
+                             Support.Answer(Support.PickFile(file))
                              v.Button6.PerformClick()
                          Next
-                         Pump()
                          Assert.Equal({"a.png", "b.png"}, v.ListBox1.Items.Cast(Of IO.FileInfo)().Select(Function(i) i.Name))
                          Assert.Equal(New Size(20, 30), Size(v.FotoPictureBox))
                          Support.Raise(v.Button3, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
-                         Pump()
                          Assert.Equal(New Size(10, 10), Size(v.FotoPictureBox))
                          Support.Answer(New Action(Of Form)(Sub(preview)
                                                                 pages = Support.PrintPages(CType(preview, PrintPreviewDialog).Document)
@@ -297,7 +282,6 @@ Public Class InformesTests
         Support.OnUi(Sub()
                          main.VisorDeImagenesToolStripMenuItem.PerformClick()
                          Dim v = CuniCriav1.My.MyProject.Forms.Visor
-                         Pump()
                          For Each button In {v.ToolStripButton1, v.ToolStripButton14, v.ToolStripButton16, v.ToolStripButton3}
                              button.PerformClick()
                          Next
@@ -306,12 +290,12 @@ Public Class InformesTests
                      Support.Messages)
     End Sub
 
-    <Fact(Skip:="Unsteady under Mono on this host (image loading, file dialogs or timing); see the session note")>
+    <Fact>
     Public Sub J76_ViewOneImageRotateAndClose()
         Dim main = StartWithPhotos()
         Support.OnUi(Sub()
                          main.TabControl2.SelectedIndex = 6
-                         Pump()
+                         Assert.Equal(New Size(30, 60), Size(main.PictureBox3))
                          Support.Raise(main.PictureBox3, "DoubleClick")
                          Dim s = CuniCriav1.My.MyProject.Forms.visorsolo
                          Assert.Equal("CuniCria      Imagen Ancho: 30  -  Alto: 60", s.Text)

@@ -396,30 +396,6 @@ Public Class ParejasTests
         For k = 1 To 10 : Application.DoEvents() : Threading.Thread.Sleep(30) : Next
     End Sub
 
-    ''' <summary>Works a file dialog of the program: types the file name and clicks Open. Mono's dialog lists its folder
-    ''' on a thread (waited for here), then makes the pictures' thumbnails on another that holds a lock while it waits for
-    ''' the window, a lock that closing the window waits for: a deadlock, so the thumbnails are stopped without waiting.</summary>
-    Private Shared Function Elegir(archivo As String) As Action(Of Form)
-        Return Sub(d)
-                   Dim vista = Support.AllControls(d).First(Function(c) c.GetType().Name = "MWFFileView")
-                   Dim vfs = Campo(vista, "vfs").GetValue(vista)
-                   For k = 1 To 500
-                       Application.DoEvents()
-                       If Not CType(Campo(vfs, "worker").GetValue(vfs), Threading.Thread).IsAlive Then Exit For
-                       Threading.Thread.Sleep(20)
-                   Next
-                   Application.DoEvents()
-                   Dim miniaturas = Campo(vista, "thumbCreator").GetValue(vista)
-                   If miniaturas IsNot Nothing Then Campo(miniaturas, "stopped").SetValue(miniaturas, True) : Campo(vista, "thumbCreator").SetValue(vista, Nothing)
-                   Support.AllControls(d).OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = archivo
-                   Support.AllControls(d).OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-               End Sub
-    End Function
-
-    Private Shared Function Campo(o As Object, nombre As String) As Reflection.FieldInfo
-        Return o.GetType().GetField(nombre, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-    End Function
-
     <Fact>
     Public Sub J70_ThePairsPhotosKeptInAFolder()
         Dim foto = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "parejastests-foto.png")
@@ -427,7 +403,7 @@ Public Class ParejasTests
         Dim p = ConParejas(1)
         Support.OnUi(Sub()
                          p.TabControl2.SelectedTab = p.TabPage4
-                         Support.Answer(Elegir(foto), Elegir(foto))
+                         Support.Answer(Support.PickFile(foto), Support.PickFile(foto))
                          p.Button20.PerformClick()
                          p.Button23.PerformClick()
                          Support.Raise(p.PictureBox16, "Click")

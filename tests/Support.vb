@@ -166,4 +166,28 @@ Public Module Support
         doc.Print()
         Return preview.GetPreviewPageInfo().Select(Function(p) p.Image).ToList()
     End Function
+
+    ''' <summary>Works Mono's file dialog: waits until it has listed its folder, stops its thumbnail maker (it deadlocks
+    ''' with the Open/Save click while it makes the pictures of a folder with images), types the file name and
+    ''' presses Open (or Save).</summary>
+    Public Function PickFile(file As String) As Action(Of Form)
+        Return Sub(d)
+                   Dim view = AllControls(d).First(Function(c) c.GetType().Name = "MWFFileView")
+                   Dim vfs = Field(view, "vfs").GetValue(view)
+                   For k = 1 To 500
+                       Application.DoEvents()
+                       If Not CType(Field(vfs, "worker").GetValue(vfs), Threading.Thread).IsAlive Then Exit For
+                       Threading.Thread.Sleep(20)
+                   Next
+                   Application.DoEvents()
+                   Dim thumbs = Field(view, "thumbCreator").GetValue(view)
+                   If thumbs IsNot Nothing Then Field(thumbs, "stopped").SetValue(thumbs, True) : Field(view, "thumbCreator").SetValue(view, Nothing)
+                   AllControls(d).OfType(Of ComboBox)().Single(Function(c) c.GetType() Is GetType(ComboBox) AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+                   CType(d.AcceptButton, Button).PerformClick()
+               End Sub
+    End Function
+
+    Private Function Field(o As Object, name As String) As FieldInfo
+        Return o.GetType().GetField(name, BindingFlags.Instance Or BindingFlags.NonPublic)
+    End Function
 End Module
