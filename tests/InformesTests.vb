@@ -253,9 +253,10 @@ Public Class InformesTests
         Dim a = PngFile("a.png", 10, 10), b = PngFile("b.png", 20, 30)
         Dim pages As List(Of Image) = Nothing
         Support.OnUi(Sub()
-                         ' Stopped at the last record: the blinking label stays shown (the status text is the loaded picture's once it loads).
+                         ' Stopped at the last record: the blinking stops and the button shows "play" again (the status text and the
+                         ' blinking label may still change with a picture loading or a blink already queued).
                          Assert.False(v.Timer3.Enabled)
-                         Assert.True(v.Label3.Visible)
+                         Assert.Same(v.Button20.Image, v.ToolStripButton1.Image)
                          Assert.Equal(New Size(30, 60), Size(v.FotoPictureBox))
                          v.ToolStripButton14.PerformClick()
                          Assert.Equal(New Size(60, 30), Size(v.FotoPictureBox))
