@@ -245,20 +245,10 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Reloads the saved breeder data; a key never saved leaves its box as it is.
+    ''' Reloads the saved breeder data.
     ''' </summary>
     Private Sub DeshacerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeshacerToolStripMenuItem.Click
-        TextBox22.Text = GetSetting("MyApp", "FormSettings", "avinumerocrix", TextBox22.Text)
-        TextBox13.Text = GetSetting("MyApp", "FormSettings", "avinombrex", TextBox13.Text)
-        TextBox14.Text = GetSetting("MyApp", "FormSettings", "avidireccionx", TextBox14.Text)
-        TextBox15.Text = GetSetting("MyApp", "FormSettings", "avilocalidadx", TextBox15.Text)
-        TextBox16.Text = GetSetting("MyApp", "FormSettings", "aviprovinciax", TextBox16.Text)
-        TextBox17.Text = GetSetting("MyApp", "FormSettings", "avipaisx", TextBox17.Text)
-        TextBox18.Text = GetSetting("MyApp", "FormSettings", "avicodpostalx", TextBox18.Text)
-        TextBox19.Text = GetSetting("MyApp", "FormSettings", "avinifx", TextBox19.Text)
-        TextBox20.Text = GetSetting("MyApp", "FormSettings", "avitelefonox", TextBox20.Text)
-        TextBox21.Text = GetSetting("MyApp", "FormSettings", "avifaxx", TextBox21.Text)
-        Label33.Text = GetSetting("MyApp", "FormSettings", "NombreAviariox", Label33.Text)
+        LeerDatosDelCriador()
     End Sub
 
     ''' <summary>
@@ -551,35 +541,12 @@ Partial Public Class Form1
 
     ' A click on a date box marks it in PaleGreen as the one the calendar fills, and the calendar
     ' shows the treatment's days.
-    Private Sub TextBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.Click
-        Try
-            TextBox5.BackColor = Color.WhiteSmoke
-            TextBox4.BackColor = Color.PaleGreen
-            TextBox3.BackColor = Color.WhiteSmoke
-            AxMonthView1.SelStart = TextBox4.Text
-            AxMonthView1.SelEnd = TextBox3.Text
-        Catch ex As Exception
-            Err.Clear()
-        End Try
-    End Sub
-
-    Private Sub TextBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.Click
+    Private Sub TextBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox4.Click, TextBox3.Click, TextBox5.Click
         Try
             TextBox5.BackColor = Color.WhiteSmoke
             TextBox4.BackColor = Color.WhiteSmoke
-            TextBox3.BackColor = Color.PaleGreen
-            AxMonthView1.SelStart = TextBox4.Text
-            AxMonthView1.SelEnd = TextBox3.Text
-        Catch ex As Exception
-            Err.Clear()
-        End Try
-    End Sub
-
-    Private Sub TextBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox5.Click
-        Try
-            TextBox5.BackColor = Color.PaleGreen
-            TextBox4.BackColor = Color.WhiteSmoke
             TextBox3.BackColor = Color.WhiteSmoke
+            CType(sender, TextBox).BackColor = Color.PaleGreen
             AxMonthView1.SelStart = TextBox4.Text
             AxMonthView1.SelEnd = TextBox3.Text
         Catch ex As Exception

@@ -183,18 +183,25 @@ Partial Public Class Form1
             fotoAve.DataBindings.Clear()
         End If
         If TabControl2.SelectedIndex = "1" Then
-            TextBox22.Text = GetSetting("MyApp", "FormSettings", "avinumerocrix", TextBox22.Text)
-            TextBox13.Text = GetSetting("MyApp", "FormSettings", "avinombrex", TextBox13.Text)
-            TextBox14.Text = GetSetting("MyApp", "FormSettings", "avidireccionx", TextBox14.Text)
-            TextBox15.Text = GetSetting("MyApp", "FormSettings", "avilocalidadx", TextBox15.Text)
-            TextBox16.Text = GetSetting("MyApp", "FormSettings", "aviprovinciax", TextBox16.Text)
-            TextBox17.Text = GetSetting("MyApp", "FormSettings", "avipaisx", TextBox17.Text)
-            TextBox18.Text = GetSetting("MyApp", "FormSettings", "avicodpostalx", TextBox18.Text)
-            TextBox19.Text = GetSetting("MyApp", "FormSettings", "avinifx", TextBox19.Text)
-            TextBox20.Text = GetSetting("MyApp", "FormSettings", "avitelefonox", TextBox20.Text)
-            TextBox21.Text = GetSetting("MyApp", "FormSettings", "avifaxx", TextBox21.Text)
-            Label33.Text = GetSetting("MyApp", "FormSettings", "NombreAviariox", Label33.Text)
+            LeerDatosDelCriador()
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Loads the saved breeder data into the breeder boxes; a key never saved leaves its box as it is.
+    ''' </summary>
+    Private Sub LeerDatosDelCriador()
+        TextBox22.Text = GetSetting("MyApp", "FormSettings", "avinumerocrix", TextBox22.Text)
+        TextBox13.Text = GetSetting("MyApp", "FormSettings", "avinombrex", TextBox13.Text)
+        TextBox14.Text = GetSetting("MyApp", "FormSettings", "avidireccionx", TextBox14.Text)
+        TextBox15.Text = GetSetting("MyApp", "FormSettings", "avilocalidadx", TextBox15.Text)
+        TextBox16.Text = GetSetting("MyApp", "FormSettings", "aviprovinciax", TextBox16.Text)
+        TextBox17.Text = GetSetting("MyApp", "FormSettings", "avipaisx", TextBox17.Text)
+        TextBox18.Text = GetSetting("MyApp", "FormSettings", "avicodpostalx", TextBox18.Text)
+        TextBox19.Text = GetSetting("MyApp", "FormSettings", "avinifx", TextBox19.Text)
+        TextBox20.Text = GetSetting("MyApp", "FormSettings", "avitelefonox", TextBox20.Text)
+        TextBox21.Text = GetSetting("MyApp", "FormSettings", "avifaxx", TextBox21.Text)
+        Label33.Text = GetSetting("MyApp", "FormSettings", "NombreAviariox", Label33.Text)
     End Sub
 
     Private Sub ToolStripTextBox3_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ToolStripTextBox3.MouseMove
