@@ -117,7 +117,7 @@ Public Class GastosTests
                          c.Button2.PerformClick()
                          Assert.True(c.IsDisposed)
                          TypeCell(grid, 1, 4, "Saco 25 kg")
-                         TypeCell(grid, 1, 5, "12.5")
+                         TypeCell(grid, 1, 5, "12,5")
                          TypeCell(grid, 1, 6, "Cooperativa")
                          Assert.Equal("Hay cambios sin guardar", g.ToolStripStatusLabel5.Text)
                          g.GastosBindingNavigatorSaveItem.PerformClick()
@@ -189,25 +189,25 @@ Public Class GastosTests
                          Dim grid = g.GastosDataGridView
                          g.ToolStripComboBox1.Text = "Pienso"
                          Assert.Equal(2, grid.RowCount)
-                         Assert.Equal("20.00" & money, g.ToolStripTextBox1.Text)
+                         Assert.Equal("20,00" & money, g.ToolStripTextBox1.Text)
                          g.ToolStripTextBox2.Text = "Heno"
                          Assert.Equal(1, grid.RowCount)
-                         Assert.Equal("7.50" & money, g.ToolStripTextBox1.Text)
+                         Assert.Equal("7,50" & money, g.ToolStripTextBox1.Text)
                          g.ToolStripTextBox5.Text = "2024"
                          Assert.Equal(2, grid.RowCount)
-                         Assert.Equal("42.50" & money, g.ToolStripTextBox1.Text)
+                         Assert.Equal("42,50" & money, g.ToolStripTextBox1.Text)
                          g.DateTimePicker1.Value = #5/1/2024#
                          g.DateTimePicker2.Value = #12/31/2024#
                          g.Button1.PerformClick()
                          Assert.Equal(1, grid.RowCount)
-                         Assert.Equal("Total seleccionado: 30.00" & money, g.ToolStripStatusLabel6.Text)
+                         Assert.Equal("Total seleccionado: 30,00" & money, g.ToolStripStatusLabel6.Text)
                          g.ToolStripButton1.PerformClick()
                          Assert.Equal(3, grid.RowCount)
-                         Assert.Equal("Importe total: 50.00" & money, g.ToolStripStatusLabel4.Text)
+                         Assert.Equal("Importe total: 50,00" & money, g.ToolStripStatusLabel4.Text)
                          g.TabControl1.SelectedIndex = 1
                          g.ToolStripMenuItem4asd.PerformClick()
                          Assert.Equal(1, g.VentasDataGridView.RowCount)
-                         Assert.Equal("40.00" & money, g.ToolStripTextBox1.Text)
+                         Assert.Equal("40,00" & money, g.ToolStripTextBox1.Text)
                      End Sub)
     End Sub
 
@@ -240,9 +240,6 @@ Public Class GastosTests
         AddSale(#6/3/2024#, "Ana", "M", 40D)
         Dim g = OpenGastos(main, 2)
         Support.OnUi(Sub()
-                         ' The chart reads the totals back from their labels as numbers: a currency symbol after them
-                         ' parses only in a locale whose symbol it is (es-ES and "€"), not in this host's.
-                         main.UsuarFmoneda.Checked = False
                          g.DateTimePicker3.Value = #1/1/2024#
                          g.DateTimePicker4.Value = #12/31/2024#
                          g.Button8.PerformClick()
@@ -320,7 +317,7 @@ Public Class GastosTests
                          CuniCriav1.My.MyProject.Forms.Clientes.Button2.PerformClick()
                          Assert.Equal("Luis", g.ToolStripComboBox2asd.Text)
                          Assert.Equal(1, g.VentasDataGridView.RowCount)
-                         Assert.StartsWith("25.00", g.ToolStripTextBox1.Text)
+                         Assert.StartsWith("25,00", g.ToolStripTextBox1.Text)
                      End Sub)
         Dim ds As New AviCDatosDataSet()
         Call New CientesTableAdapter().Fill(ds.Cientes)

@@ -106,7 +106,7 @@ Public Class InformesTests
                          f.ToolStripButton12.PerformClick()
                          Assert.Equal({"Jaula: J1||||", "Rex|Luna|||M", "Rex|Sol|||H", "Sin jaula asignada:||||", "Belier|Nube|||H"}, Report(f))
                          f.ToolStripButton15.PerformClick()
-                         Assert.Equal({"Conejos comprados||||", "Rex|J1||H|40.00 €", "|||Sum. Total:|40.00 €"}, Report(f))
+                         Assert.Equal({"Conejos comprados||||", "Rex|J1||H|40,00 €", "|||Sum. Total:|40,00 €"}, Report(f))
                          f.ToolStripButton14.PerformClick()
                          Assert.Equal("Estado: Comprado||||", Report(f)(2))
                      End Sub)
@@ -140,14 +140,14 @@ Public Class InformesTests
         Dim f = OpenInformes(main)
         Support.OnUi(Sub()
                          f.ToolStripButton9.PerformClick()
-                         Assert.Equal({"|Datos del año: 2024|", "07/01/2024|Luis|50.00 €", "05/01/2024|Ana|100.00 €", "|Total:|150.00 €",
-                                       "|Datos del año: 2023|", "05/01/2023|Eva|30.00 €", "|Total:|30.00 €", "|Sum. Total:|180.00 €"}, Report(f))
+                         Assert.Equal({"|Datos del año: 2024|", "01/07/2024|Luis|50,00 €", "01/05/2024|Ana|100,00 €", "|Total:|150,00 €",
+                                       "|Datos del año: 2023|", "01/05/2023|Eva|30,00 €", "|Total:|30,00 €", "|Sum. Total:|180,00 €"}, Report(f))
                          Assert.Equal({"Año: 2024=150", "Año: 2023=30"}, Points(f))
                          f.ToolStripButton8.PerformClick()
                          Assert.Equal({"Año: 2024=20", "Año: 2023=10"}, Points(f))
                          f.ToolStripButton10.PerformClick()
                          Assert.Equal({"Ventas=180", "Gastos=30", "Diferencia=150"}, Points(f))
-                         Assert.Equal({"|Total Ventas:|180.00 €", "|Total Gastos:|30.00 €", "|Diferencia:|150.00 €"}, Report(f).Skip(11))
+                         Assert.Equal({"|Total Ventas:|180,00 €", "|Total Gastos:|30,00 €", "|Diferencia:|150,00 €"}, Report(f).Skip(11))
                      End Sub)
     End Sub
 
@@ -159,7 +159,7 @@ Public Class InformesTests
         Dim f = OpenInformes(main)
         Support.OnUi(Sub()
                          f.ToolStripButton8.PerformClick()
-                         Assert.Equal({"|Datos del año: 2024|", "05/02/2024|Pienso|50.00 €", "|Total:|50.00 €", "|Sum. Total:|50.00 €"}, Report(f))
+                         Assert.Equal({"|Datos del año: 2024|", "02/05/2024|Pienso|50,00 €", "|Total:|50,00 €", "|Sum. Total:|50,00 €"}, Report(f))
                          f.ToolStripButton10.PerformClick()
                          Dim diff = f.DataGridView5.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = "Diferencia: ").Cells(2)
                          Assert.Equal(-30.0, diff.Value)
@@ -198,7 +198,7 @@ Public Class InformesTests
         Support.OnUi(Sub()
                          f.ToolStripButton9.PerformClick()
                          f.ToolStripButton20.PerformClick()
-                         Assert.Equal({"Columna;Columna2;Columna3", ";Datos del año: 2024;", "05/01/2024;Ana;100", ";Total: ;100", ";Datos del año: 2023;"},
+                         Assert.Equal({"Columna;Columna2;Columna3", ";Datos del año: 2024;", "01/05/2024;Ana;100", ";Total: ;100", ";Datos del año: 2023;"},
                                       IO.File.ReadAllLines(csv).Take(5))
                          Support.Answer(DialogResult.OK, DialogResult.Cancel)
                          f.ToolStripButton4.PerformClick()
