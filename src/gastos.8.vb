@@ -267,12 +267,11 @@ Partial Public Class gastos
         Chart1.Series(0).IsValueShownAsLabel = True
         Chart1.Series(0).Palette = DataVisualization.Charting.ChartColorPalette.Pastel
 
-        ' Each point converts the label text back to Double under the current culture, so the
-        ' label must hold only a number in that culture's format. The order of the points is
-        ' Ventas, Gastos, Diferencia.
-        Chart1.Series(0).Points.Add(New Double() {Label4.Text.ToString}).AxisLabel = "Ventas"
-        Chart1.Series(0).Points.Add(New Double() {Label5.Text.ToString}).AxisLabel = "Gastos"
-        Chart1.Series(0).Points.Add(New Double() {Label7.Text.ToString}).AxisLabel = "Diferencia"
+        ' Each point converts the label's number (the text before the currency symbol) back to
+        ' Double under the current culture. The order of the points is Ventas, Gastos, Diferencia.
+        Chart1.Series(0).Points.Add(New Double() {Label4.Text.Split(" "c)(0)}).AxisLabel = "Ventas"
+        Chart1.Series(0).Points.Add(New Double() {Label5.Text.Split(" "c)(0)}).AxisLabel = "Gastos"
+        Chart1.Series(0).Points.Add(New Double() {Label7.Text.Split(" "c)(0)}).AxisLabel = "Diferencia"
 
     End Sub
 
@@ -388,9 +387,9 @@ Partial Public Class gastos
         Chart1.Series(0).IsValueShownAsLabel = True
         Chart1.Series(0).Palette = DataVisualization.Charting.ChartColorPalette.Pastel
 
-        Chart1.Series(0).Points.Add(New Double() {Label4.Text.ToString}).AxisLabel = "Ventas"
-        Chart1.Series(0).Points.Add(New Double() {Label5.Text.ToString}).AxisLabel = "Gastos"
-        Chart1.Series(0).Points.Add(New Double() {Label7.Text.ToString}).AxisLabel = "Diferencia"
+        Chart1.Series(0).Points.Add(New Double() {Label4.Text.Split(" "c)(0)}).AxisLabel = "Ventas"
+        Chart1.Series(0).Points.Add(New Double() {Label5.Text.Split(" "c)(0)}).AxisLabel = "Gastos"
+        Chart1.Series(0).Points.Add(New Double() {Label7.Text.Split(" "c)(0)}).AxisLabel = "Diferencia"
 
     End Sub
 

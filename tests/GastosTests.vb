@@ -240,6 +240,8 @@ Public Class GastosTests
         AddSale(#6/3/2024#, "Ana", "M", 40D)
         Dim g = OpenGastos(main, 2)
         Support.OnUi(Sub()
+                         ' The totals carry the chosen currency symbol, which need not be the culture's.
+                         main.DolarToolStripMenuItem.PerformClick()
                          g.DateTimePicker3.Value = #1/1/2024#
                          g.DateTimePicker4.Value = #12/31/2024#
                          g.Button8.PerformClick()
@@ -249,6 +251,7 @@ Public Class GastosTests
                          Assert.Equal(Color.Green, g.Label7.ForeColor)
                          g.ComboBox1.Text = "Todas las fechas"
                          Assert.Equal(20.0, g.Chart1.Series(0).Points(1).YValues(0))
+                         main.EuroToolStripMenuItem.PerformClick()
                      End Sub)
     End Sub
 
