@@ -18,10 +18,14 @@ Partial Public Class parejas
             FechaSalirTextBox1.Text = ""
 
             ' With NullValue set to an empty string, a cleared box writes the data source's null
-            ' value instead of an empty string that would not parse as a date.
+            ' value instead of an empty string that would not parse as a date. Mono's Binding ignores
+            ' NullValue (an empty date is written as 0001-01-01), so the row's dates are emptied too.
             FechaNacerTextBox.DataBindings("Text").NullValue = String.Empty
             FechaAnillarTextBox1.DataBindings("Text").NullValue = String.Empty
             FechaSalirTextBox1.DataBindings("Text").NullValue = String.Empty
+            PuestasBindingSource.Current("FechaNacer") = DBNull.Value
+            PuestasBindingSource.Current("FechaAnillar") = DBNull.Value
+            PuestasBindingSource.Current("FechaSalir") = DBNull.Value
 
             Me.Validate()
             Me.PuestasBindingSource.EndEdit()

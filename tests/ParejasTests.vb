@@ -310,6 +310,8 @@ Public Class ParejasTests
                          p.TextBox2.Text = "30" : p.TextBox3.Text = "40"
                          p.TabControl2.SelectedTab = p.TabPage5
                          p.Button6.PerformClick()
+                         Dim vacia = Tabla(Of AviCDatosDataSet.PuestasDataTable)().Single()
+                         Assert.True(vacia.IsFechaNacerNull() And vacia.IsFechaAnillarNull() And vacia.IsFechaSalirNull())
                          Support.Raise(p.FechaNacerTextBox, "Click")
                          DobleClic(p.AxMonthView1, Today.AddDays(-3))
                          p.Button5.PerformClick()
