@@ -459,7 +459,7 @@ Partial Public Class parejas
         End If
         cargainfopuesta = True
         Try
-            CriasDataGridView.Rows.Remove(CriasDataGridView.CurrentRow)
+            Quitar(CriasDataGridView.CurrentRow)
 
             Me.Validate()
             CriasBindingSource.EndEdit()

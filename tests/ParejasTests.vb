@@ -222,6 +222,8 @@ Public Class ParejasTests
                          p.RadioButton10.Checked = True
                          p.Button24.PerformClick()
                          p.NuevaCríaToolStripMenuItem.PerformClick()
+                         p.Button24.PerformClick()
+                         p.Button8.PerformClick()
                      End Sub)
         Dim kits = Tabla(Of AviCDatosDataSet.CriasDataTable)()
         Assert.Equal({"1", "2"}, kits.Select(Function(r) r.NumeroHuevo))
