@@ -323,7 +323,7 @@ Partial Public Class parejas
                 CriasDataGridView.SelectionMode = DataGridViewSelectionMode.CellSelect
             End If
 
-            If TabControl2.SelectedIndex = "3" Then
+            If TabControl2.SelectedIndex = "2" Then
                 TextBox18.Text = GetSetting("MyApp", "FormSettings", "tratamientonota", TextBox18.Text)
                 TextBox20.Text = GetSetting("MyApp", "FormSettings", "tratamientodias", TextBox20.Text)
                 TextBox21.Text = GetSetting("MyApp", "FormSettings", "tratamientoinicio", TextBox21.Text)

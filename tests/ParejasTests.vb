@@ -430,6 +430,11 @@ Public Class ParejasTests
                          Teclear(p.TextBox20, "7x")
                          Assert.Equal("Vigente", p.Label40.Text)
                          p.Button56.PerformClick()
+                         p.Close()
+                         CuniCriav1.My.MyProject.Forms.Form1.ToolStripMenuItem48.PerformClick()
+                         p = CuniCriav1.My.MyProject.Forms.parejas
+                         p.TabControl2.SelectedTab = p.TabPage9
+                         Assert.Equal("Vitaminas", p.TextBox18.Text)
                      End Sub)
         Assert.Equal({"Vitaminas", "7", CStr(Today), CStr(Today.AddDays(6))},
                      {"tratamientonota", "tratamientodias", "tratamientoinicio", "tratamientofinal"}.Select(Function(k) GetSetting("MyApp", "FormSettings", k)))
