@@ -185,7 +185,7 @@ Partial Public Class Informes
                 For Each rowPuestas As DataGridViewRow In PuestasDataGridView.Rows
                     ' Columns 4 to 6 are first filled from the litter row, then overwritten below
                     ' with counts taken from CriasDataGridView.
-                    DataGridView5.Rows.Add("Camada: ", rowPuestas.Cells(0).Value.ToString, Format(rowPuestas.Cells(1).Value, "dd/MM/yyyy"), rowPuestas.Cells(3).Value.ToString, rowPuestas.Cells(4).Value.ToString, rowPuestas.Cells(5).Value.ToString, rowPuestas.Cells(6).Value.ToString)
+                    DataGridView5.Rows.Add("Camada: ", rowPuestas.Cells(0).Value.ToString, String.Format("{0:dd/MM/yyyy}", rowPuestas.Cells(1).Value), rowPuestas.Cells(3).Value.ToString, rowPuestas.Cells(4).Value.ToString, rowPuestas.Cells(5).Value.ToString, rowPuestas.Cells(6).Value.ToString)
                     CriasGrafica = CriasGrafica + 1
                     ' Null young counts are left out of the sums. Other values are text converted
                     ' to a number implicitly under Option Strict Off.

@@ -126,7 +126,7 @@ Partial Public Class parejas
             PuestasDataGridView.CurrentCell = PuestasDataGridView.Rows(0).Cells(0)
 
             For Each Fila In PuestasDataGridView.Rows
-                DataGridView3.Rows.Add("Camada: ", Fila.Cells(0).Value.ToString, Format(Fila.Cells(1).Value, "dd/MM/yyyy"), Fila.Cells(3).Value.ToString, Fila.Cells(4).Value.ToString, Fila.Cells(5).Value.ToString, Fila.Cells(6).Value.ToString)
+                DataGridView3.Rows.Add("Camada: ", Fila.Cells(0).Value.ToString, String.Format("{0:dd/MM/yyyy}", Fila.Cells(1).Value), Fila.Cells(3).Value.ToString, Fila.Cells(4).Value.ToString, Fila.Cells(5).Value.ToString, Fila.Cells(6).Value.ToString)
 
                 ' zz counts litters over all pairs and ends up as the total shown in TextBox9.
                 zz = zz + 1

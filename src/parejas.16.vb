@@ -96,7 +96,7 @@ Partial Public Class parejas
         ' the end.
         PuestasDataGridView.CurrentCell = PuestasDataGridView.Rows(0).Cells(0)
         For Each fila As DataGridViewRow In PuestasDataGridView.Rows
-            DataGridView3.Rows.Add(New Object() {"Camada: ", fila.Cells(0).Value.ToString, Format(fila.Cells(1).Value, "dd/MM/yyyy"), fila.Cells(3).Value.ToString, fila.Cells(4).Value.ToString, fila.Cells(5).Value.ToString, fila.Cells(6).Value.ToString})
+            DataGridView3.Rows.Add(New Object() {"Camada: ", fila.Cells(0).Value.ToString, String.Format("{0:dd/MM/yyyy}", fila.Cells(1).Value), fila.Cells(3).Value.ToString, fila.Cells(4).Value.ToString, fila.Cells(5).Value.ToString, fila.Cells(6).Value.ToString})
 
             n_camadasv += 1
             If fila.Cells(3).Value IsNot DBNull.Value Then

@@ -21,13 +21,13 @@ Public Class InformesTests
         Return CInt(t.Rows(t.Rows.Count - 1)(0))
     End Function
 
-    ''' <summary>A season with two pairs: P1 with two litters (kits M, H; X) and P2 with one (kits M, M, H).</summary>
+    ''' <summary>A season with two pairs: P1 with two litters (kits M, H; X, the second undated) and P2 with one (kits M, M, H).</summary>
     Private Shared Sub SaveBreeding()
         Dim season = Save("temporada", "año", "2024", "fecha", #1/1/2024#)
         Dim p1 = Save("Parejas", "numeropareja", "P1", "Pareja", "Rex", "EnlaceParejas", season)
         Dim p2 = Save("Parejas", "numeropareja", "P2", "Pareja", "Belier", "EnlaceParejas", season)
         Dim l1 = Save("Puestas", "N_puesta", "1", "FechaPuesta", #3/1/2024#, "Huevos", "2", "EnlacePuesta", p1)
-        Dim l2 = Save("Puestas", "N_puesta", "2", "FechaPuesta", #6/1/2024#, "Huevos", "1", "EnlacePuesta", p1)
+        Dim l2 = Save("Puestas", "N_puesta", "2", "Huevos", "1", "EnlacePuesta", p1)
         Dim l3 = Save("Puestas", "N_puesta", "1", "FechaPuesta", #4/1/2024#, "Huevos", "3", "EnlacePuesta", p2)
         For Each kit In {({l1, "M"}), ({l1, "H"}), ({l2, "X"}), ({l3, "M"}), ({l3, "M"}), ({l3, "H"})}
             Save("Crias", "Sexo", kit(1), "EnlaceCrias", kit(0))
@@ -119,7 +119,7 @@ Public Class InformesTests
         Dim f = OpenInformes(main)
         Support.OnUi(Sub()
                          f.ToolStripButton6.PerformClick()
-                         Assert.Equal({"Pareja: P1|Rex|||||", "Camada:|1|01/03/2024|2|1|1|0", "Camada:|2|01/06/2024|1|0|0|1", "||Totales:|3|1|1|1",
+                         Assert.Equal({"Pareja: P1|Rex|||||", "Camada:|1|01/03/2024|2|1|1|0", "Camada:|2||1|0|0|1", "||Totales:|3|1|1|1",
                                        "Pareja: P2|Belier|||||", "Camada:|1|01/04/2024|3|2|1|0", "||Totales:|3|2|1|0",
                                        "Parejas :|2|||||", "Camadas :|3|||||", "Crías :|6|||||", "Machos :|3|||||", "Hembras :|2|||||", "Indet. :|1|||||"}, Report(f))
                          Assert.Equal({"P1=2", "P2=1"}, Points(f))

@@ -452,9 +452,11 @@ Public Class ParejasTests
                          p.TabControl1.SelectedTab = p.TabPage7
                          p.Button53.PerformClick()
                          Assert.Equal({"2", "2", "1", "1"}, {p.TextBox8.Text, p.TextBox9.Text, p.TextBox10.Text, p.TextBox14.Text})
-                         Assert.Equal("Pareja: 1", p.DataGridView3.Rows(1).Cells(0).Value)
+                         Assert.Equal({"Pareja: 1", "Camada: "}, {p.DataGridView3.Rows(1).Cells(0).Value, p.DataGridView3.Rows(2).Cells(0).Value})
                          Support.Answer(DialogResult.OK, Vista(pages))
                          p.Button52.PerformClick()
+                         p.Button83.PerformClick()
+                         Assert.Equal("Camada: ", p.DataGridView3.Rows(2).Cells(0).Value)
                      End Sub)
         Assert.Single(pages)
     End Sub
