@@ -222,6 +222,8 @@ Public Class ParejasTests
                          p.RadioButton10.Checked = True
                          p.Button24.PerformClick()
                          p.NuevaCríaToolStripMenuItem.PerformClick()
+                         p.Button24.PerformClick()
+                         p.Button8.PerformClick()
                      End Sub)
         Dim kits = Tabla(Of AviCDatosDataSet.CriasDataTable)()
         Assert.Equal({"1", "2"}, kits.Select(Function(r) r.NumeroHuevo))
@@ -310,6 +312,8 @@ Public Class ParejasTests
                          p.TextBox2.Text = "30" : p.TextBox3.Text = "40"
                          p.TabControl2.SelectedTab = p.TabPage5
                          p.Button6.PerformClick()
+                         Dim vacia = Tabla(Of AviCDatosDataSet.PuestasDataTable)().Single()
+                         Assert.True(vacia.IsFechaNacerNull() And vacia.IsFechaAnillarNull() And vacia.IsFechaSalirNull())
                          Support.Raise(p.FechaNacerTextBox, "Click")
                          DobleClic(p.AxMonthView1, Today.AddDays(-3))
                          p.Button5.PerformClick()
@@ -426,6 +430,11 @@ Public Class ParejasTests
                          Teclear(p.TextBox20, "7x")
                          Assert.Equal("Vigente", p.Label40.Text)
                          p.Button56.PerformClick()
+                         p.Close()
+                         CuniCriav1.My.MyProject.Forms.Form1.ToolStripMenuItem48.PerformClick()
+                         p = CuniCriav1.My.MyProject.Forms.parejas
+                         p.TabControl2.SelectedTab = p.TabPage9
+                         Assert.Equal("Vitaminas", p.TextBox18.Text)
                      End Sub)
         Assert.Equal({"Vitaminas", "7", CStr(Today), CStr(Today.AddDays(6))},
                      {"tratamientonota", "tratamientodias", "tratamientoinicio", "tratamientofinal"}.Select(Function(k) GetSetting("MyApp", "FormSettings", k)))
@@ -443,9 +452,11 @@ Public Class ParejasTests
                          p.TabControl1.SelectedTab = p.TabPage7
                          p.Button53.PerformClick()
                          Assert.Equal({"2", "2", "1", "1"}, {p.TextBox8.Text, p.TextBox9.Text, p.TextBox10.Text, p.TextBox14.Text})
-                         Assert.Equal("Pareja: 1", p.DataGridView3.Rows(1).Cells(0).Value)
+                         Assert.Equal({"Pareja: 1", "Camada: "}, {p.DataGridView3.Rows(1).Cells(0).Value, p.DataGridView3.Rows(2).Cells(0).Value})
                          Support.Answer(DialogResult.OK, Vista(pages))
                          p.Button52.PerformClick()
+                         p.Button83.PerformClick()
+                         Assert.Equal("Camada: ", p.DataGridView3.Rows(2).Cells(0).Value)
                      End Sub)
         Assert.Single(pages)
     End Sub
