@@ -2,7 +2,7 @@ Partial Class Ampliar
     Inherits System.Windows.Forms.Form
 
     Friend WithEvents AviCDatosDataSet As CuniCriav1.AviCDatosDataSet
-    Friend WithEvents PajarosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PajarosBindingSource As Form1.RegistroBindingSource
     Friend WithEvents PajarosTableAdapter As CuniCriav1.AviCDatosDataSetTableAdapters.PajarosTableAdapter
     Friend WithEvents TableAdapterManager As CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
     Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem

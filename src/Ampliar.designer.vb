@@ -22,7 +22,7 @@ Partial Class Ampliar
         Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.AviCDatosDataSet = New CuniCriav1.AviCDatosDataSet
-        Me.PajarosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PajarosBindingSource = New Form1.RegistroBindingSource(Me.components)
         Me.PajarosTableAdapter = New CuniCriav1.AviCDatosDataSetTableAdapters.PajarosTableAdapter
         Me.TableAdapterManager = New CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem

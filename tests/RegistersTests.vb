@@ -99,7 +99,6 @@ Public Class RegistersTests
                          a.ToolStripButton6.PerformClick()
                          Assert.True(a.GroupBox1.Visible)
                          Support.Raise(a.PictureBox1, "DoubleClick")
-                         grid.CurrentCell = grid.Rows(0).Cells(2)
                          a.ToolStripTextBox1.Text = "A"
                          Assert.Equal(2, grid.RowCount)
                          a.ToolStripButton8.PerformClick()
