@@ -345,6 +345,7 @@ Partial Class Ampliar
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(60, 39)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(60, 0)
         Me.ToolStripTextBox1.Text = "Ir a la jaula"
         Me.ToolStripTextBox1.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.ToolStripTextBox1.ToolTipText = "Seleccionar los conejos que están en una jaula o conejera"
