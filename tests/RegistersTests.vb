@@ -101,6 +101,7 @@ Public Class RegistersTests
                          Support.Raise(a.PictureBox1, "DoubleClick")
                          a.ToolStripTextBox1.Text = "A"
                          Assert.Equal(2, grid.RowCount)
+                         Assert.Equal(60, a.ToolStripTextBox1.Width)
                          a.ToolStripButton8.PerformClick()
                          Assert.Equal(2, grid.RowCount)
                          a.ToolStripTextBox5.Text = "ES"
