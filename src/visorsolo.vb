@@ -38,10 +38,12 @@ Public Class visorsolo
     End Sub
 
     ''' <summary>
-    ''' Mirrors left to right; repeating it restores the original.
+    ''' Mirrors left to right; repeating it restores the original. libgdiplus leaves an image that has been drawn
+    ''' unflipped, so the flips work on a copy of the shown image.
     ''' </summary>
     Private Sub InvertirHorizontalToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles InvertirHorizontalToolStripMenuItem1.Click
         On Error Resume Next
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(Drawing.RotateFlipType.RotateNoneFlipX)
         PictureBox1.Refresh()
     End Sub
@@ -51,6 +53,7 @@ Public Class visorsolo
     ''' </summary>
     Private Sub ToolStripMenuItem1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         On Error Resume Next
+        PictureBox1.Image = PictureBox1.Image.Clone()
         PictureBox1.Image.RotateFlip(Drawing.RotateFlipType.Rotate180FlipX)
         PictureBox1.Refresh()
     End Sub
