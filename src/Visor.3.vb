@@ -560,7 +560,7 @@ Partial Public Class Visor
             ' the image is bound to the Foto field of the current record.
             If Form1.Lgenecarpeta.Checked = False Then
                 FotoPictureBox.DataBindings.Clear()
-                FotoPictureBox.DataBindings.Add(New Binding("IMAGE", PajarosBindingSource, "Foto", True))
+                FotoPictureBox.DataBindings.Add(New ImagenEnlace(PajarosBindingSource, "Foto"))
             End If
 
             If Form1.Lgenecarpeta.Checked = True Then
@@ -682,6 +682,8 @@ Partial Public Class Visor
         Try
             PajarosBindingSource.MoveNext()
             If Form1.Lgenecarpeta.Checked = True Then
+                ' Mono keeps a loaded picture when the location is emptied (a rabbit with no photo).
+                FotoPictureBox.Image = Nothing
                 FotoPictureBox.ImageLocation = CantoTextBox.Text
             End If
 

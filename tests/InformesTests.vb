@@ -234,6 +234,7 @@ Public Class InformesTests
     <Fact>
     Public Sub J75_ViewAndSlideshowPhotosAndImageFiles()
         Dim main = StartWithPhotos()
+        Save("Pajaros", "Pajaro", "Copo")
         Dim v As Visor = Nothing
         Support.OnUi(Sub()
                          main.VisorDeImagenesToolStripMenuItem.PerformClick()
@@ -253,10 +254,12 @@ Public Class InformesTests
         Dim a = PngFile("a.png", 10, 10), b = PngFile("b.png", 20, 30)
         Dim pages As List(Of Image) = Nothing
         Support.OnUi(Sub()
-                         ' Stopped at the last record: the blinking stops and the button shows "play" again (the status text and the
-                         ' blinking label may still change with a picture loading or a blink already queued).
+                         ' Stopped at the last record, Copo, who has no photo: the blinking stops and the button shows "play" again
+                         ' (the status text and the blinking label may still change with a picture loading or a blink already queued).
                          Assert.False(v.Timer3.Enabled)
                          Assert.Same(v.Button20.Image, v.ToolStripButton1.Image)
+                         Assert.Null(v.FotoPictureBox.Image)
+                         v.BindingNavigatorMovePreviousItem.PerformClick()
                          Assert.Equal(New Size(30, 60), Size(v.FotoPictureBox))
                          v.ToolStripButton14.PerformClick()
                          Assert.Equal(New Size(60, 30), Size(v.FotoPictureBox))
@@ -268,6 +271,10 @@ Public Class InformesTests
                          Assert.Equal(New Size(20, 30), Size(v.FotoPictureBox))
                          Support.Raise(v.Button3, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0))
                          Assert.Equal(New Size(10, 10), Size(v.FotoPictureBox))
+                         main.Laágenesdatos.PerformClick()
+                         v.ToolStripButton1.PerformClick()
+                         Assert.Null(v.FotoPictureBox.Image)
+                         v.ToolStripButton2.PerformClick()
                          Support.Answer(New Action(Of Form)(Sub(preview)
                                                                 pages = Support.PrintPages(CType(preview, PrintPreviewDialog).Document)
                                                                 preview.Close()
