@@ -22,7 +22,7 @@ Partial Class Ampliar
         Dim DataGridViewCellStyle12 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle11 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Me.AviCDatosDataSet = New CuniCriav1.AviCDatosDataSet
-        Me.PajarosBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.PajarosBindingSource = New Form1.RegistroBindingSource(Me.components)
         Me.PajarosTableAdapter = New CuniCriav1.AviCDatosDataSetTableAdapters.PajarosTableAdapter
         Me.TableAdapterManager = New CuniCriav1.AviCDatosDataSetTableAdapters.TableAdapterManager
         Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
@@ -345,6 +345,7 @@ Partial Class Ampliar
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(60, 39)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(60, 0)
         Me.ToolStripTextBox1.Text = "Ir a la jaula"
         Me.ToolStripTextBox1.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.ToolStripTextBox1.ToolTipText = "Seleccionar los conejos que están en una jaula o conejera"

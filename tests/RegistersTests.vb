@@ -99,9 +99,9 @@ Public Class RegistersTests
                          a.ToolStripButton6.PerformClick()
                          Assert.True(a.GroupBox1.Visible)
                          Support.Raise(a.PictureBox1, "DoubleClick")
-                         grid.CurrentCell = grid.Rows(0).Cells(2)
                          a.ToolStripTextBox1.Text = "A"
                          Assert.Equal(2, grid.RowCount)
+                         Assert.Equal(60, a.ToolStripTextBox1.Width)
                          a.ToolStripButton8.PerformClick()
                          Assert.Equal(2, grid.RowCount)
                          a.ToolStripTextBox5.Text = "ES"
