@@ -106,7 +106,9 @@ Partial Public Class Visor
 
       If FotoPictureBox.Image Is Nothing = False Then
         ' RotateFlip changes the Image object itself. The PictureBox is not told about the change,
-        ' so it must be refreshed to redraw.
+        ' so it must be refreshed to redraw. libgdiplus leaves an image that has been drawn
+        ' unflipped, so the flip works on a copy of the shown image.
+        FotoPictureBox.Image = FotoPictureBox.Image.Clone()
         FotoPictureBox.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         FotoPictureBox.Refresh()
       End If

@@ -464,7 +464,9 @@ Partial Public Class Visor
 
         Try
 
-            ' Rotate180FlipX gives the same result as RotateNoneFlipY, a vertical flip.
+            ' Rotate180FlipX gives the same result as RotateNoneFlipY, a vertical flip, made on a copy
+            ' (libgdiplus leaves an image that has been drawn unflipped).
+            FotoPictureBox.Image = FotoPictureBox.Image.Clone()
             FotoPictureBox.Image.RotateFlip(RotateFlipType.Rotate180FlipX)
             FotoPictureBox.Refresh()
 

@@ -684,12 +684,14 @@ Partial Public Class Visor
 
     Private Sub InvertirHorizontalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvertirHorizontalToolStripMenuItem.Click
         On Error Resume Next
+        PictureBox1.Image = PictureBox1.Image.Clone() ' libgdiplus leaves a drawn image unflipped
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipX)
         PictureBox1.Refresh()
     End Sub
 
     Private Sub InvertirVerticalToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvertirVerticalToolStripMenuItem.Click
         On Error Resume Next
+        PictureBox1.Image = PictureBox1.Image.Clone() ' libgdiplus leaves a drawn image unflipped
         PictureBox1.Image.RotateFlip(RotateFlipType.RotateNoneFlipY)
         PictureBox1.Refresh()
     End Sub

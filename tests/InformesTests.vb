@@ -263,6 +263,8 @@ Public Class InformesTests
                          Assert.Equal(New Size(30, 60), Size(v.FotoPictureBox))
                          v.ToolStripButton14.PerformClick()
                          Assert.Equal(New Size(60, 30), Size(v.FotoPictureBox))
+                         v.ToolStripButton6.PerformClick()
+                         Assert.Equal(Color.Red.ToArgb(), CType(v.FotoPictureBox.Image, Bitmap).GetPixel(0, 0).ToArgb())
                          For Each file In {a, b}
                              Support.Answer(Support.PickFile(file))
                              v.Button6.PerformClick()
