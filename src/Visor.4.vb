@@ -356,6 +356,7 @@ Partial Public Class Visor
             PajarosBindingSource.MoveFirst()
 
             If Form1.Lgenecarpeta.Checked = True Then
+                FotoPictureBox.Image = Nothing ' Mono keeps a loaded picture when the location is emptied
                 FotoPictureBox.ImageLocation = CantoTextBox.Text
 
             End If
@@ -406,6 +407,7 @@ Partial Public Class Visor
             End If
 
             If Form1.Lgenecarpeta.Checked = True Then
+                FotoPictureBox.Image = Nothing ' Mono keeps a loaded picture when the location is emptied
                 FotoPictureBox.ImageLocation = CantoTextBox.Text
             End If
 
@@ -445,6 +447,7 @@ Partial Public Class Visor
 
             If Form1.Lgenecarpeta.Checked = True Then
 
+                FotoPictureBox.Image = Nothing ' Mono keeps a loaded picture when the location is emptied
                 FotoPictureBox.ImageLocation = CantoTextBox.Text
 
             End If
@@ -483,6 +486,7 @@ Partial Public Class Visor
             End If
 
             If Form1.Lgenecarpeta.Checked = True Then
+                FotoPictureBox.Image = Nothing ' Mono keeps a loaded picture when the location is emptied
                 FotoPictureBox.ImageLocation = CantoTextBox.Text
 
             End If
