@@ -292,6 +292,7 @@ Public Class Categorias
         If TextBox1.Text = "1" Then
             ' Mode "1" writes the selected category into the current cell of the gastos grid and
             ' flags that screen as unsaved. That grid must have a current cell here.
+            gastos.GastosDataGridView.EndEdit() ' Mono's double click left the cell editing: its editor would write its text over the category.
             gastos.GastosDataGridView.CurrentCell.Value = CategoriasTextBox.Text
             gastos.ToolStripButton21.Enabled = True
             gastos.ToolStripStatusLabel5.Text = "Hay cambios sin guardar"

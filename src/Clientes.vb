@@ -193,6 +193,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
         If Controlclientes.Text = "1" Then
             Dim fila As DataGridViewRow
 
+            gastos.VentasDataGridView.EndEdit() ' Mono's double click left the cell editing: its editor would write its text over the client.
             For Each fila In gastos.VentasDataGridView.Rows
                 If Val(fila.Cells(3).Selected) = True Then
                     fila.Cells(3).Value = ClienteTextBox.Text
@@ -457,6 +458,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             If Controlclientes.Text = "1" Then
                 Dim fila As DataGridViewRow
 
+                gastos.VentasDataGridView.EndEdit() ' Mono's double click left the cell editing: its editor would write its text over the client.
                 For Each fila In gastos.VentasDataGridView.Rows
                     If Val(fila.Cells(3).Selected) = True Then
                         fila.Cells(3).Value = ClienteTextBox.Text

@@ -41,6 +41,7 @@ Partial Public Class Informes
         ' sales together in one run of records, so a year change means that year is finished.
         VentasBindingSource.Sort = "Fecha DESC"
         VentasBindingSource.MoveFirst()
+        On Error Resume Next ' As in the sales and expenses reports: an undated row or no rows at all does not stop the report.
         ' Column 2 is read as the sale date, both here and in the loop. If the grid's columns are
         ' reordered, both reads change.
         VentasDataGridView.CurrentCell = VentasDataGridView.CurrentRow.Cells.Item(2)

@@ -700,7 +700,6 @@ Partial Class gastos
         Me.AxMonthView1.OcxState = CType(resources.GetObject("AxMonthView1.OcxState"), System.Windows.Forms.AxHost.State)
         Me.AxMonthView1.Size = New System.Drawing.Size(164, 154)
         Me.AxMonthView1.TabIndex = 43
-        Me.AxMonthView1.Visible = False
         '
         'ToolStripStatusLabel3
         '
@@ -1883,7 +1882,6 @@ Partial Class gastos
         Me.AxMonthView2.OcxState = CType(resources.GetObject("AxMonthView2.OcxState"), System.Windows.Forms.AxHost.State)
         Me.AxMonthView2.Size = New System.Drawing.Size(164, 154)
         Me.AxMonthView2.TabIndex = 43
-        Me.AxMonthView2.Visible = False
         '
         'VentasDataGridView
         '
