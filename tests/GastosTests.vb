@@ -38,15 +38,19 @@ Public Class GastosTests
         Support.Raise(grid, "CellMouseClick", New DataGridViewCellMouseEventArgs(col, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
     End Sub
 
-    ''' <summary>Double-clicks a cell: MouseDoubleClick at its centre once it is current.</summary>
+    ''' <summary>Double-clicks a cell once it is current: MouseDown (on Mono it starts editing the current cell) and
+    ''' MouseDoubleClick at its centre.</summary>
     Private Shared Sub DoubleClickCell(grid As DataGridView, row As Integer, col As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(col)
         Dim r = grid.GetCellDisplayRectangle(col, row, False)
-        Support.Raise(grid, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
+        Dim args As New MouseEventArgs(MouseButtons.Left, 2, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        Support.Raise(grid, "MouseDown", args)
+        Support.Raise(grid, "MouseDoubleClick", args)
     End Sub
 
-    ''' <summary>Clicks a day in a month view: mouse down and up on that day of its calendar.</summary>
+    ''' <summary>Clicks a day in a month view, which must be shown: mouse down and up on that day of its calendar.</summary>
     Private Shared Sub ClickDay(view As AxMSComCtl2.AxMonthView, day As Date)
+        Assert.True(view.Visible)
         view.Value = day
         Dim calendar = view.Controls.OfType(Of MonthCalendar)().Single()
         For y = 0 To calendar.Height - 1 Step 3
@@ -139,6 +143,7 @@ Public Class GastosTests
     Public Sub J51_RecordASaleWithItsClientSexAndAmount()
         Dim main = Support.Start()
         AddClient("Granja Sol", "Camino 2")
+        AddSale(#1/2/2024#, "Ana", "H", 10D) ' the new sale is a second row
         NoSavedTab()
         Dim g As gastos = Nothing
         Support.OnUi(Sub()
@@ -147,31 +152,31 @@ Public Class GastosTests
                          Assert.Equal(1, g.TabControl1.SelectedIndex)
                          g.ToolStripButton3.PerformClick()
                          Dim grid = g.VentasDataGridView
-                         Assert.Equal(1, grid.RowCount)
-                         ClickCell(grid, 0, 2)
+                         Assert.Equal(2, grid.RowCount)
+                         ClickCell(grid, 1, 2)
                          Assert.True(g.Panel2.Visible)
                          ClickDay(g.AxMonthView2, #5/20/2024#)
-                         DoubleClickCell(grid, 0, 3)
+                         DoubleClickCell(grid, 1, 3)
                          Dim c = CuniCriav1.My.MyProject.Forms.Clientes
                          Assert.Equal("1", c.Controlclientes.Text)
                          c.Button2.PerformClick()
                          Assert.True(c.IsDisposed)
-                         TypeCell(grid, 0, 6, "123")
-                         TypeCell(grid, 0, 8, "150")
+                         TypeCell(grid, 1, 6, "123")
+                         TypeCell(grid, 1, 8, "150")
                          g.ToolStripMenuItem26.PerformClick()
                          g.NombreTextBox.Text = "Copo"
                          g.GastosBindingNavigatorSaveItem.PerformClick()
                      End Sub)
         Dim ds As New AviCDatosDataSet()
-        Assert.Equal(1, New VentasTableAdapter().Fill(ds.Ventas))
-        Dim row = ds.Ventas(0)
+        Assert.Equal(2, New VentasTableAdapter().Fill(ds.Ventas))
+        Dim row = ds.Ventas(1)
         Assert.Equal(#5/20/2024#, row("Fecha"))
         Assert.Equal("Granja Sol", row("Cliente"))
         Assert.Equal("123", row("Año"))
         Assert.Equal(150D, row("Importe"))
         Assert.Equal("M", row("Sexo"))
         Assert.Equal("Copo", row("nombre"))
-        Support.OnUi(Sub() Assert.Equal(1, main.AviCDatosDataSet.Ventas.Count))
+        Support.OnUi(Sub() Assert.Equal(2, main.AviCDatosDataSet.Ventas.Count))
     End Sub
 
     <Fact>

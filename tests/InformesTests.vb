@@ -180,6 +180,8 @@ Public Class InformesTests
                          Assert.Equal({"|No hay registros de ventas|"}, Report(f))
                          f.ToolStripButton8.PerformClick()
                          Assert.Equal({"|No hay registros de gastos|"}, Report(f))
+                         f.ToolStripButton10.PerformClick()
+                         Assert.Equal({"Ventas=0", "Gastos=0", "Diferencia=0"}, Points(f))
                          f.ToolStripButton6.PerformClick()
                          Assert.Empty(Report(f))
                      End Sub)
