@@ -245,12 +245,25 @@ Partial Public Class Form1
     End Sub
 
 
+    ' The rows and cells selected when the right button went down, put back when it comes up.
+    Private filasderecha As DataGridViewRow() = {}
+    Private celdasderecha As DataGridViewCell() = {}
+
     ''' <summary>
     ''' Clicking the grid can change the current row, so the bound pictures are detached first, as
     ''' the navigation buttons do on MouseDown.
     ''' </summary>
     Private Sub PajarosDataGridView_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PajarosDataGridView.MouseDown
         Try
+            ' Mono's grid opens only its own menu, never a column's, and a right click selects the cell under
+            ' it and may open it for editing (Windows does neither): the click takes its column's menu, and
+            ' the selection is kept for MouseUp to put back.
+            If e.Button = MouseButtons.Right Then
+                Dim celda As DataGridView.HitTestInfo = PajarosDataGridView.HitTest(e.X, e.Y)
+                PajarosDataGridView.ContextMenuStrip = If(celda.Type = DataGridViewHitTestType.Cell, If(PajarosDataGridView.Columns(celda.ColumnIndex).ContextMenuStrip, RegistroContext), RegistroContext)
+                filasderecha = PajarosDataGridView.SelectedRows.Cast(Of DataGridViewRow)().ToArray()
+                celdasderecha = PajarosDataGridView.SelectedCells.Cast(Of DataGridViewCell)().ToArray()
+            End If
             If TabControl2.SelectedIndex = "5" Then
                 ' An empty TextBox23 becomes "0" before anything else runs, even in folder mode.
                 If TextBox23.Text.ToString = "" Then TextBox23.Text = 0

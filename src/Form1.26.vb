@@ -756,9 +756,16 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Releasing the mouse on the grid is the second half of a click that may have moved the row:
-    ''' the photo comes back as after a navigation button.
+    ''' the photo comes back as after a navigation button. After a right click the cell edit Mono opened
+    ''' is closed and the selection it changed is put back, for the menu that opens.
     ''' </summary>
     Private Sub PajarosDataGridView_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PajarosDataGridView.MouseUp
+        If e.Button = MouseButtons.Right Then
+            PajarosDataGridView.EndEdit()
+            PajarosDataGridView.ClearSelection()
+            For Each fila As DataGridViewRow In filasderecha : fila.Selected = True : Next
+            For Each celda As DataGridViewCell In celdasderecha : celda.Selected = True : Next
+        End If
         ToolStripButton10_MouseUp(sender, e)
     End Sub
 

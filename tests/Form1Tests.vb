@@ -106,11 +106,21 @@ Public Class Form1Tests
         Assert.Empty(Birds())
     End Sub
 
+    ''' <summary>Clicks a cell of the register with the given button (the right one opens a menu).</summary>
+    Private Shared Sub ClickCell(grid As DataGridView, col As Integer, row As Integer, button As MouseButtons)
+        Dim cell = grid.GetCellDisplayRectangle(col, row, False)
+        Dim args As New MouseEventArgs(button, 1, cell.X + 5, cell.Y + 5, 0)
+        Support.Raise(grid, "MouseDown", args)
+        Support.Raise(grid, "MouseUp", args)
+    End Sub
+
     <Fact>
     Public Sub J4_SetTheSexOfTheSelectedBirds()
         Dim main = Support.Start(Sub() Seed("A/M", "B/H", "C/M"))
         Support.OnUi(Sub()
                          SelectCells(main.PajarosDataGridView, 5, 0, 2)
+                         ClickCell(main.PajarosDataGridView, 5, 2, MouseButtons.Right)
+                         Assert.Same(main.SexarContext, main.PajarosDataGridView.ContextMenuStrip)
                          main.ToolStripMenuItem13.PerformClick()
                          main.PajarosBindingSource.Position = 1
                          main.ActiveControl = main.SexoTextBox
@@ -124,6 +134,8 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("A/M", "B/H"))
         Support.OnUi(Sub()
                          SelectCells(main.PajarosDataGridView, 7, 0)
+                         ClickCell(main.PajarosDataGridView, 7, 0, MouseButtons.Right)
+                         Assert.Same(main.estado, main.PajarosDataGridView.ContextMenuStrip)
                          main.CompradoToolStripMenuItem.PerformClick()
                          SelectCells(main.PajarosDataGridView, 7, 1)
                          main.ToolStripTextBox6.Text = "Nacido en casa"
