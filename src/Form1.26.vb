@@ -786,6 +786,14 @@ Partial Public Class Form1
 
     End Sub
 
+    ''' <summary>
+    ''' Mono's text box opens its own Undo/Cut/Paste menu ahead of the box's ContextMenuStrip; dropping it
+    ''' before the right click ends lets the box's menu open, as on Windows.
+    ''' </summary>
+    Private Sub SexoTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SexoTextBox.MouseDown, PlumajeTextBox.MouseDown, FisicoTextBox.MouseDown, HabitoTextBox.MouseDown, AlimentacionTextBox.MouseDown, TratamientoTextBox.MouseDown, Texmpadre.MouseDown, Texmadre.MouseDown, Campo3TextBox.MouseDown, FCriadorTextBox.MouseDown, FMadre2Otro100TextBox.MouseDown, FPadre2Otro100TextBox.MouseDown, CantoTextBox.MouseDown, TextBox42.MouseDown
+        CType(sender, TextBox).ContextMenu = Nothing
+    End Sub
+
     Private Sub Button12_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Button12.Layout
 
     End Sub

@@ -274,6 +274,8 @@ Public Class Form1HandlersTests
         Support.OnUi(Sub()
                          main.FisicoTextBox.Text = "Negro"
                          Support.Raise(main.FisicoTextBox, "MouseDown", New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
+                         ' Mono's own edit menu (kept in Control.context_menu) would open ahead of MenuGenetica.
+                         Assert.Null(GetType(Control).GetField("context_menu", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(main.FisicoTextBox))
                          main.CopiarToolStripMenuItem.PerformClick()
                          Support.Raise(main.HabitoTextBox, "MouseDown", New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
                          main.PegarToolStripMenuItem.PerformClick()
