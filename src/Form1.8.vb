@@ -90,7 +90,6 @@ Partial Public Class Form1
         TabControl1.SelectedIndex = 2
         TabControl1.SelectedIndex = 1
         TabControl1.SelectedIndex = 0
-        TabPage14.Show()
         If ToolStripestaña.Checked = True Then
             ' The saved page is restored only when ToolStripestaña is checked. An index beyond the
             ' page count throws.

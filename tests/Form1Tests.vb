@@ -423,6 +423,8 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("Copo/M"))
         Dim chosen As String = Nothing
         Support.OnUi(Sub()
+                         main.TabControl2.SelectedTab = main.TabPage17
+                         Assert.False(main.TabPage14.Visible)
                          main.TabControl2.SelectedTab = main.TabPage14
                          main.Button41.PerformClick()
                          Dim picker = CuniCriav1.My.MyProject.Forms.genotipos
