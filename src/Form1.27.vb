@@ -60,7 +60,7 @@ Partial Public Class Form1
                 Dim version As DataRowVersion = If(row.Row.HasVersion(DataRowVersion.Original), DataRowVersion.Original, DataRowVersion.Default)
                 Dim changed As New List(Of Binding)
                 For Each b As Binding In CurrencyManager.Bindings
-                    Dim shown As Object = System.ComponentModel.TypeDescriptor.GetProperties(b.Control)(b.PropertyName).GetValue(b.Control)
+                    Dim shown As Object = System.ComponentModel.TypeDescriptor.GetProperties(b.Control).Find(b.PropertyName, True).GetValue(b.Control)
                     If Not (TypeOf shown Is String AndAlso CStr(shown) = Convert.ToString(row.Row(b.BindingMemberInfo.BindingField, version))) Then changed.Add(b)
                 Next
                 For Each b As Binding In changed

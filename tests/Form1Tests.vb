@@ -310,17 +310,19 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub J10_InsertACompressedHalfSizePhotoIntoTheDatabase()
-        Dim main = Support.Start(Sub() Seed("Ana/H"))
+        Dim main = Support.Start(Sub() Seed("Ana/H", "Bea/H"))
         Dim file = PhotoFile()
         Support.OnUi(Sub()
                          main.Laágenesdatos.PerformClick()
                          main.TabControl2.SelectedTab = main.TabPage16
+                         ' Bea clicked in the grid: the photo is bound again as after a navigation.
+                         ClickCell(main.PajarosDataGridView, 2, 1, MouseButtons.Left)
                          Support.Answer(Support.PickFile(file))
                          main.Button20.PerformClick()
                          WaitForPhoto(main, New Size(100, 50))
                          Support.Raise(main.PictureBox16, "Click")
                      End Sub)
-        Using stored = Image.FromStream(New MemoryStream(Birds().Single().Foto))
+        Using stored = Image.FromStream(New MemoryStream(Birds().Single(Function(r) r.Pajaro = "Bea").Foto))
             Assert.Equal(New Size(100, 50), stored.Size)
         End Using
     End Sub
