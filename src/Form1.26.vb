@@ -756,9 +756,16 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Releasing the mouse on the grid is the second half of a click that may have moved the row:
-    ''' the photo comes back as after a navigation button.
+    ''' the photo comes back as after a navigation button. After a right click the cell edit Mono opened
+    ''' is closed and the selection it changed is put back, for the menu that opens.
     ''' </summary>
     Private Sub PajarosDataGridView_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PajarosDataGridView.MouseUp
+        If e.Button = MouseButtons.Right Then
+            PajarosDataGridView.EndEdit()
+            PajarosDataGridView.ClearSelection()
+            For Each fila As DataGridViewRow In filasderecha : fila.Selected = True : Next
+            For Each celda As DataGridViewCell In celdasderecha : celda.Selected = True : Next
+        End If
         ToolStripButton10_MouseUp(sender, e)
     End Sub
 
@@ -777,6 +784,14 @@ Partial Public Class Form1
 
     Private Sub EstadoTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles EstadoTextBox.MouseDown
 
+    End Sub
+
+    ''' <summary>
+    ''' Mono's text box opens its own Undo/Cut/Paste menu ahead of the box's ContextMenuStrip; dropping it
+    ''' before the right click ends lets the box's menu open, as on Windows.
+    ''' </summary>
+    Private Sub SexoTextBox_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles SexoTextBox.MouseDown, PlumajeTextBox.MouseDown, FisicoTextBox.MouseDown, HabitoTextBox.MouseDown, AlimentacionTextBox.MouseDown, TratamientoTextBox.MouseDown, Texmpadre.MouseDown, Texmadre.MouseDown, Campo3TextBox.MouseDown, FCriadorTextBox.MouseDown, FMadre2Otro100TextBox.MouseDown, FPadre2Otro100TextBox.MouseDown, CantoTextBox.MouseDown, TextBox42.MouseDown
+        CType(sender, TextBox).ContextMenu = Nothing
     End Sub
 
     Private Sub Button12_Layout(ByVal sender As Object, ByVal e As System.Windows.Forms.LayoutEventArgs) Handles Button12.Layout

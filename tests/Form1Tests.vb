@@ -106,11 +106,21 @@ Public Class Form1Tests
         Assert.Empty(Birds())
     End Sub
 
+    ''' <summary>Clicks a cell of the register with the given button (the right one opens a menu).</summary>
+    Private Shared Sub ClickCell(grid As DataGridView, col As Integer, row As Integer, button As MouseButtons)
+        Dim cell = grid.GetCellDisplayRectangle(col, row, False)
+        Dim args As New MouseEventArgs(button, 1, cell.X + 5, cell.Y + 5, 0)
+        Support.Raise(grid, "MouseDown", args)
+        Support.Raise(grid, "MouseUp", args)
+    End Sub
+
     <Fact>
     Public Sub J4_SetTheSexOfTheSelectedBirds()
         Dim main = Support.Start(Sub() Seed("A/M", "B/H", "C/M"))
         Support.OnUi(Sub()
                          SelectCells(main.PajarosDataGridView, 5, 0, 2)
+                         ClickCell(main.PajarosDataGridView, 5, 2, MouseButtons.Right)
+                         Assert.Same(main.SexarContext, main.PajarosDataGridView.ContextMenuStrip)
                          main.ToolStripMenuItem13.PerformClick()
                          main.PajarosBindingSource.Position = 1
                          main.ActiveControl = main.SexoTextBox
@@ -124,6 +134,8 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("A/M", "B/H"))
         Support.OnUi(Sub()
                          SelectCells(main.PajarosDataGridView, 7, 0)
+                         ClickCell(main.PajarosDataGridView, 7, 0, MouseButtons.Right)
+                         Assert.Same(main.estado, main.PajarosDataGridView.ContextMenuStrip)
                          main.CompradoToolStripMenuItem.PerformClick()
                          SelectCells(main.PajarosDataGridView, 7, 1)
                          main.ToolStripTextBox6.Text = "Nacido en casa"
@@ -298,17 +310,19 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub J10_InsertACompressedHalfSizePhotoIntoTheDatabase()
-        Dim main = Support.Start(Sub() Seed("Ana/H"))
+        Dim main = Support.Start(Sub() Seed("Ana/H", "Bea/H"))
         Dim file = PhotoFile()
         Support.OnUi(Sub()
                          main.Laágenesdatos.PerformClick()
                          main.TabControl2.SelectedTab = main.TabPage16
+                         ' Bea clicked in the grid: the photo is bound again as after a navigation.
+                         ClickCell(main.PajarosDataGridView, 2, 1, MouseButtons.Left)
                          Support.Answer(Support.PickFile(file))
                          main.Button20.PerformClick()
                          WaitForPhoto(main, New Size(100, 50))
                          Support.Raise(main.PictureBox16, "Click")
                      End Sub)
-        Using stored = Image.FromStream(New MemoryStream(Birds().Single().Foto))
+        Using stored = Image.FromStream(New MemoryStream(Birds().Single(Function(r) r.Pajaro = "Bea").Foto))
             Assert.Equal(New Size(100, 50), stored.Size)
         End Using
     End Sub
@@ -411,6 +425,8 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("Copo/M"))
         Dim chosen As String = Nothing
         Support.OnUi(Sub()
+                         main.TabControl2.SelectedTab = main.TabPage17
+                         Assert.False(main.TabPage14.Visible)
                          main.TabControl2.SelectedTab = main.TabPage14
                          main.Button41.PerformClick()
                          Dim picker = CuniCriav1.My.MyProject.Forms.genotipos
