@@ -430,6 +430,7 @@ Public Class ParejasTests
                          Teclear(p.TextBox20, "7x")
                          Assert.Equal("Vigente", p.Label40.Text)
                          p.Button56.PerformClick()
+                         p.TabControl2.SelectedIndex = 0 ' the window reopens on the tab it closed on (and so do the next tests')
                          p.Close()
                          CuniCriav1.My.MyProject.Forms.Form1.ToolStripMenuItem48.PerformClick()
                          p = CuniCriav1.My.MyProject.Forms.parejas
