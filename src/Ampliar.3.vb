@@ -97,6 +97,7 @@ Partial Public Class Ampliar
         If SetupThePrinting() Then
             Dim MyPrintPreviewDialog As New PrintPreviewDialog
             MyPrintPreviewDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New Printing.StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = parejas.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"

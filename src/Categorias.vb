@@ -260,6 +260,7 @@ Public Class Categorias
             CategoriasDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.White
             Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog
             MyPrintPreviewDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
 
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
 

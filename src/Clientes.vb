@@ -95,6 +95,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             ' Set a Document property to the PrintPreviewDialog object
 
             MyPrintPreviewDialog.Document = Me.PrintDocument1
+            Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = Form1.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"

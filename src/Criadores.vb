@@ -160,6 +160,7 @@ testerror:
             Dim MyPrintPreviewDialog As PrintPreviewDialog
             MyPrintPreviewDialog = New PrintPreviewDialog()
             MyPrintPreviewDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = Form1.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"
@@ -519,6 +520,7 @@ testerror:
             Dim MyPrintPreviewDialog As PrintPreviewDialog
             MyPrintPreviewDialog = New PrintPreviewDialog()
             MyPrintPreviewDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = Form1.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"

@@ -78,6 +78,7 @@ Partial Public Class Form1
             If SetupThePrinting() Then
                 Dim PrintPreviewDialog1 As New PrintPreviewDialog
                 PrintPreviewDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
                 PrintPreviewDialog1.Icon = Me.Icon
                 PrintPreviewDialog1.Text = "CuniCria, vista preliminar"

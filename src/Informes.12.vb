@@ -206,6 +206,7 @@ L0:
             Dim MyPrintPreviewDialog As PrintPreviewDialog = New PrintPreviewDialog()
 
             MyPrintPreviewDialog.Document = PrintDocument1
+            PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = Form1.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"

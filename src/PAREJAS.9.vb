@@ -421,6 +421,7 @@ Partial Public Class parejas
             If (SetupThePrinting()) Then
                 Dim PPV As PrintPreviewDialog = New PrintPreviewDialog()
                 PPV.Document = PrintDocument1
+                PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 PPV.WindowState = FormWindowState.Maximized  'Abrir el formulario de impresión maximizado, para poder ver bien
                 PPV.Icon = Form1.Icon
                 PPV.Text = "CuniCria, vista preliminar"
@@ -454,6 +455,7 @@ Partial Public Class parejas
             If (SetupThePrinting()) Then
                 Dim PPV As PrintPreviewDialog = New PrintPreviewDialog()
                 PPV.Document = PrintDocument1
+                PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 PPV.WindowState = FormWindowState.Maximized  'Abrir el formulario de impresión maximizado, para poder ver bien
                 PPV.Icon = Form1.Icon
                 PPV.Text = "CuniCria, vista preliminar"

@@ -213,6 +213,7 @@ Partial Public Class gastos
             If SetupThePrinting() Then
                 Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
                 objPPV.Document = Me.PrintDocument1
+                Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
                 objPPV.Icon = parejas.Icon
                 objPPV.Text = "CuniCria, vista preliminar"
@@ -251,6 +252,7 @@ Partial Public Class gastos
             If SetupThePrinting() Then
                 Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
                 objPPV.Document = Me.PrintDocument1
+                Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
                 objPPV.Icon = parejas.Icon
                 objPPV.Text = "CuniCria, vista preliminar"

@@ -361,6 +361,7 @@ Partial Public Class parejas
 
                 Dim printPreviewDialog1 As New PrintPreviewDialog
                 printPreviewDialog1.Document = PrintDocument1
+                PrintDocument1.PrintController = New Printing.StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
 
 
                 printPreviewDialog1.WindowState = FormWindowState.Maximized

@@ -68,6 +68,7 @@ Partial Public Class parejas
             If SetupThePrinting() = True Then
                 Dim printpreview As New PrintPreviewDialog()
                 printpreview.Document = PrintDocument1
+                PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 printpreview.WindowState = FormWindowState.Maximized
                 printpreview.Icon = Form1.Icon
                 printpreview.Text = "CuniCria, vista preliminar"

@@ -224,10 +224,10 @@ Public Class Form1Tests
         Support.OnUi(Sub() Assert.False(main.PegarEnLaSelecciónToolStripMenuItem.Enabled))
     End Sub
 
-    ''' <summary>Works a print preview dialog: renders the pages of the document it shows, then closes it.</summary>
+    ''' <summary>Works a print preview dialog: takes the pages it shows, then closes it.</summary>
     Private Shared Function Preview(pages As List(Of Image)) As Action(Of Form)
         Return Sub(f As Form)
-                   If TypeOf f Is PrintPreviewDialog Then pages.AddRange(Support.PrintPages(CType(f, PrintPreviewDialog).Document))
+                   If TypeOf f Is PrintPreviewDialog Then pages.AddRange(Support.PreviewPages(CType(f, PrintPreviewDialog)))
                    f.Close()
                End Sub
     End Function
@@ -247,10 +247,12 @@ Public Class Form1Tests
                                                                End Sub, Action(Of Form)))
                          main.ToolStripButton31.PerformClick()
                          Assert.True(main.PajarosDataGridView.Columns(1).Visible)
+                         Support.Answer(DialogResult.OK, Preview(pages))
+                         main.ImprimirTodoElRegistroDAvesToolStripMenuItem.PerformClick()
                          main.TodolStripMenuItem.PerformClick()
                      End Sub)
         Assert.False(cageShown)
-        Assert.Single(pages)
+        Assert.Equal(2, pages.Count)
         Assert.Equal("Mis conejos", GetSetting("MyApp", "FormSettings", "tituloimprimex"))
         Assert.Equal("True", GetSetting("MyApp", "FormSettings", "opcionjaulax"))
     End Sub

@@ -167,6 +167,13 @@ Public Module Support
         Return preview.GetPreviewPageInfo().Select(Function(p) p.Image).ToList()
     End Function
 
+    ''' <summary>The pages a print preview dialog shows: those its own preview control made when it was painted (none
+    ''' before that). Copies, as the control drops its pages when the dialog closes.</summary>
+    Public Function PreviewPages(dialog As PrintPreviewDialog) As List(Of Image)
+        Dim infos = CType(Field(dialog.PrintPreviewControl, "page_infos").GetValue(dialog.PrintPreviewControl), Printing.PreviewPageInfo())
+        Return If(infos, {}).Select(Function(p) CType(New Bitmap(p.Image), Image)).ToList()
+    End Function
+
     ''' <summary>Works Mono's file dialog: waits until it has listed its folder, stops its thumbnail maker (it deadlocks
     ''' with the Open/Save click while it makes the pictures of a folder with images), types the file name and
     ''' presses Open (or Save).</summary>
