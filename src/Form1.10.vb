@@ -150,8 +150,8 @@ Partial Public Class Form1
         ' control as it is.
         TextBox33.Text = GetSetting("MyApp", "FormSettings", "etiqetatitulox", TextBox33.Text)
 
-        CheckBox4.Checked = GetSetting("MyApp", "FormSettings", "tituloamostrarx", CheckBox1.Checked)
-        CheckBox1.Checked = GetSetting("MyApp", "FormSettings", "imprnombreaviariox", CheckBox4.Checked)
+        CheckBox4.Checked = GetSetting("MyApp", "FormSettings", "tituloamostrarx", CheckBox4.Checked)
+        CheckBox1.Checked = GetSetting("MyApp", "FormSettings", "imprnombreaviariox", CheckBox1.Checked)
         CheckBox3.Checked = GetSetting("MyApp", "FormSettings", "imprincluirdatocriadorx", CheckBox3.Checked)
         CheckBox5.Checked = GetSetting("MyApp", "FormSettings", "impincluiimagex", CheckBox5.Checked)
         CheckBox6.Checked = GetSetting("MyApp", "FormSettings", "impmarcapapelx", CheckBox6.Checked)

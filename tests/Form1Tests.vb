@@ -394,6 +394,7 @@ Public Class Form1Tests
                          main.TabControl2.SelectedTab = main.TabPage20
                          main.TextBox33.Text = "Ficha de cría"
                          main.CheckBox4.Checked = True
+                         Support.Raise(main.TabPage20, "Enter") ' the page entered again reloads its options
                          main.Button26.PerformClick()
                          Support.Answer(Preview(pages))
                          main.Button29.PerformClick()
