@@ -4,8 +4,8 @@ Partial Public Class Form1
 
     'definir variables
     ''' <summary>
-    ''' Recalculates only when the tax box changes; editing the price or the selection alone does
-    ''' not refresh the totals.
+    ''' Recalculates when the tax or the price box changes and when a sale is registered
+    ''' (Button22); a change of the selection alone does not refresh the totals shown.
     ''' </summary>
     Private Sub TextBox23_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox23.TextChanged
         'total ventas por aves total iva y total precio ave
@@ -67,7 +67,7 @@ Partial Public Class Form1
         SaveSetting("MyApp", "FormSettings", "ventaclientex", TextBox26.Text)
         SaveSetting("MyApp", "FormSettings", "ventavalorx", TextBox24.Text)
         SaveSetting("MyApp", "FormSettings", "ventaimpuestox", TextBox23.Text)
-        SaveSetting("MyApp", "FormSettings", "concetprecibox", TextBox26.Text)
+        SaveSetting("MyApp", "FormSettings", "concetprecibox", TextBox27.Text)
         ' Settings are written before the sound, so a missing or unplayable wav file cannot stop
         ' the save.
         If ActivaSonido.Checked = True Then

@@ -82,6 +82,9 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
+            ' The count and prices are taken again from the rows selected now, not left from the
+            ' last price or tax change.
+            TextBox23_TextChanged(sender, e)
             'Separar importe
 
             If CheckBox19.Checked = True Then
@@ -103,10 +106,9 @@ Partial Public Class Form1
             End If
 
             Cursor = Cursors.WaitCursor
-            ' This count is what ends the walk early. Text that is not a whole number throws here
-            ' and lands in the Catch before anything is written. A count lower than the real
-            ' selection leaves later marked rows without a sale record. A count higher than the
-            ' real selection just lets the walk run to the end.
+            ' This count (refreshed from the selection above) is what ends the walk early. Text
+            ' that is not a whole number throws here and lands in the Catch before anything is
+            ' written. A count higher than the real selection just lets the walk run to the end.
             seleccionados = Me.TextBox9.Text
             i = 0
             'Seleccionar los que vamos a borrar

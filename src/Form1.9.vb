@@ -78,7 +78,7 @@ Partial Public Class Form1
             TextBox26.Text = GetSetting("MyApp", "FormSettings", "ventaclientex", TextBox26.Text)
             TextBox24.Text = GetSetting("MyApp", "FormSettings", "ventavalorx", TextBox24.Text)
             TextBox23.Text = GetSetting("MyApp", "FormSettings", "ventaimpuestox", TextBox23.Text)
-            TextBox26.Text = GetSetting("MyApp", "FormSettings", "concetprecibox", TextBox26.Text)
+            TextBox27.Text = GetSetting("MyApp", "FormSettings", "concetprecibox", TextBox27.Text)
 
         End If
         If TabControl2.SelectedIndex = "2" Then

@@ -438,11 +438,18 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("Ana/H", "Beto/M", "Bruno/M"))
         Support.OnUi(Sub()
                          main.TabControl2.SelectedTab = main.TabPage19
-                         SelectRows(main.PajarosDataGridView, 0, 2)
+                         SelectRows(main.PajarosDataGridView, 0)
                          main.TextBox26.Text = "Granja Sol"
+                         main.TextBox27.Text = "Gazapos"
                          main.TextBox24.Text = "10"
                          main.TextBox23.Text = "21"
-                         Assert.Equal("2", main.TextBox9.Text)
+                         Assert.Equal("1", main.TextBox9.Text)
+                         main.Button3.PerformClick()
+                         main.TextBox27.Text = ""
+                         main.TabControl2.SelectedTab = main.TabPage20
+                         main.TabControl2.SelectedTab = main.TabPage19
+                         Assert.Equal({"Granja Sol", "Gazapos"}, {main.TextBox26.Text, main.TextBox27.Text})
+                         SelectRows(main.PajarosDataGridView, 0, 2)
                          main.CheckBox2.Checked = True
                          Support.Answer(DialogResult.Yes)
                          main.Button22.PerformClick()
