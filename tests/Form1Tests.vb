@@ -476,6 +476,7 @@ Public Class Form1Tests
                          main.TextBox26.Text = "Granja Sol"
                          main.TextBox24.Text = "10"
                          main.TextBox23.Text = "21"
+                         main.CheckBox6.Checked = True
                          Support.Answer(Preview(pages))
                          main.Button15.PerformClick()
                      End Sub)
