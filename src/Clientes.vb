@@ -485,13 +485,14 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
                 Me.Close()
 
             End If
-            ' Mode "4" copies name, address, locality, province, NIF, correo and web into Form1.
-            ' Telephone and Criador are not copied.
+            ' Mode "4" copies name, address, locality, province, telephone, NIF, correo and web
+            ' into Form1. Criador is not copied.
             If Controlclientes.Text = "4" Then
                 Form1.TextBox31.Text = ClienteTextBox.Text
                 Form1.TextBox32.Text = DireccionTextBox.Text
                 Form1.TextBox34.Text = MunicipioTextBox.Text
                 Form1.TextBox35.Text = LocalidadTextBox.Text
+                Form1.TextBox37.Text = TelefonoTextBox.Text
                 Form1.TextBox38.Text = NifTextBox.Text
                 Form1.TextBox39.Text = Dato100TextBox.Text
                 Form1.TextBox40.Text = Dato200TextBox.Text

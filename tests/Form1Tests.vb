@@ -490,7 +490,7 @@ Public Class Form1Tests
                                      Seed("Copo/M")
                                      Dim ds As New AviCDatosDataSet()
                                      Dim r = ds.Cientes.NewCientesRow()
-                                     r("Cliente") = "Granja Sol" : r("Direccion") = "Camino 2" : r("Localidad") = "Soria"
+                                     r("Cliente") = "Granja Sol" : r("Direccion") = "Camino 2" : r("Localidad") = "Soria" : r("Telefono") = "975111222"
                                      ds.Cientes.AddCientesRow(r)
                                      Call New CientesTableAdapter().Update(ds.Cientes)
                                  End Sub)
@@ -500,7 +500,7 @@ Public Class Form1Tests
                          Dim picker = CuniCriav1.My.MyProject.Forms.Clientes
                          picker.ToolStripButton9.PerformClick()
                          Assert.True(picker.IsDisposed)
-                         Assert.Equal({"Granja Sol", "Camino 2", "Soria"}, {main.TextBox31.Text, main.TextBox32.Text, main.TextBox35.Text})
+                         Assert.Equal({"Granja Sol", "Camino 2", "Soria", "975111222"}, {main.TextBox31.Text, main.TextBox32.Text, main.TextBox35.Text, main.TextBox37.Text})
                          main.ToolStripButton19.PerformClick()
                          main.ToolStripButton20.PerformClick()
                          Assert.Equal("", main.TextBox31.Text)
