@@ -300,9 +300,9 @@ Partial Public Class Form1
         Me.ppd5.Icon = Me.Icon
         Me.ppd5.Text = "CuniCria"
         Me.pDoc5.PrinterSettings.Copies = 1
-        ' Landscape is set on the document defaults before the preview opens, so every page
-        ' renders in landscape.
-        Me.pDoc5.DefaultPageSettings.Landscape = True
+        ' The paper is turned landscape on the document defaults before the preview opens, so
+        ' every page renders in landscape.
+        Apaisar(Me.pDoc5)
         Me.ppd5.ShowDialog()
     End Sub
 End Class

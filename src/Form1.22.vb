@@ -228,10 +228,21 @@ Partial Public Class Form1
         pDoc6.PrinterSettings.Copies = 1
         ' The two panels end at x = 600 + 550 = 1150, in hundredths of an inch, which only fits
         ' across a landscape page.
-        pDoc6.DefaultPageSettings.Landscape = True          'para imprimir en horizontal
+        Apaisar(pDoc6)          'para imprimir en horizontal
         ppd6.ShowDialog()
 
 
+    End Sub
+
+    ''' <summary>
+    ''' Turns the document's paper to landscape (Width over Height) instead of setting Landscape:
+    ''' Mono's preview draws a page on the paper's own width and height whatever Landscape says,
+    ''' which cut the right half of a landscape page off. A paper already turned is left as it is.
+    ''' </summary>
+    Private Sub Apaisar(ByVal doc As Drawing.Printing.PrintDocument)
+        With doc.DefaultPageSettings.PaperSize
+            If .Width < .Height Then doc.DefaultPageSettings.PaperSize = New Drawing.Printing.PaperSize(.PaperName, .Height, .Width)
+        End With
     End Sub
 
     ''' <summary>
@@ -503,7 +514,7 @@ Partial Public Class Form1
         ppd7.Icon = Me.Icon
         ppd7.Text = "CuniCria DRAVAFEN"
         pDoc7.PrinterSettings.Copies = 1
-        pDoc7.DefaultPageSettings.Landscape = True          'para imprimir en horizontal
+        Apaisar(pDoc7)          'para imprimir en horizontal
         ppd7.ShowDialog()
 
 

@@ -369,21 +369,16 @@ Public Class Form1Tests
                                      SetField("Copo", "FMadre", "Luna")
                                  End Sub)
         Dim three As New List(Of Image), five As New List(Of Image)
-        Dim landscape As Boolean
         Support.OnUi(Sub()
                          main.TabControl2.SelectedTab = main.TabPage4
                          Support.Answer(Preview(three))
                          main.Button21.PerformClick()
-                         Support.Answer(CType(Sub(f As Form)
-                                                  landscape = CType(f, PrintPreviewDialog).Document.DefaultPageSettings.Landscape
-                                                  Preview(five)(f)
-                                              End Sub, Action(Of Form)))
+                         Support.Answer(Preview(five))
                          main.Button1.PerformClick()
                      End Sub)
         Assert.Empty(Support.Messages)
         Assert.Single(three)
-        Assert.Single(five)
-        Assert.True(landscape)
+        Assert.True(five.Single().Width > five.Single().Height)
     End Sub
 
     <Fact>
@@ -568,8 +563,8 @@ Public Class Form1Tests
                          Assert.Null(main.TabPage6.Parent)
                      End Sub)
         Assert.Empty(Support.Messages)
-        Assert.Single(front)
-        Assert.Single(identification)
+        Assert.True(front.Single().Width > front.Single().Height)
+        Assert.True(identification.Single().Width > identification.Single().Height)
     End Sub
 
     <Fact>
