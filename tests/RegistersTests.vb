@@ -120,22 +120,24 @@ Public Class RegistersTests
     <Fact>
     Public Sub J29_PrintTheRegisterFromTheLargeWindow()
         Dim main = Support.Start(Sub() Birds({"Afijo Sur", "A1", "Luna", "ES-1", "H", "Rex"}, {"Afijo Norte", "B2", "Sol", "ES-2", "M", "Belier"}))
-        Dim pages As List(Of Image) = Nothing
+        Dim pages As New List(Of Image)
         Dim costShown As Boolean = True
         Support.OnUi(Sub()
                          main.ToolStripButton33.PerformClick()
                          Dim a = Forms.Ampliar
                          main.CostoToolStripMenuItem1.Checked = False
-                         Support.Answer(ClickIn("OK"), CType(Sub(preview As Form)
-                                                                 costShown = a.PajarosDataGridView.Columns(8).Visible
-                                                                 pages = Support.PrintPages(a.PrintDocument1)
-                                                                 preview.Close()
-                                                             End Sub, Action(Of Form)))
+                         Dim preview = CType(Sub(f As Form)
+                                                 costShown = a.PajarosDataGridView.Columns(8).Visible
+                                                 pages.AddRange(Support.PreviewPages(CType(f, PrintPreviewDialog)))
+                                                 f.Close()
+                                             End Sub, Action(Of Form))
+                         Support.Answer(ClickIn("OK"), preview, ClickIn("OK"), preview)
+                         a.ToolStripButton4.PerformClick()
                          a.ToolStripButton4.PerformClick()
                          Assert.True(a.PajarosDataGridView.Columns(8).Visible)
                      End Sub)
         Assert.False(costShown)
-        Assert.Equal(1, pages.Count)
+        Assert.Equal(2, pages.Count)
     End Sub
 
     <Fact>
