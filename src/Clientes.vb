@@ -95,6 +95,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             ' Set a Document property to the PrintPreviewDialog object
 
             MyPrintPreviewDialog.Document = Me.PrintDocument1
+            Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
             MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
             MyPrintPreviewDialog.Icon = Form1.Icon
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"
@@ -486,13 +487,14 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
                 Me.Close()
 
             End If
-            ' Mode "4" copies name, address, locality, province, NIF, correo and web into Form1.
-            ' Telephone and Criador are not copied.
+            ' Mode "4" copies name, address, locality, province, telephone, NIF, correo and web
+            ' into Form1. Criador is not copied.
             If Controlclientes.Text = "4" Then
                 Form1.TextBox31.Text = ClienteTextBox.Text
                 Form1.TextBox32.Text = DireccionTextBox.Text
                 Form1.TextBox34.Text = MunicipioTextBox.Text
                 Form1.TextBox35.Text = LocalidadTextBox.Text
+                Form1.TextBox37.Text = TelefonoTextBox.Text
                 Form1.TextBox38.Text = NifTextBox.Text
                 Form1.TextBox39.Text = Dato100TextBox.Text
                 Form1.TextBox40.Text = Dato200TextBox.Text

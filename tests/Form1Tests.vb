@@ -236,10 +236,10 @@ Public Class Form1Tests
         Support.OnUi(Sub() Assert.False(main.PegarEnLaSelecciónToolStripMenuItem.Enabled))
     End Sub
 
-    ''' <summary>Works a print preview dialog: renders the pages of the document it shows, then closes it.</summary>
+    ''' <summary>Works a print preview dialog: takes the pages it shows, then closes it.</summary>
     Private Shared Function Preview(pages As List(Of Image)) As Action(Of Form)
         Return Sub(f As Form)
-                   If TypeOf f Is PrintPreviewDialog Then pages.AddRange(Support.PrintPages(CType(f, PrintPreviewDialog).Document))
+                   If TypeOf f Is PrintPreviewDialog Then pages.AddRange(Support.PreviewPages(CType(f, PrintPreviewDialog)))
                    f.Close()
                End Sub
     End Function
@@ -259,10 +259,12 @@ Public Class Form1Tests
                                                                End Sub, Action(Of Form)))
                          main.ToolStripButton31.PerformClick()
                          Assert.True(main.PajarosDataGridView.Columns(1).Visible)
+                         Support.Answer(DialogResult.OK, Preview(pages))
+                         main.ImprimirTodoElRegistroDAvesToolStripMenuItem.PerformClick()
                          main.TodolStripMenuItem.PerformClick()
                      End Sub)
         Assert.False(cageShown)
-        Assert.Single(pages)
+        Assert.Equal(2, pages.Count)
         Assert.Equal("Mis conejos", GetSetting("MyApp", "FormSettings", "tituloimprimex"))
         Assert.Equal("True", GetSetting("MyApp", "FormSettings", "opcionjaulax"))
     End Sub
@@ -381,21 +383,16 @@ Public Class Form1Tests
                                      SetField("Copo", "FMadre", "Luna")
                                  End Sub)
         Dim three As New List(Of Image), five As New List(Of Image)
-        Dim landscape As Boolean
         Support.OnUi(Sub()
                          main.TabControl2.SelectedTab = main.TabPage4
                          Support.Answer(Preview(three))
                          main.Button21.PerformClick()
-                         Support.Answer(CType(Sub(f As Form)
-                                                  landscape = CType(f, PrintPreviewDialog).Document.DefaultPageSettings.Landscape
-                                                  Preview(five)(f)
-                                              End Sub, Action(Of Form)))
+                         Support.Answer(Preview(five))
                          main.Button1.PerformClick()
                      End Sub)
         Assert.Empty(Support.Messages)
         Assert.Single(three)
-        Assert.Single(five)
-        Assert.True(landscape)
+        Assert.True(five.Single().Width > five.Single().Height)
     End Sub
 
     <Fact>
@@ -406,6 +403,7 @@ Public Class Form1Tests
                          main.TabControl2.SelectedTab = main.TabPage20
                          main.TextBox33.Text = "Ficha de cría"
                          main.CheckBox4.Checked = True
+                         Support.Raise(main.TabPage20, "Enter") ' the page entered again reloads its options
                          main.Button26.PerformClick()
                          Support.Answer(Preview(pages))
                          main.Button29.PerformClick()
@@ -451,11 +449,18 @@ Public Class Form1Tests
         Dim main = Support.Start(Sub() Seed("Ana/H", "Beto/M", "Bruno/M"))
         Support.OnUi(Sub()
                          main.TabControl2.SelectedTab = main.TabPage19
-                         SelectRows(main.PajarosDataGridView, 0, 2)
+                         SelectRows(main.PajarosDataGridView, 0)
                          main.TextBox26.Text = "Granja Sol"
+                         main.TextBox27.Text = "Gazapos"
                          main.TextBox24.Text = "10"
                          main.TextBox23.Text = "21"
-                         Assert.Equal("2", main.TextBox9.Text)
+                         Assert.Equal("1", main.TextBox9.Text)
+                         main.Button3.PerformClick()
+                         main.TextBox27.Text = ""
+                         main.TabControl2.SelectedTab = main.TabPage20
+                         main.TabControl2.SelectedTab = main.TabPage19
+                         Assert.Equal({"Granja Sol", "Gazapos"}, {main.TextBox26.Text, main.TextBox27.Text})
+                         SelectRows(main.PajarosDataGridView, 0, 2)
                          main.CheckBox2.Checked = True
                          Support.Answer(DialogResult.Yes)
                          main.Button22.PerformClick()
@@ -482,6 +487,7 @@ Public Class Form1Tests
                          main.TextBox26.Text = "Granja Sol"
                          main.TextBox24.Text = "10"
                          main.TextBox23.Text = "21"
+                         main.CheckBox6.Checked = True
                          Support.Answer(Preview(pages))
                          main.Button15.PerformClick()
                      End Sub)
@@ -495,7 +501,7 @@ Public Class Form1Tests
                                      Seed("Copo/M")
                                      Dim ds As New AviCDatosDataSet()
                                      Dim r = ds.Cientes.NewCientesRow()
-                                     r("Cliente") = "Granja Sol" : r("Direccion") = "Camino 2" : r("Localidad") = "Soria"
+                                     r("Cliente") = "Granja Sol" : r("Direccion") = "Camino 2" : r("Localidad") = "Soria" : r("Telefono") = "975111222"
                                      ds.Cientes.AddCientesRow(r)
                                      Call New CientesTableAdapter().Update(ds.Cientes)
                                  End Sub)
@@ -505,7 +511,7 @@ Public Class Form1Tests
                          Dim picker = CuniCriav1.My.MyProject.Forms.Clientes
                          picker.ToolStripButton9.PerformClick()
                          Assert.True(picker.IsDisposed)
-                         Assert.Equal({"Granja Sol", "Camino 2", "Soria"}, {main.TextBox31.Text, main.TextBox32.Text, main.TextBox35.Text})
+                         Assert.Equal({"Granja Sol", "Camino 2", "Soria", "975111222"}, {main.TextBox31.Text, main.TextBox32.Text, main.TextBox35.Text, main.TextBox37.Text})
                          main.ToolStripButton19.PerformClick()
                          main.ToolStripButton20.PerformClick()
                          Assert.Equal("", main.TextBox31.Text)
@@ -573,8 +579,8 @@ Public Class Form1Tests
                          Assert.Null(main.TabPage6.Parent)
                      End Sub)
         Assert.Empty(Support.Messages)
-        Assert.Single(front)
-        Assert.Single(identification)
+        Assert.True(front.Single().Width > front.Single().Height)
+        Assert.True(identification.Single().Width > identification.Single().Height)
     End Sub
 
     <Fact>
