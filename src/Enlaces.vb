@@ -18,10 +18,12 @@ Module Enlaces
     ''' <summary>
     ''' Deletes the row of the list a grid row shows, the other selected rows staying selected: so does .NET's
     ''' DataGridView.Rows.Remove for a bound grid, while Mono's only takes the row off the grid (and Mono's grid
-    ''' clears its selection when the current row goes).
+    ''' clears its selection when the current row goes). A cell being edited is ended first: Mono deletes another row
+    ''' than the one being edited.
     ''' </summary>
     Sub Quitar(ByVal fila As DataGridViewRow)
         Dim grid As DataGridView = fila.DataGridView
+        grid.EndEdit()
         Dim otras = grid.SelectedRows.Cast(Of DataGridViewRow)().Select(Function(r) CType(r.DataBoundItem, DataRowView).Row).ToList()
         CType(fila.DataBoundItem, DataRowView).Delete()
         For Each r As DataGridViewRow In grid.Rows

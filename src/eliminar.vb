@@ -100,10 +100,8 @@ Public Class eliminar
                 End If
             End If
             If control.Text = "6" Then
-                Quitar(Form1.PajarosDataGridView.CurrentRow)
-                ' The current row is removed first. The remaining selected rows are then counted
-                ' and removed one at a time through SelectedRows(0), since that collection shrinks
-                ' on every removal.
+                ' The selected rows are counted and removed one at a time through SelectedRows(0),
+                ' since that collection shrinks on every removal.
                 Dim num As Integer = Form1.PajarosDataGridView.Rows.GetRowCount(DataGridViewElementStates.Selected)
                 Dim nume As Integer
                 For nume = 0 To num - 1

@@ -260,27 +260,30 @@ Public Class RegistersTests
 
     ' ---------------------------------------------------------------- eliminar
 
+
     <Fact>
     Public Sub J40_ConfirmTheDeletionOfOneOrSeveralRabbits()
-        Dim main = Support.Start(Sub() Birds({"A", "1", "Luna", "", "H", ""}, {"A", "2", "Sol", "", "M", ""}, {"A", "3", "Nube", "", "M", ""}))
+        Dim main = Support.Start(Sub() Birds({"A", "1", "Luna", "", "H", ""}, {"A", "2", "Sol", "", "M", ""}, {"A", "3", "Nube", "", "M", ""}, {"A", "4", "Copo", "", "M", ""}))
         Support.OnUi(Sub()
                          Dim grid = main.PajarosDataGridView
-                         grid.CurrentCell = grid.Rows(0).Cells(2)
+                         grid.CurrentCell = grid.Rows(1).Cells(2)
                          main.ToolStripButton15.PerformClick()
                          Dim d = Forms.eliminar
                          Assert.Equal("Eliminar un conejo", d.Text)
                          d.Cancel_Button.PerformClick()
-                         Assert.Equal(3, Stored().Pajaros.Count)
+                         Assert.Equal(4, Stored().Pajaros.Count)
+                         grid.BeginEdit(True)
                          main.ToolStripButton15.PerformClick()
                          Forms.eliminar.OK_Button.PerformClick()
-                         Assert.Equal(2, Stored().Pajaros.Count)
-                         grid.Rows(0).Selected = True
+                         Assert.Equal({"Luna", "Nube", "Copo"}, Stored().Pajaros.Select(Function(r) r.Pajaro))
+                         grid.CurrentCell = grid.Rows(0).Cells(2)
                          grid.Rows(1).Selected = True
+                         grid.Rows(2).Selected = True
                          main.ToolStripButton15.PerformClick()
                          Assert.Equal("Eliminar varios ejemplares", Forms.eliminar.Text)
                          Forms.eliminar.OK_Button.PerformClick()
                      End Sub)
-        Assert.Empty(Stored().Pajaros)
+        Assert.Equal("Luna", Stored().Pajaros.Single().Pajaro)
     End Sub
 
     <Fact>
