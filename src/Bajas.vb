@@ -659,6 +659,12 @@ Public Class Bajas
         Sexo.Cursor = Cursors.Hand
     End Sub
 
+    Private Sub SexoTextBox1_MouseDown(sender As Object, e As MouseEventArgs) Handles SexoTextBox1.MouseDown, Datos3100TextBox.MouseDown, Fecha2TextBox.MouseDown, EdadTextBox.MouseDown
+        ' Mono's text box keeps its own edit menu, which it shows instead of the box's ContextMenuStrip; without it,
+        ' a right-click opens the box's own menu.
+        CType(sender, TextBox).ContextMenu = Nothing
+    End Sub
+
     Private Sub ToolStripTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
         Try
 

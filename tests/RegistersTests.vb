@@ -171,6 +171,13 @@ Public Class RegistersTests
 
     ' ---------------------------------------------------------------- Bajas
 
+    ''' <summary>Right-clicks a box: the mouse button down, then the context-menu message that its release sends.</summary>
+    Private Shared Sub RightClick(box As Control)
+        Support.Raise(box, "MouseDown", New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
+        Dim m = Message.Create(box.Handle, &H7B, box.Handle, New IntPtr(-1))
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {m})
+    End Sub
+
     <Fact>
     Public Sub J33_MaintainTheDeRegistrationRegister()
         Dim main = Support.Start()
@@ -181,13 +188,20 @@ Public Class RegistersTests
                          Assert.Equal(1, b.NodrizasDataGridView.RowCount)
                          Key(b.Datos2100TextBox, "9"c)
                          b.Nombre300TextBox.Text = "Luna"
+                         RightClick(b.Datos3100TextBox)
+                         Assert.True(b.Contcausas.Visible)
                          b.MueteToolStripMenuItem.PerformClick()
+                         RightClick(b.SexoTextBox1)
+                         Assert.True(b.Sexo.Visible)
                          b.ToolStripMenuItem9.PerformClick()
+                         RightClick(b.EdadTextBox)
+                         Assert.True(b.edaddelconejo.Visible)
+                         b.CalcularToolStripMenuItem.PerformClick()
                          b.GastosBindingNavigatorSaveItem.PerformClick()
                          Assert.False(b.ToolStripButton21.Enabled)
                      End Sub)
         Dim row = Stored().Nodrizas.Single()
-        Assert.Equal({"9", "Luna", "Muerte", "H"}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo")})
+        Assert.Equal({"9", "Luna", "Muerte", "H", "?"}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo"), row("edad")})
         Support.OnUi(Sub()
                          Dim b = Forms.Bajas
                          b.ToolStripButton3.PerformClick()
