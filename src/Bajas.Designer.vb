@@ -700,6 +700,7 @@ Partial Class Bajas
         Me.ToolStripTextBox6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox6.Name = "ToolStripTextBox6"
         Me.ToolStripTextBox6.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripTextBox6.TextBox.MinimumSize = New System.Drawing.Size(70, 0)
         Me.ToolStripTextBox6.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripLabel4
@@ -715,6 +716,7 @@ Partial Class Bajas
         Me.ToolStripTextBox7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox7.Name = "ToolStripTextBox7"
         Me.ToolStripTextBox7.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripTextBox7.TextBox.MinimumSize = New System.Drawing.Size(70, 0)
         Me.ToolStripTextBox7.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripLabel3
@@ -730,6 +732,7 @@ Partial Class Bajas
         Me.ToolStripTextBox8.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox8.Name = "ToolStripTextBox8"
         Me.ToolStripTextBox8.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripTextBox8.TextBox.MinimumSize = New System.Drawing.Size(70, 0)
         Me.ToolStripTextBox8.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripLabel5
@@ -745,6 +748,7 @@ Partial Class Bajas
         Me.ToolStripTextBox9.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox9.Name = "ToolStripTextBox9"
         Me.ToolStripTextBox9.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripTextBox9.TextBox.MinimumSize = New System.Drawing.Size(70, 0)
         Me.ToolStripTextBox9.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripLabel1
@@ -760,6 +764,7 @@ Partial Class Bajas
         Me.ToolStripTextBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(70, 0)
         Me.ToolStripTextBox1.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripButton8

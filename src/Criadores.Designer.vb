@@ -291,6 +291,7 @@ Partial Class Criadores
         Me.buscarcriadores.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.buscarcriadores.Name = "buscarcriadores"
         Me.buscarcriadores.Size = New System.Drawing.Size(180, 25)
+        Me.buscarcriadores.TextBox.MinimumSize = New System.Drawing.Size(180, 0)
         Me.buscarcriadores.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.buscarcriadores.ToolTipText = "Texto a buscar "
         '

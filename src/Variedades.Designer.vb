@@ -200,6 +200,7 @@ Partial Class Variedades
         Me.ToolStripTextBox1.Margin = New System.Windows.Forms.Padding(5, 0, 1, 0)
         Me.ToolStripTextBox1.Name = "ToolStripTextBox1"
         Me.ToolStripTextBox1.Size = New System.Drawing.Size(80, 25)
+        Me.ToolStripTextBox1.TextBox.MinimumSize = New System.Drawing.Size(80, 0)
         Me.ToolStripTextBox1.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         Me.ToolStripTextBox1.ToolTipText = "Texto a buscar "
         '

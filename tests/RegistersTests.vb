@@ -251,6 +251,7 @@ Public Class RegistersTests
                          Dim b = Forms.Bajas
                          Dim grid = b.NodrizasDataGridView
                          Assert.Equal(3, grid.RowCount)
+                         Assert.All({b.ToolStripTextBox6, b.ToolStripTextBox7, b.ToolStripTextBox8, b.ToolStripTextBox9, b.ToolStripTextBox1}, Sub(t) Assert.Equal(70, t.Width))
                          b.ToolStripTextBox7.Text = "ES"
                          Assert.Equal(2, grid.RowCount)
                          b.ToolStripTextBox8.Text = "X"
@@ -273,6 +274,7 @@ Public Class RegistersTests
     End Sub
 
     ' ---------------------------------------------------------------- eliminar
+
 
 
     <Fact>
@@ -367,6 +369,7 @@ Public Class RegistersTests
                          c.TelefonoTextBox.Text = "600"
                          c.GuardarToolStripMenuItem.PerformClick()
                          c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(0).Cells(0)
+                         Assert.Equal(180, c.buscarcriadores.Width)
                          c.buscarcriadores.Text = "90"
                          Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          Assert.Equal("1", c.ToolStripLabel3.Text)
@@ -431,6 +434,7 @@ Public Class RegistersTests
                          v.Button1.PerformClick()
                          Assert.Equal(2, v.EspeciesDataGridView.RowCount)
                          v.EspeciesDataGridView.CurrentCell = v.EspeciesDataGridView.Rows(0).Cells(1)
+                         Assert.Equal(80, v.ToolStripTextBox1.Width)
                          v.ToolStripTextBox1.Text = "Be"
                          Assert.Equal(1, v.EspeciesDataGridView.RowCount)
                          v.ToolStripButton6.PerformClick()
