@@ -43,7 +43,7 @@ Public Class Bajas
                 ' by them.
                 NodrizasBindingSource.RemoveFilter()
                 NodrizasBindingSource.RemoveSort()
-                NodrizasBindingSource.AddNew()
+                NodrizasBindingSource.AddNew() : NodrizasBindingSource.MoveLast()
                 ' The new row must be committed with EndEdit before Update, or it is not inserted.
                 ' Saving and reloading at once lets the database assign IDnodrizas.
                 Me.Validate()

@@ -226,6 +226,8 @@ Public Class RegistersTests
                          Assert.False(b.IsDisposed)
                          b.ToolStripButton21.PerformClick()
                          Assert.Equal("T1", b.TatooTextBox.Text)
+                         b.ToolStripButton1.PerformClick()
+                         Assert.Equal(2, Stored().Nodrizas.Count)
                          b.Close()
                          Assert.True(b.IsDisposed)
                      End Sub)
@@ -234,6 +236,7 @@ Public Class RegistersTests
         Support.OnUi(Sub()
                          main.BajasToolStripMenuItem1.PerformClick()
                          Dim b = Forms.Bajas
+                         b.ToolStripButton3.PerformClick()
                          b.ToolStripButton3.PerformClick()
                          b.GastosBindingNavigatorSaveItem.PerformClick()
                          b.ToolStripButton3.PerformClick()
@@ -274,6 +277,7 @@ Public Class RegistersTests
     End Sub
 
     ' ---------------------------------------------------------------- eliminar
+
 
 
 
