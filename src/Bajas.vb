@@ -309,15 +309,16 @@ Public Class Bajas
         On Error Resume Next
         ' The same date is used as both the lower and the upper bound, so only that exact day
         ' matches. While the text is not yet a valid date, CDate fails and the previous filter
-        ' stays.
-        NodrizasBindingSource.Filter = " fecha1 >='" & CDate(CType(Me.ToolStripTextBox6, ToolStripControlHost).Text.ToString).ToShortDateString & "'" & "AND fecha1 <= '" & CDate(CType(Me.ToolStripTextBox6, ToolStripControlHost).Text.ToString).ToShortDateString & "'"
+        ' stays. Each search makes the first row current first: Mono's grid keeps showing the old rows
+        ' when a filter leaves fewer rows than the current position.
+        NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = " fecha1 >='" & CDate(CType(Me.ToolStripTextBox6, ToolStripControlHost).Text.ToString).ToShortDateString & "'" & "AND fecha1 <= '" & CDate(CType(Me.ToolStripTextBox6, ToolStripControlHost).Text.ToString).ToShortDateString & "'"
     End Sub
 
     Private Sub ToolStripTextBox7_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripTextBox7.TextChanged
         Try
             ' The filter does a prefix match, and quotes are doubled so an apostrophe cannot break
             ' the filter expression. Each search box replaces the filter rather than adding to it.
-            NodrizasBindingSource.Filter = "datos2100 like '" & ToolStripTextBox7.Text.Replace("'", "''") & "%" & "'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "datos2100 like '" & ToolStripTextBox7.Text.Replace("'", "''") & "%" & "'"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -330,7 +331,7 @@ Public Class Bajas
 
     Private Sub ToolStripTextBox8_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox8.TextChanged
         Try
-            NodrizasBindingSource.Filter = "tatoo like '" & ToolStripTextBox8.Text.Replace("'", "''") & "%'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "tatoo like '" & ToolStripTextBox8.Text.Replace("'", "''") & "%'"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -338,7 +339,7 @@ Public Class Bajas
 
     Private Sub ToolStripTextBox9_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox9.TextChanged
         Try
-            NodrizasBindingSource.Filter = "datos1100 like '" & ToolStripTextBox9.Text.Replace("'", "''") & "%'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "datos1100 like '" & ToolStripTextBox9.Text.Replace("'", "''") & "%'"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -346,7 +347,7 @@ Public Class Bajas
 
     Private Sub ToolStripButton14_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton14.Click
         Try
-            NodrizasBindingSource.Filter = "Marcar1 = true"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "Marcar1 = true"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -668,7 +669,7 @@ Public Class Bajas
     Private Sub ToolStripTextBox1_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
         Try
 
-            NodrizasBindingSource.Filter = "nuevo300 like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%" & "'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "nuevo300 like '" & ToolStripTextBox1.Text.Replace("'", "''") & "%" & "'"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -678,7 +679,7 @@ Public Class Bajas
         Try
             ' Sex filters compare whole values, so a record with an empty sex appears under
             ' neither button.
-            NodrizasBindingSource.Filter = "Sexo='M'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "Sexo='M'"
             If Form1.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
         Catch ex As Exception
             Err.Clear()
@@ -687,7 +688,7 @@ Public Class Bajas
 
     Private Sub ToolStripButton10_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton10.Click
         Try
-            NodrizasBindingSource.Filter = "Sexo='H'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "Sexo='H'"
             If Form1.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
         Catch ex As Exception
             Err.Clear()
@@ -794,7 +795,7 @@ Public Class Bajas
     Private Sub ToolStripTextBox2_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox2.TextChanged
         Try
             ' This filters by cause with a prefix match, so "Mu" finds "Muerte".
-            NodrizasBindingSource.Filter = "datos3100 like '" & ToolStripTextBox2.Text.Replace("'", "''") & "%" & "'"
+            NodrizasBindingSource.Position = 0 : NodrizasBindingSource.Filter = "datos3100 like '" & ToolStripTextBox2.Text.Replace("'", "''") & "%" & "'"
         Catch ex As Exception
             Err.Clear()
         End Try

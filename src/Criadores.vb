@@ -269,8 +269,9 @@ testerror:
 
             ' The columns are tried in turn: name, then phone, otrodato1, email and web. The first
             ' column that matches any row wins and later columns are not tried. Empty text gives
-            ' LIKE '%', which shows every row that has a name.
-            CriadoresBindingSource.Filter = "Criadores LIKE '" & texto & "%'"
+            ' LIKE '%', which shows every row that has a name. The first row is made current first: Mono's
+            ' grid keeps showing the old rows when a filter leaves fewer rows than the current position.
+            CriadoresBindingSource.Position = 0 : CriadoresBindingSource.Filter = "Criadores LIKE '" & texto & "%'"
 
             If CriadoresBindingSource.Count = 0 Then
                 CriadoresBindingSource.Filter = "Telefono LIKE '" & texto & "%'"

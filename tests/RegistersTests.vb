@@ -255,6 +255,7 @@ Public Class RegistersTests
                          Dim grid = b.NodrizasDataGridView
                          Assert.Equal(3, grid.RowCount)
                          Assert.All({b.ToolStripTextBox6, b.ToolStripTextBox7, b.ToolStripTextBox8, b.ToolStripTextBox9, b.ToolStripTextBox1}, Sub(t) Assert.Equal(70, t.Width))
+                         grid.CurrentCell = grid.Rows(2).Cells(2)
                          b.ToolStripTextBox7.Text = "ES"
                          Assert.Equal(2, grid.RowCount)
                          b.ToolStripTextBox8.Text = "X"
@@ -277,6 +278,7 @@ Public Class RegistersTests
     End Sub
 
     ' ---------------------------------------------------------------- eliminar
+
 
 
 
@@ -372,8 +374,10 @@ Public Class RegistersTests
                          c.CriadoresTextBox.Text = "Granja Norte"
                          c.TelefonoTextBox.Text = "600"
                          c.GuardarToolStripMenuItem.PerformClick()
-                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(0).Cells(0)
+                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(2).Cells(0)
                          Assert.Equal(180, c.buscarcriadores.Width)
+                         c.buscarcriadores.Text = "Granja"
+                         Assert.Equal(2, c.CriadoresDataGridView.RowCount)
                          c.buscarcriadores.Text = "90"
                          Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          Assert.Equal("1", c.ToolStripLabel3.Text)
@@ -437,7 +441,7 @@ Public Class RegistersTests
                          v.TextBox2.Text = "Belier"
                          v.Button1.PerformClick()
                          Assert.Equal(2, v.EspeciesDataGridView.RowCount)
-                         v.EspeciesDataGridView.CurrentCell = v.EspeciesDataGridView.Rows(0).Cells(1)
+                         v.EspeciesDataGridView.CurrentCell = v.EspeciesDataGridView.Rows(1).Cells(1)
                          Assert.Equal(80, v.ToolStripTextBox1.Width)
                          v.ToolStripTextBox1.Text = "Be"
                          Assert.Equal(1, v.EspeciesDataGridView.RowCount)
