@@ -46,8 +46,10 @@ Public Class Criadores
         Me.CriadoresBindingSource.EndEdit()
         On Error Resume Next
         ' The manager holds only the Criadores adapter and runs inserts, then updates, then
-        ' deletes.
+        ' deletes. The data is refilled to pick up the IDs the database gave new rows, by which a later delete
+        ' finds them.
         Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
+        Me.CriadoresTableAdapter.Fill(Me.AviCDatosDataSet.Criadores)
         ' Save is disabled again until the next key press or cell edit turns it back on.
         CriadoresBindingNavigatorSaveItem.Enabled = False
         If Form1.ActivaSonido.Checked = True Then
@@ -358,8 +360,9 @@ testerror:
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
 
-        ' The current record moves back one row after the delete.
-        CriadoresBindingSource.MovePrevious()
+        ' This runs before the navigator removes the current record, so it must not move the record. The delete
+        ' waits for Save, which is enabled here as after an edit.
+        CriadoresBindingNavigatorSaveItem.Enabled = True
         If Form1.ActivaSonido.Checked = True Then
             On Error Resume Next
             My.Computer.Audio.Play(Application.StartupPath & "\Resource\borrar.wav", AudioPlayMode.Background)

@@ -279,10 +279,6 @@ Public Class RegistersTests
 
     ' ---------------------------------------------------------------- eliminar
 
-
-
-
-
     <Fact>
     Public Sub J40_ConfirmTheDeletionOfOneOrSeveralRabbits()
         Dim main = Support.Start(Sub() Birds({"A", "1", "Luna", "", "H", ""}, {"A", "2", "Sol", "", "M", ""}, {"A", "3", "Nube", "", "M", ""}, {"A", "4", "Copo", "", "M", ""}))
@@ -370,20 +366,24 @@ Public Class RegistersTests
                          c.CriadoresTextBox.Text = "Conejar del Sur"
                          Key(c.TelefonoTextBox, "5"c)
                          c.CriadoresBindingNavigatorSaveItem.PerformClick()
+                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(1).Cells(0)
+                         c.BindingNavigatorDeleteItem.PerformClick()
+                         Assert.True(c.CriadoresBindingNavigatorSaveItem.Enabled)
+                         c.CriadoresBindingNavigatorSaveItem.PerformClick()
                          c.NuevoCriadorToolStripMenuItem.PerformClick()
                          c.CriadoresTextBox.Text = "Granja Norte"
                          c.TelefonoTextBox.Text = "600"
                          c.GuardarToolStripMenuItem.PerformClick()
-                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(2).Cells(0)
+                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(1).Cells(0)
                          Assert.Equal(180, c.buscarcriadores.Width)
-                         c.buscarcriadores.Text = "Granja"
-                         Assert.Equal(2, c.CriadoresDataGridView.RowCount)
+                         c.buscarcriadores.Text = "Granja N"
+                         Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          c.buscarcriadores.Text = "90"
                          Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          Assert.Equal("1", c.ToolStripLabel3.Text)
                          c.EliminarToolStripMenuItem.PerformClick()
                      End Sub)
-        Assert.Equal({"Conejar del Sur/5", "Granja Norte/600"}, Stored().Criadores.Select(Function(r) r.Criadores & "/" & r.Telefono))
+        Assert.Equal({"Granja Norte/600"}, Stored().Criadores.Select(Function(r) r.Criadores & "/" & r.Telefono))
     End Sub
 
     <Fact>
