@@ -46,10 +46,12 @@ Public Class Criadores
         Me.CriadoresBindingSource.EndEdit()
         On Error Resume Next
         ' The manager holds only the Criadores adapter and runs inserts, then updates, then
-        ' deletes. The data is refilled to pick up the IDs the database gave new rows, by which a later delete
-        ' finds them.
+        ' deletes. The data is refilled, on the same record, to pick up the IDs the database gave new rows, by
+        ' which a later delete finds them.
+        Dim fila As Integer = CriadoresBindingSource.Position
         Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
         Me.CriadoresTableAdapter.Fill(Me.AviCDatosDataSet.Criadores)
+        CriadoresBindingSource.Position = fila
         ' Save is disabled again until the next key press or cell edit turns it back on.
         CriadoresBindingNavigatorSaveItem.Enabled = False
         If Form1.ActivaSonido.Checked = True Then

@@ -366,7 +366,6 @@ Public Class RegistersTests
                          c.CriadoresTextBox.Text = "Conejar del Sur"
                          Key(c.TelefonoTextBox, "5"c)
                          c.CriadoresBindingNavigatorSaveItem.PerformClick()
-                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(1).Cells(0)
                          c.BindingNavigatorDeleteItem.PerformClick()
                          Assert.True(c.CriadoresBindingNavigatorSaveItem.Enabled)
                          c.CriadoresBindingNavigatorSaveItem.PerformClick()
