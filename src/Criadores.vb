@@ -46,8 +46,12 @@ Public Class Criadores
         Me.CriadoresBindingSource.EndEdit()
         On Error Resume Next
         ' The manager holds only the Criadores adapter and runs inserts, then updates, then
-        ' deletes.
+        ' deletes. The data is refilled, on the same record, to pick up the IDs the database gave new rows, by
+        ' which a later delete finds them.
+        Dim fila As Integer = CriadoresBindingSource.Position
         Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
+        Me.CriadoresTableAdapter.Fill(Me.AviCDatosDataSet.Criadores)
+        CriadoresBindingSource.Position = fila
         ' Save is disabled again until the next key press or cell edit turns it back on.
         CriadoresBindingNavigatorSaveItem.Enabled = False
         If Form1.ActivaSonido.Checked = True Then
@@ -270,8 +274,9 @@ testerror:
 
             ' The columns are tried in turn: name, then phone, otrodato1, email and web. The first
             ' column that matches any row wins and later columns are not tried. Empty text gives
-            ' LIKE '%', which shows every row that has a name.
-            CriadoresBindingSource.Filter = "Criadores LIKE '" & texto & "%'"
+            ' LIKE '%', which shows every row that has a name. The first row is made current first: Mono's
+            ' grid keeps showing the old rows when a filter leaves fewer rows than the current position.
+            CriadoresBindingSource.Position = 0 : CriadoresBindingSource.Filter = "Criadores LIKE '" & texto & "%'"
 
             If CriadoresBindingSource.Count = 0 Then
                 CriadoresBindingSource.Filter = "Telefono LIKE '" & texto & "%'"
@@ -358,8 +363,9 @@ testerror:
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
 
-        ' The current record moves back one row after the delete.
-        CriadoresBindingSource.MovePrevious()
+        ' This runs before the navigator removes the current record, so it must not move the record. The delete
+        ' waits for Save, which is enabled here as after an edit.
+        CriadoresBindingNavigatorSaveItem.Enabled = True
         If Form1.ActivaSonido.Checked = True Then
             On Error Resume Next
             My.Computer.Audio.Play(Application.StartupPath & "\Resource\borrar.wav", AudioPlayMode.Background)

@@ -173,6 +173,13 @@ Public Class RegistersTests
 
     ' ---------------------------------------------------------------- Bajas
 
+    ''' <summary>Right-clicks a box: the mouse button down, then the context-menu message that its release sends.</summary>
+    Private Shared Sub RightClick(box As Control)
+        Support.Raise(box, "MouseDown", New MouseEventArgs(MouseButtons.Right, 1, 2, 2, 0))
+        Dim m = Message.Create(box.Handle, &H7B, box.Handle, New IntPtr(-1))
+        GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(box, {m})
+    End Sub
+
     <Fact>
     Public Sub J33_MaintainTheDeRegistrationRegister()
         Dim main = Support.Start()
@@ -183,13 +190,20 @@ Public Class RegistersTests
                          Assert.Equal(1, b.NodrizasDataGridView.RowCount)
                          Key(b.Datos2100TextBox, "9"c)
                          b.Nombre300TextBox.Text = "Luna"
+                         RightClick(b.Datos3100TextBox)
+                         Assert.True(b.Contcausas.Visible)
                          b.MueteToolStripMenuItem.PerformClick()
+                         RightClick(b.SexoTextBox1)
+                         Assert.True(b.Sexo.Visible)
                          b.ToolStripMenuItem9.PerformClick()
+                         RightClick(b.EdadTextBox)
+                         Assert.True(b.edaddelconejo.Visible)
+                         b.CalcularToolStripMenuItem.PerformClick()
                          b.GastosBindingNavigatorSaveItem.PerformClick()
                          Assert.False(b.ToolStripButton21.Enabled)
                      End Sub)
         Dim row = Stored().Nodrizas.Single()
-        Assert.Equal({"9", "Luna", "Muerte", "H"}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo")})
+        Assert.Equal({"9", "Luna", "Muerte", "H", "?"}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo"), row("edad")})
         Support.OnUi(Sub()
                          Dim b = Forms.Bajas
                          b.ToolStripButton3.PerformClick()
@@ -214,6 +228,8 @@ Public Class RegistersTests
                          Assert.False(b.IsDisposed)
                          b.ToolStripButton21.PerformClick()
                          Assert.Equal("T1", b.TatooTextBox.Text)
+                         b.ToolStripButton1.PerformClick()
+                         Assert.Equal(2, Stored().Nodrizas.Count)
                          b.Close()
                          Assert.True(b.IsDisposed)
                      End Sub)
@@ -222,6 +238,7 @@ Public Class RegistersTests
         Support.OnUi(Sub()
                          main.BajasToolStripMenuItem1.PerformClick()
                          Dim b = Forms.Bajas
+                         b.ToolStripButton3.PerformClick()
                          b.ToolStripButton3.PerformClick()
                          b.GastosBindingNavigatorSaveItem.PerformClick()
                          b.ToolStripButton3.PerformClick()
@@ -239,6 +256,8 @@ Public Class RegistersTests
                          Dim b = Forms.Bajas
                          Dim grid = b.NodrizasDataGridView
                          Assert.Equal(3, grid.RowCount)
+                         Assert.All({b.ToolStripTextBox6, b.ToolStripTextBox7, b.ToolStripTextBox8, b.ToolStripTextBox9, b.ToolStripTextBox1}, Sub(t) Assert.Equal(70, t.Width))
+                         grid.CurrentCell = grid.Rows(2).Cells(2)
                          b.ToolStripTextBox7.Text = "ES"
                          Assert.Equal(2, grid.RowCount)
                          b.ToolStripTextBox8.Text = "X"
@@ -264,25 +283,27 @@ Public Class RegistersTests
 
     <Fact>
     Public Sub J40_ConfirmTheDeletionOfOneOrSeveralRabbits()
-        Dim main = Support.Start(Sub() Birds({"A", "1", "Luna", "", "H", ""}, {"A", "2", "Sol", "", "M", ""}, {"A", "3", "Nube", "", "M", ""}))
+        Dim main = Support.Start(Sub() Birds({"A", "1", "Luna", "", "H", ""}, {"A", "2", "Sol", "", "M", ""}, {"A", "3", "Nube", "", "M", ""}, {"A", "4", "Copo", "", "M", ""}))
         Support.OnUi(Sub()
                          Dim grid = main.PajarosDataGridView
-                         grid.CurrentCell = grid.Rows(0).Cells(2)
+                         grid.CurrentCell = grid.Rows(1).Cells(2)
                          main.ToolStripButton15.PerformClick()
                          Dim d = Forms.eliminar
                          Assert.Equal("Eliminar un conejo", d.Text)
                          d.Cancel_Button.PerformClick()
-                         Assert.Equal(3, Stored().Pajaros.Count)
+                         Assert.Equal(4, Stored().Pajaros.Count)
+                         grid.BeginEdit(True)
                          main.ToolStripButton15.PerformClick()
                          Forms.eliminar.OK_Button.PerformClick()
-                         Assert.Equal(2, Stored().Pajaros.Count)
-                         grid.Rows(0).Selected = True
+                         Assert.Equal({"Luna", "Nube", "Copo"}, Stored().Pajaros.Select(Function(r) r.Pajaro))
+                         grid.CurrentCell = grid.Rows(0).Cells(2)
                          grid.Rows(1).Selected = True
+                         grid.Rows(2).Selected = True
                          main.ToolStripButton15.PerformClick()
                          Assert.Equal("Eliminar varios ejemplares", Forms.eliminar.Text)
                          Forms.eliminar.OK_Button.PerformClick()
                      End Sub)
-        Assert.Empty(Stored().Pajaros)
+        Assert.Equal("Luna", Stored().Pajaros.Single().Pajaro)
     End Sub
 
     <Fact>
@@ -347,17 +368,23 @@ Public Class RegistersTests
                          c.CriadoresTextBox.Text = "Conejar del Sur"
                          Key(c.TelefonoTextBox, "5"c)
                          c.CriadoresBindingNavigatorSaveItem.PerformClick()
+                         c.BindingNavigatorDeleteItem.PerformClick()
+                         Assert.True(c.CriadoresBindingNavigatorSaveItem.Enabled)
+                         c.CriadoresBindingNavigatorSaveItem.PerformClick()
                          c.NuevoCriadorToolStripMenuItem.PerformClick()
                          c.CriadoresTextBox.Text = "Granja Norte"
                          c.TelefonoTextBox.Text = "600"
                          c.GuardarToolStripMenuItem.PerformClick()
-                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(0).Cells(0)
+                         c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(1).Cells(0)
+                         Assert.Equal(180, c.buscarcriadores.Width)
+                         c.buscarcriadores.Text = "Granja N"
+                         Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          c.buscarcriadores.Text = "90"
                          Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          Assert.Equal("1", c.ToolStripLabel3.Text)
                          c.EliminarToolStripMenuItem.PerformClick()
                      End Sub)
-        Assert.Equal({"Conejar del Sur/5", "Granja Norte/600"}, Stored().Criadores.Select(Function(r) r.Criadores & "/" & r.Telefono))
+        Assert.Equal({"Granja Norte/600"}, Stored().Criadores.Select(Function(r) r.Criadores & "/" & r.Telefono))
     End Sub
 
     <Fact>
@@ -415,7 +442,8 @@ Public Class RegistersTests
                          v.TextBox2.Text = "Belier"
                          v.Button1.PerformClick()
                          Assert.Equal(2, v.EspeciesDataGridView.RowCount)
-                         v.EspeciesDataGridView.CurrentCell = v.EspeciesDataGridView.Rows(0).Cells(1)
+                         v.EspeciesDataGridView.CurrentCell = v.EspeciesDataGridView.Rows(1).Cells(1)
+                         Assert.Equal(80, v.ToolStripTextBox1.Width)
                          v.ToolStripTextBox1.Text = "Be"
                          Assert.Equal(1, v.EspeciesDataGridView.RowCount)
                          v.ToolStripButton6.PerformClick()
