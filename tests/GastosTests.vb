@@ -38,16 +38,6 @@ Public Class GastosTests
         Support.Raise(grid, "CellMouseClick", New DataGridViewCellMouseEventArgs(col, row, 1, 1, New MouseEventArgs(MouseButtons.Left, 1, 1, 1, 0)))
     End Sub
 
-    ''' <summary>Double-clicks a cell once it is current: MouseDown (on Mono it starts editing the current cell) and
-    ''' MouseDoubleClick at its centre.</summary>
-    Private Shared Sub DoubleClickCell(grid As DataGridView, row As Integer, col As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(col)
-        Dim r = grid.GetCellDisplayRectangle(col, row, False)
-        Dim args As New MouseEventArgs(MouseButtons.Left, 2, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
-        Support.Raise(grid, "MouseDown", args)
-        Support.Raise(grid, "MouseDoubleClick", args)
-    End Sub
-
     ''' <summary>Clicks a day in a month view, which must be shown: mouse down and up on that day of its calendar.</summary>
     Private Shared Sub ClickDay(view As AxMSComCtl2.AxMonthView, day As Date)
         Assert.True(view.Visible)

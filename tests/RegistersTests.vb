@@ -71,13 +71,6 @@ Public Class RegistersTests
         Return Sub(f) Support.AllControls(f).OfType(Of Button)().First(Function(b) b.Text = text).PerformClick()
     End Function
 
-    ''' <summary>Double-clicks a cell: MouseDoubleClick at its centre once it is current.</summary>
-    Private Shared Sub DoubleClickCell(grid As DataGridView, row As Integer, col As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(col)
-        Dim r = grid.GetCellDisplayRectangle(col, row, False)
-        Support.Raise(grid, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0))
-    End Sub
-
     ''' <summary>Types a key into a text box as the keyboard does (KeyPress, then the character).</summary>
     Private Shared Sub Key(box As TextBox, c As Char)
         Dim e As New KeyPressEventArgs(c)

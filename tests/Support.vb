@@ -159,6 +159,16 @@ Public Module Support
         m.Invoke(target, {If(args, EventArgs.Empty)})
     End Sub
 
+    ''' <summary>Double-clicks a cell once it is current: MouseDown (on Mono it starts editing the current cell) and
+    ''' MouseDoubleClick at its centre.</summary>
+    Public Sub DoubleClickCell(grid As DataGridView, row As Integer, col As Integer)
+        grid.CurrentCell = grid.Rows(row).Cells(col)
+        Dim r = grid.GetCellDisplayRectangle(col, row, False)
+        Dim args As New MouseEventArgs(MouseButtons.Left, 2, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        Support.Raise(grid, "MouseDown", args)
+        Support.Raise(grid, "MouseDoubleClick", args)
+    End Sub
+
     ''' <summary>Renders the pages that a PrintDocument's PrintPage handler draws, without a printer.</summary>
     Public Function PrintPages(doc As Printing.PrintDocument) As List(Of Image)
         Dim preview As New Printing.PreviewPrintController()
