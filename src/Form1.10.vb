@@ -207,18 +207,7 @@ Partial Public Class Form1
         End If
         TabPage20.Refresh()
 
-        TextBox22.Text = GetSetting("MyApp", "FormSettings", "avinumerocrix", TextBox22.Text)
-        TextBox13.Text = GetSetting("MyApp", "FormSettings", "avinombrex", TextBox13.Text)
-        TextBox14.Text = GetSetting("MyApp", "FormSettings", "avidireccionx", TextBox14.Text)
-        TextBox15.Text = GetSetting("MyApp", "FormSettings", "avilocalidadx", TextBox15.Text)
-        TextBox16.Text = GetSetting("MyApp", "FormSettings", "aviprovinciax", TextBox16.Text)
-        TextBox17.Text = GetSetting("MyApp", "FormSettings", "avipaisx", TextBox17.Text)
-        TextBox18.Text = GetSetting("MyApp", "FormSettings", "avicodpostalx", TextBox18.Text)
-        TextBox19.Text = GetSetting("MyApp", "FormSettings", "avinifx", TextBox19.Text)
-        TextBox20.Text = GetSetting("MyApp", "FormSettings", "avitelefonox", TextBox20.Text)
-        TextBox21.Text = GetSetting("MyApp", "FormSettings", "avifaxx", TextBox21.Text)
-
-        Label33.Text = GetSetting("MyApp", "FormSettings", "NombreAviariox", Label33.Text)
+        LeerDatosDelCriador()
 
     End Sub
     Private Sub ComboBox3_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles ComboBox3.DrawItem
