@@ -100,6 +100,7 @@ Public Class Calendario
                 Me.Close()
             End If
             If controlfechacalendario.Text = "7" Then
+                Bajas.NodrizasDataGridView.EndEdit() ' Mono's double click left the cell editing: its editor would write its text over the date.
                 Bajas.NodrizasDataGridView.CurrentRow.Cells(1).Value = AxMonthView1.Value
                 Bajas.Validate()
                 Bajas.NodrizasBindingSource.EndEdit()

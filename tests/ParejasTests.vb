@@ -57,7 +57,7 @@ Public Class ParejasTests
     End Sub
 
     ''' <summary>Double-clicks a day in a month view (the stand-in of the MonthView control) as a user does.</summary>
-    Private Shared Sub DobleClic(vista As AxMSComCtl2.AxMonthView, dia As Date)
+    Friend Shared Sub DobleClic(vista As AxMSComCtl2.AxMonthView, dia As Date)
         Dim cal = CType(vista.Controls(0), MonthCalendar)
         vista.Value = dia
         For y = 0 To cal.Height - 1 Step 3

@@ -194,9 +194,19 @@ Public Class RegistersTests
                          b.CalcularToolStripMenuItem.PerformClick()
                          b.GastosBindingNavigatorSaveItem.PerformClick()
                          Assert.False(b.ToolStripButton21.Enabled)
+                         Dim grid = b.NodrizasDataGridView
+                         grid.CurrentCell = grid.Rows(0).Cells(1)
+                         grid.Focus()
+                         grid.BeginEdit(True) ' Mono's double click on a cell opens its editor
+                         Support.Raise(grid, "MouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 1, 1, 0))
+                         ParejasTests.DobleClic(Forms.Calendario.AxMonthView1, #12/11/2026#)
+                         b.Nombre300TextBox.Focus() : b.Nombre300TextBox.Select(4, 0)
+                         Key(b.Nombre300TextBox, "x"c)
+                         b.GastosBindingNavigatorSaveItem.PerformClick()
+                         Assert.Equal(#12/11/2026#, grid.Rows(0).Cells(1).Value)
                      End Sub)
         Dim row = Stored().Nodrizas.Single()
-        Assert.Equal({"9", "Luna", "Muerte", "H", "?"}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo"), row("edad")})
+        Assert.Equal({"9", "Lunax", "Muerte", "H", "?", #12/11/2026#}, {row("datos2100"), row("nombre300"), row("datos3100"), row("sexo"), row("edad"), row("fecha1")})
         Support.OnUi(Sub()
                          Dim b = Forms.Bajas
                          b.ToolStripButton3.PerformClick()
