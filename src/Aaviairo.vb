@@ -826,6 +826,7 @@ Public Class Aaviairo
         On Error Resume Next
         ' Marcar1 is the checkbox column shown as Estado; this keeps only the marked rows.
         Me.PajarosBindingSource.Filter = "Marcar1 = true"
+        colorporsexo()
 
         If Form1.Lgenecarpeta.Checked = True Then
             If activarfoto = False Then
