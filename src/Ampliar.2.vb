@@ -69,9 +69,9 @@ Partial Public Class Ampliar
         On Error Resume Next
         Dim st As String
         ' Prefix match on the typed text, and it replaces any other filter rather than combining
-        ' with it. The text goes into the expression as typed. A quote in it makes the expression
-        ' invalid, and On Error Resume Next carries on past that error.
-        st = "Jaula LIKE '" & ToolStripTextBox1.Text & "%'"
+        ' with it. A quote in the typed text is doubled so the expression stays valid and the quote
+        ' is matched literally.
+        st = "Jaula LIKE '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
 
         ' When pictures come from folder paths, the image is reloaded because the current row may
