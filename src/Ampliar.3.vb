@@ -15,7 +15,7 @@ Partial Public Class Ampliar
     Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorPositionItem.TextChanged
 
         ' An empty birth date skips the age calculation and shows placeholder texts. Text that
-        ' CDate cannot read as a date raises InvalidCastException.
+        ' cannot be read as a date also skips the age calculation.
         If FechaNacimientoTextBox.Text = "" Then
             ToolStripTextBox12.Text = "Edad ?"
             ToolStripTextBox13.Text = "Sin fecha"
@@ -24,7 +24,11 @@ Partial Public Class Ampliar
             'la mira y busca en la base de datos los pajaros, compara con la fecha del ordenador, si la hora de nuestra fecha
             'es mayor a la fecha de maquina muestra Edad: sumelo un a la edad en pantalla que obtiene desde la base de datos
             'sino asi se queda la edad en pantalla obtenida desde la base de datos
-            NuevaEdad(CDate(FechaNacimientoTextBox.Text), Now)
+            If IsDate(FechaNacimientoTextBox.Text) Then
+                NuevaEdad(CDate(FechaNacimientoTextBox.Text), Now)
+            Else
+                ToolStripTextBox12.Text = "Edad ?"
+            End If
         End If
 
 
