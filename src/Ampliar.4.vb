@@ -305,9 +305,14 @@ salir:
 
     Private Sub VerSeleccionadoSToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles VerSeleccionadoSToolStripMenuItem.Click
         Try
-            ' Unlike the other two filter handlers, this one does not reload the photo path after
+            ' Like the other two filter handlers, this one reloads the photo path after
             ' filtering.
             PajarosBindingSource.Filter = "Marcar1 = true"
+            If GroupBox1.Visible = True Then
+                If Form1.Lgenecarpeta.Checked = True Then
+                    PictureBox1.ImageLocation = CantoTextBox.Text
+                End If
+            End If
             colorporsexo()
             If Form1.ActivaSonido.Checked = True Then
                 My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
