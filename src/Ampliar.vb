@@ -62,12 +62,13 @@ Partial Public Class Ampliar
         ' Handling DataError suppresses the grid's default error dialog. A value that cannot be
         ' parsed or formatted is replaced with "0,00", written in the comma-decimal form the key
         ' filter produces.
-        PajarosDataGridView.CurrentCell.Value = "0,00"
+        PajarosDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "0,00"
     End Sub
     Private Sub PajarosDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles PajarosDataGridView.EditingControlShowing
         ' Assumes the editing control is a TextBox. This handler runs each time a cell enters edit
         ' mode.
         Dim validNumK As TextBox = e.Control
+        RemoveHandler validNumK.KeyPress, AddressOf validar_Keypress
         AddHandler validNumK.KeyPress, AddressOf validar_Keypress 'Asigna un crontol y un controlador de eventos al objeto cargado
     End Sub
     Private Function SetupThePrinting() As Boolean
