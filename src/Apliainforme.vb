@@ -65,7 +65,7 @@ Public Class Apliainforme
 
             Try
                 If SetupThePrinting() Then
-                    Dim MyPrintPreviewDialog As New PrintPreviewDialog()
+                    Using MyPrintPreviewDialog As New PrintPreviewDialog()
                     MyPrintPreviewDialog.Document = PrintDocument1
                     PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                     MyPrintPreviewDialog.WindowState = FormWindowState.Maximized
@@ -74,6 +74,7 @@ Public Class Apliainforme
                     ' A zoom of 1 opens the preview at 100%.
                     MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
                     MyPrintPreviewDialog.ShowDialog()
+                    End Using
                 End If
             Catch ex As Exception
                 MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
@@ -100,15 +101,16 @@ Public Class Apliainforme
     End Sub
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
-            Dim MyBrush As New SolidBrush(Color.Black)
+            Using MyBrush As New SolidBrush(Color.Black), MyFont As New System.Drawing.Font("Arial", 9, FontStyle.Bold)
 
-            e.Graphics.DrawString("Informe de camadas: ", New System.Drawing.Font("Arial", 9, FontStyle.Bold), MyBrush, 50, 60)
+            e.Graphics.DrawString("Informe de camadas: ", MyFont, MyBrush, 50, 60)
             ' DrawDataGridView returns True while rows remain. Setting HasMorePages makes
             ' PrintDocument raise PrintPage again, so the heading is drawn on every page.
             Dim more As Boolean = MyDataGridViewPrinter.DrawDataGridView(e.Graphics)
             If more = True Then
                 e.HasMorePages = True
             End If
+            End Using
         Catch ex As Exception
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .joder ")
             Err.Clear()
