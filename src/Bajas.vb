@@ -62,11 +62,8 @@ Public Class Bajas
 
     Private Sub GastosBindingNavigatorSaveItem_Click(sender As System.Object, e As System.EventArgs) Handles GastosBindingNavigatorSaveItem.Click
         Try
-            ' The flag is cleared before saving. If the update throws, the error is shown, but the
-            ' form no longer reports pending changes.
-            ToolStripButton21.Enabled = False
-            ToolStripStatusLabel5.Text = "Sin cambios"
-            ToolStripStatusLabel5.Enabled = False
+            ' The flag is cleared only after saving. If the update throws, the error is shown and
+            ' the form still reports pending changes.
             Me.Validate()
             Me.NodrizasBindingSource.EndEdit()
             Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
@@ -77,6 +74,9 @@ Public Class Bajas
             Form1.NodrizasBindingSource.EndEdit()
             Form1.NodrizasTableAdapter.Update(Form1.AviCDatosDataSet.Nodrizas)
             Form1.NodrizasTableAdapter.Fill(Form1.AviCDatosDataSet.Nodrizas)
+            ToolStripButton21.Enabled = False
+            ToolStripStatusLabel5.Text = "Sin cambios"
+            ToolStripStatusLabel5.Enabled = False
             If Form1.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\guardar.wav", AudioPlayMode.Background)
         Catch ex As Exception
             MsgBox(Err.Description & Err.Number, 16, "CuniCria Error . . .")
@@ -87,9 +87,9 @@ Public Class Bajas
     Private Sub ToolStripButton21_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton21.Click
         Try
             ' The position is remembered as a row index, not an ID. After the reload the same
-            ' position is reselected, which may now hold a different record. An empty grid or a
-            ' shorter table ends in the Catch.
-            Dim strFila As String = NodrizasDataGridView.CurrentRow.Index
+            ' position is reselected, which may now hold a different record. With no current row
+            ' the first row is reselected. A shorter table ends in the Catch.
+            Dim strFila As String = If(NodrizasDataGridView.CurrentRow Is Nothing, 0, NodrizasDataGridView.CurrentRow.Index)
             ' Fill clears and reloads the table, which throws away every unsaved edit and every
             ' deletion marked since the last save.
             Me.NodrizasTableAdapter.Fill(Me.AviCDatosDataSet.Nodrizas)
@@ -190,6 +190,7 @@ Public Class Bajas
     End Sub
 
     Private Sub NodrizasDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles NodrizasDataGridView.MouseDown
+        If NodrizasDataGridView.RowCount = 0 Then Exit Sub
         If NodrizasDataGridView.CurrentCell.ColumnIndex = 1 Then
             If Control.MouseButtons = MouseButtons.Right Then
                 If NodrizasDataGridView.CurrentRow.Cells(1).Value.ToString = "" Then

@@ -279,6 +279,9 @@ Public Class RegistersTests
                          Assert.Equal("ES-1", grid.Rows(0).Cells(2).Value)
                          b.ToolStripButton2.PerformClick()
                          Assert.Equal(3, grid.RowCount)
+                         b.ToolStripTextBox7.Text = "ZZ"
+                         Assert.Equal(0, grid.RowCount)
+                         Support.Raise(grid, "MouseDown", New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))
                      End Sub)
     End Sub
 
