@@ -50,7 +50,7 @@ Public Class Calendario
             End If
             If controlfechacalendario.Text = "3" Then
                 Form1.FechaNacimientoTextBox.Text = AxMonthView1.Value
-                parejas.Validate()
+                Form1.Validate()
                 Form1.PajarosBindingSource.EndEdit()
                 Form1.PajarosTableAdapter.Update(Form1.AviCDatosDataSet.Pajaros)
                 Me.Close()
@@ -163,14 +163,14 @@ Public Class Calendario
             End If
             If controlfechacalendario.Text = "16" Then
                 Form1.FPadreAñoTextBox.Text = AxMonthView1.Value
-                parejas.Validate()
+                Form1.Validate()
                 Form1.PajarosBindingSource.EndEdit()
                 Form1.PajarosTableAdapter.Update(Form1.AviCDatosDataSet.Pajaros)
                 Me.Close()
             End If
             If controlfechacalendario.Text = "17" Then
                 Form1.FMadreAñoTextBox.Text = AxMonthView1.Value
-                parejas.Validate()
+                Form1.Validate()
                 Form1.PajarosBindingSource.EndEdit()
                 Form1.PajarosTableAdapter.Update(Form1.AviCDatosDataSet.Pajaros)
                 Me.Close()
