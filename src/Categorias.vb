@@ -271,6 +271,7 @@ Public Class Categorias
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
 
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
 
         End If
         CategoriasDataGridView.AlternatingRowsDefaultCellStyle.BackColor = rowColor
