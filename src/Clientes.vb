@@ -102,6 +102,7 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
             ' 1.0 shows the preview at 100%.
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1.0F
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
         Me.ClienteDataGridView.AlternatingRowsDefaultCellStyle.BackColor = ralabo
         If Form1.ActivaSonido.Checked = True Then
@@ -149,11 +150,27 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
     End Sub
 
     Private Sub ToolStripTextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
-        ' This is a prefix match, and single quotes are doubled so the filter string stays valid.
+        ' This is a prefix match. Single quotes are doubled and wildcards and brackets are bracketed,
+        ' so the filter string stays valid and they are matched literally.
         ' For example, "O'N" becomes "Cliente LIKE 'O''N%'". An empty box gives "LIKE '%'", which
         ' still hides rows whose Cliente is null.
-        CientesBindingSource.Filter = "Cliente LIKE '" & ToolStripTextBox1.Text.Replace("'", "''") & "%'"
+        CientesBindingSource.Filter = "Cliente LIKE '" & EscaparLike(ToolStripTextBox1.Text) & "%'"
     End Sub
+
+    Private Function EscaparLike(ByVal texto As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texto
+            Select Case c
+                Case "["c, "]"c, "*"c, "%"c
+                    sb.Append("[").Append(c).Append("]")
+                Case "'"c
+                    sb.Append("''")
+                Case Else
+                    sb.Append(c)
+            End Select
+        Next
+        Return sb.ToString()
+    End Function
 
     Private Sub ClienteDataGridView_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles ClienteDataGridView.CellBeginEdit
         ' Any edit started in the grid enables Save.

@@ -293,6 +293,8 @@ Public Class GastosTests
                              c.ToolStripButton5.PerformClick()
                          Next
                          c.ClienteDataGridView.CurrentCell = c.ClienteDataGridView.Rows(0).Cells(1)
+                         c.ToolStripTextBox1.Text = "Ma*r"
+                         Assert.Equal(0, c.ClienteDataGridView.RowCount)
                          c.ToolStripTextBox1.Text = "Mar"
                          Assert.Equal(1, c.ClienteDataGridView.RowCount)
                          c.ToolStripButton8.PerformClick()
