@@ -310,8 +310,8 @@ Public Class DialogoParejas
                     parejas.Tratamiento3TextBox.Text = Tratamiento3TextBox.Text
 
                     ' Validate and EndEdit push the text box values into the current row before
-                    ' Update writes it to the database. Any failure in this block is swallowed and
-                    ' the dialog still closes.
+                    ' Update writes it to the database. Any failure in this block is reported and
+                    ' the dialog stays open.
                     parejas.Validate()
                     parejas.ParejasBindingSource.EndEdit()
                     parejas.ParejasTableAdapter.Update(parejas.AviCDatosDataSet.Parejas)
@@ -320,10 +320,12 @@ Public Class DialogoParejas
                         My.Computer.Audio.Play(Application.StartupPath + "\Resource\avanceNuevo.wav", AudioPlayMode.Background)
                     End If
                 Catch ex1 As Exception
+                    MsgBox(ex1.Message, MsgBoxStyle.Exclamation)
                     Err.Clear()
+                    Exit Sub
                 End Try
 
-                ' Closes even when the save above failed.
+                ' Reached only when the save above succeeded.
                 Me.Close()
                 If Form1.ActivaSonido.Checked = True Then
                     My.Computer.Audio.Play(Application.StartupPath + "\Resource\avanceNuevo.wav", AudioPlayMode.Background)
