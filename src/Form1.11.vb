@@ -124,7 +124,7 @@ Partial Public Class Form1
                 ' Longer notes are split into chunks of 40, 40 and 42 characters on three lines.
                 ' For a 100-character note the lines hold characters 0-39, 40-79 and 80-99;
                 ' anything after character 122 is not printed.
-                If NotaTextBox.TextLength >= 40 Then
+                If NotaTextBox.TextLength > 47 Then
                     e.Graphics.DrawString("Nota:", New Font("Arial", 8, FontStyle.Bold), br, 420, 420)
                     e.Graphics.DrawRectangle(pn, New Rectangle(480, 415, 280, 60))
                     ' This moves the selection in the on-screen NotaTextBox, and it stays on the
@@ -194,7 +194,7 @@ Partial Public Class Form1
                 End If
 
                 ' Same 40/40/42 split as in the layout with parents, moved up to y=260.
-                If NotaTextBox.TextLength >= 40 Then
+                If NotaTextBox.TextLength > 47 Then
                     e.Graphics.DrawString("Nota:", New Font("Arial", 8, FontStyle.Bold), br, 420, 260)
                     e.Graphics.DrawRectangle(pn, New Rectangle(480, 255, 280, 60))
                     NotaTextBox.SelectionStart = 0
@@ -250,7 +250,7 @@ Partial Public Class Form1
             ' ImageToPrint2 is the PictureBox1 image taken when the preview was opened, not the
             ' image the box shows now.
             If CheckBox6.Checked = True Then
-                e.Graphics.DrawImage(ImageToPrint2, 20, 563, 25, 25)
+                If ImageToPrint2 IsNot Nothing Then e.Graphics.DrawImage(ImageToPrint2, 20, 563, 25, 25)
                 ' The dashed line runs across the page at y=575, through the middle of the 25-high
                 ' image.
                 e.Graphics.DrawLine(dpn, 10, 575, 810, 575)
