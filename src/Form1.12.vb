@@ -76,7 +76,7 @@ Partial Public Class Form1
             ' The preview opens only when SetupThePrinting returns True; otherwise the columns are
             ' still restored below.
             If SetupThePrinting() Then
-                Dim PrintPreviewDialog1 As New PrintPreviewDialog
+                Using PrintPreviewDialog1 As New PrintPreviewDialog
                 PrintPreviewDialog1.Document = PrintDocument1
                 PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
                 PrintPreviewDialog1.WindowState = FormWindowState.Maximized
@@ -97,7 +97,14 @@ Partial Public Class Form1
                 ' ShowDialog is modal, so the restore lines below run only after the preview
                 ' closes and the preview renders with the chosen columns hidden.
                 PrintPreviewDialog1.ShowDialog()
+                End Using
             End If
+        Catch ex As Exception
+            ' Description and number are joined with no separator, so an error text ends directly
+            ' in its code.
+            MsgBox(Err.Description & Err.Number, vbCritical + vbOKOnly, "CuniCria Error . . .")
+            Err.Clear()
+        Finally
             ' All eleven columns are made visible regardless of their state before printing, so a
             ' column hidden elsewhere comes back after a preview.
             PajarosDataGridView.Columns(0).Visible = True
@@ -111,11 +118,6 @@ Partial Public Class Form1
             PajarosDataGridView.Columns(8).Visible = True
             PajarosDataGridView.Columns(9).Visible = True
             PajarosDataGridView.Columns(10).Visible = True
-        Catch ex As Exception
-            ' Description and number are joined with no separator, so an error text ends directly
-            ' in its code.
-            MsgBox(Err.Description & Err.Number, vbCritical + vbOKOnly, "CuniCria Error . . .")
-            Err.Clear()
         End Try
     End Sub
     Private Sub ImrimToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ImrimToolStripMenuItem.Click
