@@ -79,6 +79,7 @@ Partial Public Class Form1
             ' Both the sale and the optional removal from the herd follow this answer, so No
             ' leaves both tables untouched.
             If MsgBox(" PRECAUCIÓN, Se van a registrar como vendidos los conejos seleccionados y serán eliminados del registro del criadero ¿Deseas continuar? ", vbYesNo + vbInformation, "Baja de conejos") = vbNo Then
+                Cursor = Cursors.Default
                 Exit Sub
             End If
 
