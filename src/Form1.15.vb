@@ -20,9 +20,20 @@ Partial Public Class Form1
     ''' </summary>
     Public Function lineapedigri() As Integer
 
-        ' Any exception, such as there being no current row, is swallowed. Boxes filled before the
-        ' failure keep their new text and the ones after it keep their previous text.
+        ' With no current row the boxes are cleared. Any other exception is swallowed. Boxes filled
+        ' before the failure keep their new text and the ones after it keep their previous text.
         Try
+
+            If PajarosDataGridView.CurrentRow Is Nothing Then
+                texhijo.Text = ""
+                Texmpadre.Text = ""
+                Texmadre.Text = ""
+                If TabControl1.SelectedIndex = "4" Then
+                    padreuno.Text = ""
+                    madreuno.Text = ""
+                End If
+                Return 0
+            End If
 
             texhijo.Text = ""
 
@@ -527,9 +538,11 @@ Partial Public Class Form1
                 lineapedigri()
             Else
                 texhijo.Text = ""
-                texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(2).Value & vbCrLf
-                texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(3).Value & vbCrLf
-                texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(6).Value & vbCrLf
+                If PajarosDataGridView.CurrentRow IsNot Nothing Then
+                    texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(2).Value & vbCrLf
+                    texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(3).Value & vbCrLf
+                    texhijo.Text = texhijo.Text & PajarosDataGridView.CurrentRow.Cells(6).Value & vbCrLf
+                End If
             End If
         End If
         Try
