@@ -327,6 +327,7 @@ Partial Public Class Form1
             Button28.Enabled = False
             Button32.Enabled = False
         Catch ex As Exception
+            MsgBox("No se pudo guardar la etiqueta: " & ex.Message, vbExclamation)
             Err.Clear()
         End Try
     End Sub
@@ -399,12 +400,20 @@ Partial Public Class Form1
             If contrPedrigri = 1 Then
                 Texmpadre.SelectAll()
                 Texmpadre.Text = portapapelespedigri
+                Dim Lineaspadre() As String = Split(Texmpadre.Text & vbCrLf & vbCrLf, vbCrLf)
+                FPadreTextBox.Text = Lineaspadre(0)
+                FPadreAnillaTextBox.Text = Lineaspadre(1)
+                FPadreVariedadTextBox.Text = Lineaspadre(2)
             End If
             If contrPedrigri = 2 Then
                 Texmadre.SelectAll()
                 ' The pasted text may hold any number of lines. The TextChanged handler cuts the
                 ' mother label to three.
                 Texmadre.Text = portapapelespedigri
+                Dim Lineasmadre() As String = Split(Texmadre.Text & vbCrLf & vbCrLf, vbCrLf)
+                FMadreTextBox.Text = Lineasmadre(0)
+                FMadreAnillaTextBox.Text = Lineasmadre(1)
+                FMadreVariedadTextBox.Text = Lineasmadre(2)
             End If
             If contrPedrigri = 3 Then
                 Campo3TextBox.SelectAll()
@@ -430,6 +439,7 @@ Partial Public Class Form1
             ' once.
             PegarToolStripMenuItem1.Enabled = False
         Catch ex As Exception
+            MsgBox("No se pudo guardar la etiqueta: " & ex.Message, vbExclamation)
             Err.Clear()
         End Try
     End Sub
@@ -449,7 +459,8 @@ Partial Public Class Form1
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
                     ' Find returns -1 when no row has that key.
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
             End If
             If contrPedrigri = 2 Then ' madre
@@ -459,7 +470,8 @@ Partial Public Class Form1
                 If contactborramientopedigri(0).ToString = "" Then
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
             End If
             If contrPedrigri = 3 Then ' Hijo De Otro
@@ -470,7 +482,8 @@ Partial Public Class Form1
                 If contactborramientopedigri(0).ToString = "" Then
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
             End If
 
@@ -482,7 +495,8 @@ Partial Public Class Form1
                 If contactborramientopedigri(0).ToString = "" Then
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
 
 
@@ -495,7 +509,8 @@ Partial Public Class Form1
                 If contactborramientopedigri(0).ToString = "" Then
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
 
             End If
@@ -507,7 +522,8 @@ Partial Public Class Form1
                 If contactborramientopedigri(0).ToString = "" Then
                     MsgBox("No puedo encontrar el Ide.conejo, esta función debe tener un identificador para poder localizarle", vbInformation) : Exit Sub
                 Else
-                    PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    Dim indicepedigri As Integer = PajarosBindingSource.Find("Pajaro", contactborramientopedigri(0))
+                    If indicepedigri = -1 Then MsgBox("No puedo encontrar el Ide.conejo " & contactborramientopedigri(0), vbInformation) Else PajarosBindingSource.Position = indicepedigri
                 End If
             End If
         Catch ex As Exception
