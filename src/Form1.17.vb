@@ -395,11 +395,12 @@ Partial Public Class Form1
     Private Sub DejanosTuCo_Click(sender As Object, e As EventArgs) Handles DejanosTuCo.Click
         ' In .NET Framework, Process uses the shell by default, so a URL opens in the default
         ' browser.
-        Dim Pweb As New Process()
-        With Pweb
-            .StartInfo.FileName = "http://www.contacto-criadores.example/"
-            .Start()
-        End With
+        Using Pweb As New Process()
+            With Pweb
+                .StartInfo.FileName = "http://www.contacto-criadores.example/"
+                .Start()
+            End With
+        End Using
     End Sub
 
     ''' <summary>
