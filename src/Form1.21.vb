@@ -25,6 +25,13 @@ Partial Public Class Form1
         Dim rect3 As Rectangle
         Dim rectangulomadre As Rectangle
         Dim rectangulopadre As Rectangle
+        Dim fuente8 As New Font("Arial", 8, FontStyle.Regular)
+        Dim fuente8n As New Font("Arial", 8, FontStyle.Bold)
+        Dim fuente9 As New Font("Arial", 9, FontStyle.Regular)
+        Dim fuente10 As New Font("Arial", 10, FontStyle.Regular)
+        Dim fuente12n As New Font("Arial", 12, FontStyle.Bold)
+        Dim myPen As Pen = New Pen(Drawing.Color.Black, 0.5)
+        Dim sbrush As New SolidBrush(Drawing.Color.Black)
         Try
 
             Dim porcentaje As Integer
@@ -48,11 +55,7 @@ Partial Public Class Form1
             fstr4.Alignment = StringAlignment.Center              ' Change the text's alignment
 
 
-            Dim myPen As Pen = New Pen(Drawing.Color.Black, 0.5)
-            Dim sbrush As New SolidBrush(Drawing.Color.Black)
-
-
-            e.Graphics.DrawString("Pedigí del conejo 5º", New Font("Arial", 12, FontStyle.Bold), sbrush, 340, 50)
+            e.Graphics.DrawString("Pedigí del conejo 5º", fuente12n, sbrush, 340, 50)
 
 
             If CheckBox7.Checked = True Then 'mostrar fecha
@@ -60,7 +63,7 @@ Partial Public Class Form1
                 ' "Long Date" follows the current culture, so the wording of the printed date
                 ' depends on the machine's regional settings.
                 Dim CurrentDate As String = Format(Today, "Long Date")
-                e.Graphics.DrawString(CurrentDate, New Font("Arial", 8, FontStyle.Regular), sbrush, 110, 80)
+                e.Graphics.DrawString(CurrentDate, fuente8, sbrush, 110, 80)
 
 
 
@@ -82,14 +85,14 @@ Partial Public Class Form1
                 Dim nifc As String = GetSetting("MyApp", "FormSettings", "avinifx", "")
 
 
-                e.Graphics.DrawString("Criador", New Font("Arial", 8, FontStyle.Bold), sbrush, 110, 100)
-                e.Graphics.DrawString("Nombre:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 121)
-                e.Graphics.DrawString("Dirección:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 141)
-                e.Graphics.DrawString("Localidad:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 161)
-                e.Graphics.DrawString("Provincia:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 181)
-                e.Graphics.DrawString("Criador", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 201)
-                e.Graphics.DrawString("Tfno", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 221)
-                e.Graphics.DrawString("Nif", New Font("Arial", 8, FontStyle.Regular), sbrush, 270, 221)
+                e.Graphics.DrawString("Criador", fuente8n, sbrush, 110, 100)
+                e.Graphics.DrawString("Nombre:", fuente8, sbrush, 50, 121)
+                e.Graphics.DrawString("Dirección:", fuente8, sbrush, 50, 141)
+                e.Graphics.DrawString("Localidad:", fuente8, sbrush, 50, 161)
+                e.Graphics.DrawString("Provincia:", fuente8, sbrush, 50, 181)
+                e.Graphics.DrawString("Criador", fuente8, sbrush, 50, 201)
+                e.Graphics.DrawString("Tfno", fuente8, sbrush, 50, 221)
+                e.Graphics.DrawString("Nif", fuente8, sbrush, 270, 221)
 
                 Dim pointrn As New Point(110, 120)
                 Dim sizern1 As New Size(280, 20)
@@ -124,28 +127,28 @@ Partial Public Class Form1
 
                 ' Each value is laid out inside its box and cut at the box edge, so text longer
                 ' than 280 x 20 is not fully printed.
-                e.Graphics.DrawRectangle(myPen, rectanglevre) : e.Graphics.DrawString(nombrecri, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre2) : e.Graphics.DrawString(direccioncri, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre2, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre3) : e.Graphics.DrawString(localidadcri, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre3, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre4) : e.Graphics.DrawString(provinciacri, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre4, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre5) : e.Graphics.DrawString(numerocri, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre5, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre) : e.Graphics.DrawString(nombrecri, fuente10, Brushes.Black, rectanglevre, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre2) : e.Graphics.DrawString(direccioncri, fuente10, Brushes.Black, rectanglevre2, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre3) : e.Graphics.DrawString(localidadcri, fuente10, Brushes.Black, rectanglevre3, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre4) : e.Graphics.DrawString(provinciacri, fuente10, Brushes.Black, rectanglevre4, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre5) : e.Graphics.DrawString(numerocri, fuente10, Brushes.Black, rectanglevre5, fstr)
                 ' Phone and NIF use fstr3, which centres them both ways in their 90-wide boxes.
-                e.Graphics.DrawRectangle(myPen, rectanglenefp) : e.Graphics.DrawString(telefonoc, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglenefp, fstr3)
-                e.Graphics.DrawRectangle(myPen, rectanglenefm) : e.Graphics.DrawString(nifc, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglenefm, fstr3)
+                e.Graphics.DrawRectangle(myPen, rectanglenefp) : e.Graphics.DrawString(telefonoc, fuente10, Brushes.Black, rectanglenefp, fstr3)
+                e.Graphics.DrawRectangle(myPen, rectanglenefm) : e.Graphics.DrawString(nifc, fuente10, Brushes.Black, rectanglenefm, fstr3)
 
 
             End If
             'mostrar cliente
             If CheckBox10.Checked = False AndAlso CheckBox10.Checked = True Then
 
-                e.Graphics.DrawString("Cliente", New Font("Arial", 8, FontStyle.Bold), sbrush, 50, 100)
-                e.Graphics.DrawString("Nombre:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 121)
-                e.Graphics.DrawString("Dirección:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 141)
-                e.Graphics.DrawString("Municipio:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 161)
-                e.Graphics.DrawString("Localidad:", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 181)
-                e.Graphics.DrawString("Criadero", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 201)
-                e.Graphics.DrawString("Tfno", New Font("Arial", 8, FontStyle.Regular), sbrush, 50, 221)
-                e.Graphics.DrawString("Nif", New Font("Arial", 8, FontStyle.Regular), sbrush, 270, 221)
+                e.Graphics.DrawString("Cliente", fuente8n, sbrush, 50, 100)
+                e.Graphics.DrawString("Nombre:", fuente8, sbrush, 50, 121)
+                e.Graphics.DrawString("Dirección:", fuente8, sbrush, 50, 141)
+                e.Graphics.DrawString("Municipio:", fuente8, sbrush, 50, 161)
+                e.Graphics.DrawString("Localidad:", fuente8, sbrush, 50, 181)
+                e.Graphics.DrawString("Criadero", fuente8, sbrush, 50, 201)
+                e.Graphics.DrawString("Tfno", fuente8, sbrush, 50, 221)
+                e.Graphics.DrawString("Nif", fuente8, sbrush, 270, 221)
 
 
                 Dim pointrn As New Point(110, 120)
@@ -178,13 +181,13 @@ Partial Public Class Form1
 
 
 
-                e.Graphics.DrawRectangle(myPen, rectanglevre) : e.Graphics.DrawString(TextBox31.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre2) : e.Graphics.DrawString(TextBox32.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre2, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre3) : e.Graphics.DrawString(TextBox34.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre3, fstr)
-                e.Graphics.DrawRectangle(myPen, rectanglevre4) : e.Graphics.DrawString(TextBox35.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglevre4, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre) : e.Graphics.DrawString(TextBox31.Text, fuente10, Brushes.Black, rectanglevre, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre2) : e.Graphics.DrawString(TextBox32.Text, fuente10, Brushes.Black, rectanglevre2, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre3) : e.Graphics.DrawString(TextBox34.Text, fuente10, Brushes.Black, rectanglevre3, fstr)
+                e.Graphics.DrawRectangle(myPen, rectanglevre4) : e.Graphics.DrawString(TextBox35.Text, fuente10, Brushes.Black, rectanglevre4, fstr)
                 e.Graphics.DrawRectangle(myPen, rectanglevre5)
-                e.Graphics.DrawRectangle(myPen, rectanglenefp) : e.Graphics.DrawString(TextBox37.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglenefp, fstr3)
-                e.Graphics.DrawRectangle(myPen, rectanglenefm) : e.Graphics.DrawString(TextBox38.Text, New Font("Arial", 10, FontStyle.Regular), Brushes.Black, rectanglenefm, fstr3)
+                e.Graphics.DrawRectangle(myPen, rectanglenefp) : e.Graphics.DrawString(TextBox37.Text, fuente10, Brushes.Black, rectanglenefp, fstr3)
+                e.Graphics.DrawRectangle(myPen, rectanglenefm) : e.Graphics.DrawString(TextBox38.Text, fuente10, Brushes.Black, rectanglenefm, fstr3)
             End If
 
 
@@ -197,21 +200,21 @@ Partial Public Class Form1
             e.Graphics.DrawRectangle(myPen, rectangulopadre)
             ' The child box reuses rectangulopadre. It is reassigned for the father right after,
             ' so nothing later refers to the child's rectangle.
-            e.Graphics.DrawString(texhijo.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rectangulopadre, fstr)
+            e.Graphics.DrawString(texhijo.Text, fuente9, Brushes.Black, rectangulopadre, fstr)
 
             'en segundo lugar pintamos el padre
             Dim pointrnpadre As New Point(305, 310)                               'punto 1
             Dim sizern As New Size(200, 50)                         'punto 2
             rectangulopadre = New Rectangle(pointrnpadre, sizern)
             e.Graphics.DrawRectangle(myPen, rectangulopadre)
-            e.Graphics.DrawString(Texmpadre.Text, New Font("Arial", 9, FontStyle.Regular), System.Drawing.Brushes.Black, rectangulopadre, fstr)
+            e.Graphics.DrawString(Texmpadre.Text, fuente9, System.Drawing.Brushes.Black, rectangulopadre, fstr)
 
             'en tercer lugar pintamos la madre
             Dim pointrnmadre As New Point(305, 550)                               'punto 1
             Dim sizernmadre As New Size(200, 50)                         'punto 2
             rectangulomadre = New Rectangle(pointrnmadre, sizernmadre)
             e.Graphics.DrawRectangle(myPen, rectangulomadre)
-            e.Graphics.DrawString(Texmadre.Text, New Font("Arial", 9, FontStyle.Regular), System.Drawing.Brushes.Black, rectangulomadre, fstr)
+            e.Graphics.DrawString(Texmadre.Text, fuente9, System.Drawing.Brushes.Black, rectangulomadre, fstr)
 
 
 
@@ -236,27 +239,27 @@ Partial Public Class Form1
             Dim sizernab1 As New Size(200, 50)
             rect3 = New Rectangle(pointrnab1, sizernab1)
             e.Graphics.DrawRectangle(myPen, rect3)
-            e.Graphics.DrawString(Campo3TextBox.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect3, fstr)
+            e.Graphics.DrawString(Campo3TextBox.Text, fuente9, Brushes.Black, rect3, fstr)
 
             Dim pointrnab2 As New Point(560, 370)
             Dim sizernab2 As New Size(200, 50)
             Dim rect4 As Rectangle = New Rectangle(pointrnab2, sizernab2)
             e.Graphics.DrawRectangle(myPen, rect4)
-            e.Graphics.DrawString(FCriadorTextBox.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect4, fstr)
+            e.Graphics.DrawString(FCriadorTextBox.Text, fuente9, Brushes.Black, rect4, fstr)
 
 
             Dim pointrnab3 As New Point(560, 490)
             Dim sizernab3 As New Size(200, 50)
             Dim rect6 As Rectangle = New Rectangle(pointrnab3, sizernab3)
             e.Graphics.DrawRectangle(myPen, rect6)
-            e.Graphics.DrawString(FMadre2Otro100TextBox.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect6, fstr)
+            e.Graphics.DrawString(FMadre2Otro100TextBox.Text, fuente9, Brushes.Black, rect6, fstr)
 
 
             Dim pointrn7 As New Point(560, 610)
             Dim sizern7 As New Size(200, 50)
             Dim rect7 As Rectangle = New Rectangle(pointrn7, sizern7)
             e.Graphics.DrawRectangle(myPen, rect7)
-            e.Graphics.DrawString(FPadre2Otro100TextBox.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect7, fstr)
+            e.Graphics.DrawString(FPadre2Otro100TextBox.Text, fuente9, Brushes.Black, rect7, fstr)
 
 
             ' The father's box ends at x = 505. His parents' box centres are y = 275 (250 + 25)
@@ -326,8 +329,8 @@ Partial Public Class Form1
                         ' Position moves to the matched animal, so their content depends on this
                         ' move. Exit For means only the first matching grid row is used.
                         PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", tehembra)
-                        e.Graphics.DrawString(Texmpadre.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect1padre, fstr)
-                        e.Graphics.DrawString(Texmadre.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect1madre, fstr)
+                        e.Graphics.DrawString(Texmpadre.Text, fuente9, Brushes.Black, rect1padre, fstr)
+                        e.Graphics.DrawString(Texmadre.Text, fuente9, Brushes.Black, rect1madre, fstr)
                         Exit For
                     End If
                 Next
@@ -352,8 +355,8 @@ Partial Public Class Form1
                     'Comprobar los pájaros que coinciden
                     If row.Cells(2).Value.ToString = tehhembra Then
                         PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", tehhembra)
-                        e.Graphics.DrawString(Texmpadre.Text, New Font("Arial", 9, FontStyle.Regular), System.Drawing.Brushes.Black, rect2padre, fstr)
-                        e.Graphics.DrawString(Texmadre.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect2madre, fstr)
+                        e.Graphics.DrawString(Texmpadre.Text, fuente9, System.Drawing.Brushes.Black, rect2padre, fstr)
+                        e.Graphics.DrawString(Texmadre.Text, fuente9, Brushes.Black, rect2madre, fstr)
                         Exit For
                     End If
                 Next
@@ -377,8 +380,8 @@ Partial Public Class Form1
                     'Comprobar los pájaros que coinciden
                     If row.Cells(2).Value.ToString = tehembracampo3 Then
                         PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", tehembracampo3)
-                        e.Graphics.DrawString(Texmpadre.Text, New Font("Arial", 9, FontStyle.Regular), System.Drawing.Brushes.Black, rect3padre, fstr)
-                        e.Graphics.DrawString(Texmadre.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect3madre, fstr)
+                        e.Graphics.DrawString(Texmpadre.Text, fuente9, System.Drawing.Brushes.Black, rect3padre, fstr)
+                        e.Graphics.DrawString(Texmadre.Text, fuente9, Brushes.Black, rect3madre, fstr)
                         Exit For
                     End If
                 Next
@@ -402,8 +405,8 @@ Partial Public Class Form1
                     'Comprobar los pájaros que coinciden
                     If row.Cells(2).Value.ToString = tehembramadre Then
                         PajarosBindingSource.Position = PajarosBindingSource.Find("Pajaro", tehembramadre)
-                        e.Graphics.DrawString(Texmpadre.Text, New Font("Arial", 9, FontStyle.Regular), System.Drawing.Brushes.Black, rect4padre, fstr)
-                        e.Graphics.DrawString(Texmadre.Text, New Font("Arial", 9, FontStyle.Regular), Brushes.Black, rect4madre, fstr)
+                        e.Graphics.DrawString(Texmpadre.Text, fuente9, System.Drawing.Brushes.Black, rect4padre, fstr)
+                        e.Graphics.DrawString(Texmadre.Text, fuente9, Brushes.Black, rect4madre, fstr)
                         Exit For
                     End If
                 Next
@@ -497,6 +500,14 @@ Partial Public Class Form1
             ' the sheet is always a single page.
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "Error . . . ")
             Err.Clear()
+        Finally
+            fuente8.Dispose()
+            fuente8n.Dispose()
+            fuente9.Dispose()
+            fuente10.Dispose()
+            fuente12n.Dispose()
+            myPen.Dispose()
+            sbrush.Dispose()
         End Try
 
     End Sub
