@@ -52,6 +52,8 @@ Partial Public Class Form1
                 For Each Fila In PajarosDataGridView.Rows
                     If (Fila.Selected) Then
                         Fila.Cells(1).Style.BackColor = Color.Blue                         'se marcan de azul los seleccionados en el datagridview
+                    ElseIf Fila.Cells(1).Style.BackColor = Color.Blue Then
+                        Fila.Cells(1).Style.BackColor = Color.Empty
                     End If
                 Next
 
@@ -104,6 +106,13 @@ Partial Public Class Form1
 
                 Next
 
+
+                ' Rows after the current one were not copied, so their blue mark is removed.
+                For Each Fila In PajarosDataGridView.Rows
+                    If Fila.Index > PajarosDataGridView.CurrentRow.Index AndAlso Fila.Cells(1).Style.BackColor = Color.Blue Then
+                        Fila.Cells(1).Style.BackColor = Color.Empty
+                    End If
+                Next
 
                 ' Validate and EndEdit commit the last added row. Without them Update would not
                 ' see that row. Fill then reloads the table from the database.
