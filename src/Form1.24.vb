@@ -343,7 +343,8 @@ Partial Public Class Form1
            If Me.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\guardar.wav", AudioPlayMode.Background)
 
        Catch ex As Exception
-           ' Errors from any step, including the save, are discarded without a message.
+           ' Errors from any step, including the save, are shown in a message.
+           MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "Error . . . ")
            Err.Clear()
        End Try
 
@@ -437,6 +438,7 @@ Partial Public Class Form1
            Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
            If Me.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\borrar.wav", AudioPlayMode.Background)
        Catch ex As Exception
+           MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "Error . . . ")
            Err.Clear()
        End Try
    End Sub
@@ -453,6 +455,7 @@ Partial Public Class Form1
            Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
            If Me.ActivaSonido.Checked = True Then My.Computer.Audio.Play(Application.StartupPath & "\Resource\borrar.wav", AudioPlayMode.Background)
        Catch ex As Exception
+           MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "Error . . . ")
            Err.Clear()
        End Try
    End Sub
