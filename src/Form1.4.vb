@@ -10,7 +10,7 @@ Partial Public Class Form1
         Try
             ' Doubling quotes keeps a name with an apostrophe from breaking the filter expression.
             ' The trailing % matches names that start with the typed text.
-            PajarosBindingSource.Filter = "Pajaro LIKE '" + Me.ToolStripTextBox5.Text.Replace("'", "''") + "%'"
+            PajarosBindingSource.Filter = "Pajaro LIKE '" + EscaparLike(Me.ToolStripTextBox5.Text) + "%'"
             If Lgenecarpeta.Checked = True Then
                 If ToolStripMenuItem2.Checked = True Then
                     ' The photo path is loaded only into the picture box of the open tab, tab 0 or
@@ -35,21 +35,38 @@ Partial Public Class Form1
     End Sub
 
 
+    Friend Shared Function EscaparLike(ByVal texto As String) As String
+        Dim sb As New System.Text.StringBuilder()
+        For Each c As Char In texto
+            If c = "["c OrElse c = "]"c OrElse c = "*"c OrElse c = "%"c Then
+                sb.Append("[").Append(c).Append("]")
+            ElseIf c = "'"c Then
+                sb.Append("''")
+            Else
+                sb.Append(c)
+            End If
+        Next
+        Return sb.ToString()
+    End Function
+
     Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click ' cancelar cambios
         Try
             ' The flag is cleared whether or not the reload below succeeds.
             If sipedidri = True Then
                 sipedidri = False
             End If
-            Dim CurrentRowIndex As String
-            ' The position is read before Fill, which rebuilds the rows. If the reloaded table has
-            ' fewer rows than the saved index, Rows throws and the handler ends before the status
-            ' and buttons are reset.
-            CurrentRowIndex = PajarosDataGridView.CurrentRow.Index ' se guarda la posicion
+            Dim CurrentRowIndex As String = "-1"
+            ' The position is read before Fill, which rebuilds the rows. It is restored only when
+            ' the reloaded table still has a row at that index.
+            If PajarosDataGridView.CurrentRow IsNot Nothing Then
+                CurrentRowIndex = PajarosDataGridView.CurrentRow.Index ' se guarda la posicion
+            End If
             ' Reloading from the database is what throws away the pending edits.
             PajarosTableAdapter.Fill(Me.AviCDatosDataSet.Pajaros)
-            PajarosDataGridView.Rows(CurrentRowIndex).Selected = True
-            PajarosDataGridView.CurrentCell = PajarosDataGridView.Rows(CurrentRowIndex).Cells(0)
+            If CInt(CurrentRowIndex) >= 0 AndAlso CInt(CurrentRowIndex) < PajarosDataGridView.Rows.Count Then
+                PajarosDataGridView.Rows(CurrentRowIndex).Selected = True
+                PajarosDataGridView.CurrentCell = PajarosDataGridView.Rows(CurrentRowIndex).Cells(0)
+            End If
 
             ToolStripButton21.Enabled = False
             ToolStripStatusLabel5.Text = "Sin cambios"
@@ -100,7 +117,7 @@ Partial Public Class Form1
             If Laágenesdatos.Checked = False Then
                 If ToolStripMenuItem2.Checked = True Then
                     ' The photo binding is taken off while the row is added and reloaded, and put
-                    ' back after MoveLast. If an error occurs in between, it stays off.
+                    ' back after MoveLast, or in the error handler if an error occurs in between.
                     fotoAve.DataBindings.Clear()
                 End If
 
@@ -150,6 +167,9 @@ Partial Public Class Form1
         Catch ex As Exception
 
 
+            If Laágenesdatos.Checked = False AndAlso ToolStripMenuItem2.Checked = True AndAlso fotoAve.DataBindings.Count = 0 Then
+                fotoAve.DataBindings.Add(New ImagenBinding(PajarosBindingSource, "Foto"))
+            End If
             ' Description and number are joined with no separator.
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
@@ -383,6 +403,7 @@ Partial Public Class Form1
             colorporsexo()
         Catch ex As Exception
 
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
             Exit Sub
         End Try
