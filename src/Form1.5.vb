@@ -81,15 +81,15 @@ Partial Public Class Form1
         If Me.PajarosDataGridView.RowCount <> 0 Then
 
 
-            ' Columns 5, 8 and 10 disable both ToolStripMenuItem18 and paste. The Else branch
-            ' re-enables only ToolStripMenuItem18; PegarEnLaSelecciónToolStripMenuItem keeps
-            ' whatever state it already had.
+            ' Columns 5, 8 and 10 disable ToolStripMenuItem18 and hide paste. The Else branch
+            ' re-enables ToolStripMenuItem18 and shows paste again; copy and paste set whether it is enabled.
             If PajarosDataGridView.CurrentCell.ColumnIndex = 5 Or PajarosDataGridView.CurrentCell.ColumnIndex = 8 Or PajarosDataGridView.CurrentCell.ColumnIndex = 10 Then
                 ToolStripMenuItem18.Enabled = False
-                PegarEnLaSelecciónToolStripMenuItem.Enabled = False
+                PegarEnLaSelecciónToolStripMenuItem.Visible = False
 
             Else
                 ToolStripMenuItem18.Enabled = True
+                PegarEnLaSelecciónToolStripMenuItem.Visible = True
 
             End If
         End If
@@ -190,8 +190,9 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
-            ' Any failure while saving is swallowed with no message. The grid keeps the new values
+            ' Any failure while saving is shown in a message. The grid keeps the new values
             ' in memory, estado stays open and no sound plays.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -224,6 +225,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -253,6 +255,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -282,6 +285,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -311,6 +315,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -342,6 +347,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -371,6 +377,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
@@ -400,6 +407,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
 
         End Try
