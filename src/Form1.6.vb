@@ -161,6 +161,7 @@ Partial Public Class Form1
                 My.Computer.Audio.Play(Application.StartupPath + "\Resource\borrar.wav", AudioPlayMode.Background)
             End If
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -171,7 +172,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Sets the bound Sexo box to M and saves at once. The H, X and empty-value items do the same,
-    ''' and without a RowCount check, a failure on an empty grid is swallowed by the Catch.
+    ''' and without a RowCount check, a failure on an empty grid is shown by the Catch.
     ''' </summary>
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
         Try
@@ -181,6 +182,7 @@ Partial Public Class Form1
             Me.PajarosBindingSource.EndEdit()
             Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -193,6 +195,7 @@ Partial Public Class Form1
             Me.PajarosBindingSource.EndEdit()
             Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -204,6 +207,7 @@ Partial Public Class Form1
             Me.PajarosBindingSource.EndEdit()
             Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -216,6 +220,7 @@ Partial Public Class Form1
             Me.PajarosBindingSource.EndEdit()
             Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -248,6 +253,7 @@ Partial Public Class Form1
 
             foco.Focus()
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -425,6 +431,7 @@ Partial Public Class Form1
             Me.PajarosBindingSource.EndEdit()
             Me.PajarosTableAdapter.Update(Me.AviCDatosDataSet.Pajaros)
         Catch ex As Exception
+            MsgBox(Err.Description, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
