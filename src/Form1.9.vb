@@ -477,11 +477,11 @@ Partial Public Class Form1
     ''' <summary>
     ''' Handling DataError stops the grid from showing its own error dialog. The bad value is
     ''' replaced with "0,00", which uses a comma as the decimal separator. On Error covers the case
-    ''' where there is no current cell.
+    ''' where the failing cell cannot be written.
     ''' </summary>
     Private Sub PajarosDataGridView_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles PajarosDataGridView.DataError
         On Error Resume Next
-        PajarosDataGridView.CurrentCell.Value = "0,00"
+        PajarosDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "0,00"
     End Sub
 
     ''' <summary>
@@ -490,6 +490,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub PajarosDataGridView_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles PajarosDataGridView.EditingControlShowing
         Dim valor As TextBox = CType(e.Control, TextBox)
+        RemoveHandler valor.KeyPress, AddressOf validar_Keypress
         AddHandler valor.KeyPress, AddressOf validar_Keypress
     End Sub
 
