@@ -88,7 +88,8 @@ Partial Public Class Informes
     Private Sub ToolStripButton21_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton21.Click
         Try
             ' Plain text goes into a .doc file. The file is overwritten on each export.
-            Using Sw As New StreamWriter("c:\archivo.doc")
+            Dim ruta As String = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "archivo.doc")
+            Using Sw As New StreamWriter(ruta)
                 Dim sbltr As String = String.Empty
                 With Me.DataGridView5
                     For Fila As Integer = 0 To .RowCount - 1
@@ -105,7 +106,7 @@ Partial Public Class Informes
             End Using
             ' The Using block has already closed the file, so the opening program does not find it
             ' locked.
-            Process.Start("c:\archivo.doc")
+            Process.Start(ruta)
         Catch ex As Exception
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Information, "CuniCria Error . . .")
             Err.Clear()
@@ -140,15 +141,15 @@ Partial Public Class Informes
             If Guardadialogo.ShowDialog() = DialogResult.OK Then
                 Dim gf As ChartImageFormat = ChartImageFormat.Bmp
                 ' The checks run in order and only the matching one takes effect. An ending not
-                ' listed stays BMP. EndsWith is case-sensitive, so "GRAF.JPG" is saved as BMP.
-                If Guardadialogo.FileName.EndsWith("bmp") Then gf = ChartImageFormat.Bmp
-                If Guardadialogo.FileName.EndsWith("jpg") Then gf = ChartImageFormat.Jpeg
-                If Guardadialogo.FileName.EndsWith("emf") Then gf = ChartImageFormat.Emf
-                If Guardadialogo.FileName.EndsWith("gif") Then gf = ChartImageFormat.Gif
-                If Guardadialogo.FileName.EndsWith("png") Then gf = ChartImageFormat.Png
-                If Guardadialogo.FileName.EndsWith("tif") Then gf = ChartImageFormat.Tiff
+                ' listed stays BMP. The checks ignore case, so "GRAF.JPG" is saved as JPEG.
+                If Guardadialogo.FileName.EndsWith("bmp", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Bmp
+                If Guardadialogo.FileName.EndsWith("jpg", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Jpeg
+                If Guardadialogo.FileName.EndsWith("emf", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Emf
+                If Guardadialogo.FileName.EndsWith("gif", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Gif
+                If Guardadialogo.FileName.EndsWith("png", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Png
+                If Guardadialogo.FileName.EndsWith("tif", System.StringComparison.OrdinalIgnoreCase) Then gf = ChartImageFormat.Tiff
                 ' SVG appears in the filter but is turned away here before anything is written.
-                If Guardadialogo.FileName.EndsWith("svg") Then
+                If Guardadialogo.FileName.EndsWith("svg", System.StringComparison.OrdinalIgnoreCase) Then
                     MsgBox("No es valido el formato", MsgBoxStyle.Information, )
                     Exit Sub
                 End If
