@@ -62,11 +62,11 @@ Partial Public Class Informes
         ' Assigning the text converts it to a number, so empty or non-numeric text raises an
         ' error. That error jumps to L0 and is cleared without any message.
         Chart1.Series.Item(0).BorderWidth = ToolStripComboBox1.Text
-        ' Whenever more than one series exists, series 1 and 2 both get the same width as series
-        ' 0.
+        ' Whenever more than one series exists, series 1 gets the same width as series 0, and
+        ' series 2 does too when it exists.
         If Chart1.Series.Count > 1 Then
             Chart1.Series.Item(1).BorderWidth = ToolStripComboBox1.Text
-            Chart1.Series.Item(2).BorderWidth = ToolStripComboBox1.Text
+            If Chart1.Series.Count > 2 Then Chart1.Series.Item(2).BorderWidth = ToolStripComboBox1.Text
         End If
         ' The clamp runs after the width has been applied. Typing 80 sets width 80 first, then
         ' writing 50 back raises TextChanged again and sets width 50.
@@ -84,7 +84,7 @@ L0:
         Chart1.Series.Item(0).BorderWidth = ToolStripComboBox2.Text
         If Chart1.Series.Count > 1 Then
             Chart1.Series.Item(1).BorderWidth = ToolStripComboBox2.Text
-            Chart1.Series.Item(2).BorderWidth = ToolStripComboBox2.Text
+            If Chart1.Series.Count > 2 Then Chart1.Series.Item(2).BorderWidth = ToolStripComboBox2.Text
         End If
         If Val(ToolStripComboBox2.Text) > 50 Then ToolStripComboBox2.Text = 50
 L0:
