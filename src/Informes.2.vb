@@ -21,6 +21,7 @@ Partial Public Class Informes
             ' A cell that raises an error is skipped and the loop continues. Val gives 0 for empty
             ' or non-numeric text, so the cells "3", "" and "2" add up to 5.
             On Error Resume Next
+            If "Total:".Equals(row.Cells(0).Value) Then Continue For
             xtotales = xtotales + Val(row.Cells(1).Value)
 
             xmale = xmale + Val(row.Cells(2).Value)
@@ -28,6 +29,7 @@ Partial Public Class Informes
             xfemale = xfemale + Val(row.Cells(3).Value)
 
         Next
+        On Error GoTo 0
 
         DataGridView5.Rows.Add()
         ' The totals go into the row just below the current cell, so the current cell must sit on
