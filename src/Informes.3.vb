@@ -11,6 +11,7 @@ Partial Public Class Informes
             'INICIAMOS EL SONIDO
             On Error Resume Next
             My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+            On Error GoTo 0
         End If
 
         CriasTableAdapter.Fill(AviCDatosDataSet.Crias)
@@ -39,6 +40,7 @@ Partial Public Class Informes
             DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
             DataGridView5.CurrentCell.Style.ForeColor = Color.Aqua
             DataGridView5.CurrentCell.Value = "No hay registros de conejos"
+            Cursor = Cursors.Hand
 
             Exit Sub
 
@@ -55,9 +57,9 @@ Partial Public Class Informes
         DataGridView5.Columns(0).Width = DataGridView5.Width / 2
 
         ' Counts rabbits whose sex cell, column 6, is blank; DBNull gives an empty string, so null
-        ' sexes count too. This runs before any filter, over every rabbit. As a Byte, y holds 0 to
-        ' 255, and a 256th blank row overflows it.
-        Dim y As Byte = "0"
+        ' sexes count too. This runs before any filter, over every rabbit. As an Integer, y holds
+        ' the count for any number of blank rows.
+        Dim y As Integer = "0"
         For Each fila As DataGridViewRow In PajarosDataGridView.Rows
             If fila.Cells(6).Value.ToString = "" Then y += 1
         Next
@@ -100,10 +102,10 @@ Partial Public Class Informes
         DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(0)
         DataGridView5.CurrentCell.Value = "Hembras"
         DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(1)
-        ' This replaces the male filter and is left in place after the method, so the source grid
-        ' shows only females until a filter is cleared again.
+        ' This replaces the male filter, and it is cleared again once the female count is read.
         PajarosBindingSource.Filter = "Sexo='H'"
         DataGridView5.CurrentCell.Value = PajarosDataGridView.RowCount
+        PajarosBindingSource.RemoveFilter()
         DataGridView5.CurrentRow.Cells(1).Style.ForeColor = Color.Peru
         DataGridView5.CurrentRow.Cells(1).Style.Font = New Font(Font.FontFamily, 9, FontStyle.Bold)
 
@@ -149,9 +151,11 @@ Partial Public Class Informes
             PajarosBindingSource.RemoveFilter()
             PajarosBindingSource.RemoveSort()
 
-            ' The columns are rebuilt only further down, so this message goes into whatever
-            ' columns the grid already has.
+            ' The report columns are rebuilt only further down, so this message gets a single
+            ' fresh column of its own.
             If PajarosDataGridView.RowCount = 0 Then
+                DataGridView5.Columns.Clear()
+                DataGridView5.Columns.Add("Columna", "               ")
                 DataGridView5.Rows.Add()
                 DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(0)
                 DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
