@@ -13,9 +13,10 @@ Partial Public Class Informes
             PajarosBindingSource.RemoveSort()
             '-----------Rutina para ver si hay datos en la tabla pajaros------------
             Dim k As Integer = PajarosDataGridView.RowCount
-            ' With no records, only the message row is written, into the grid's existing columns,
-            ' and the layout below is not rebuilt.
+            ' With no records, the grid is cleared to a single column and only the message row is
+            ' written, and the layout below is not rebuilt.
             If k = 0 Then
+                DataGridView5.Columns.Clear() : DataGridView5.Columns.Add("Columna", "               ")
                 DataGridView5.Rows.Add()
                 DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(0)
                 DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
