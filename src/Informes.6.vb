@@ -255,6 +255,7 @@ Partial Public Class Informes
             DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
             DataGridView5.CurrentCell.Style.ForeColor = Color.Blue
             DataGridView5.CurrentCell.Value = "No hay registros de gastos"
+            Chart1.Series.Clear()
             Exit Sub
         End If
 
