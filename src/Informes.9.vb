@@ -186,6 +186,7 @@ Partial Public Class Informes
 
 
             'iniciamos busqueda de puestas de la pareja
+            Me.ParejasDataGridView.CurrentCell = ParejasDataGridView.Rows(0).Cells(0)
             For Each Row2 As DataGridViewRow In ParejasDataGridView.Rows
                 ' Layings are read again from the top for each pair.
                 Me.PuestasDataGridView.CurrentCell = PuestasDataGridView.Rows(0).Cells(0)
@@ -344,11 +345,12 @@ Partial Public Class Informes
             PajarosBindingSource.RemoveSort()
 
             ' This test runs after the filter is removed, so it counts all rabbits. The message
-            ' row goes into whatever columns the grid already has, since they are rebuilt only
-            ' further down.
+            ' row goes into whatever columns the grid already has, or into one added here when it
+            ' has none, since they are rebuilt only further down.
             If PajarosDataGridView.RowCount = 0 Then
-                DataGridView5.Rows.Add()
-                DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(0)
+                If DataGridView5.ColumnCount = 0 Then DataGridView5.Columns.Add("Columna", "               ")
+                Dim filaMensaje As Integer = DataGridView5.Rows.Add()
+                DataGridView5.CurrentCell = DataGridView5.Rows(filaMensaje).Cells(0)
                 DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
                 DataGridView5.CurrentCell.Style.ForeColor = Drawing.Color.Aqua
                 DataGridView5.CurrentCell.Value = "No hay registros de conejos"
