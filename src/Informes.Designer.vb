@@ -2620,7 +2620,7 @@ Partial Class Informes
         '
         'EstadoDataGridViewTextBoxColumn
         '
-        Me.EstadoDataGridViewTextBoxColumn.ContextMenuStrip = Me.ContextMenuStrip1
+        Me.EstadoDataGridViewTextBoxColumn.ContextMenuStrip = Me.ContextMenuStrip2
         Me.EstadoDataGridViewTextBoxColumn.DataPropertyName = "Estado"
         DataGridViewCellStyle35.BackColor = System.Drawing.Color.FloralWhite
         DataGridViewCellStyle35.ForeColor = System.Drawing.Color.MediumBlue
