@@ -11,9 +11,9 @@ Partial Public Class parejas
         Dim sumamachos, SUMAHEMBRAS, sumasmorfo As Single      'Acumula los totales por cada sexo y suma de total morfologías
         Dim c1, c2 As Single
         Dim m1 As Single
-        Dim Xx As Byte
-        Dim Yy As Byte
-        ' Byte holds only 0 to 255, so only row positions in that range can be remembered here.
+        Dim Xx As Integer
+        Dim Yy As Integer
+        ' Integer holds any row position, so the current rows can be remembered here.
         If ParejasDataGridView.RowCount <> 0 Then Xx = ParejasDataGridView.CurrentCell.RowIndex   'Nº Puntero pareja activa
         If PuestasDataGridView.RowCount <> 0 Then Yy = PuestasDataGridView.CurrentCell.RowIndex
 
@@ -230,7 +230,7 @@ Partial Public Class parejas
         ' positions are restored.
         ParejasBindingSource.Sort = "IDparejas ASC"
         If ParejasDataGridView.RowCount <> 0 Then
-            ParejasDataGridView.Rows(Yy).Selected = True
+            ParejasDataGridView.Rows(Xx).Selected = True
             ParejasDataGridView.CurrentCell = ParejasDataGridView.Rows(Xx).Cells(0)
         End If
         If PuestasDataGridView.RowCount <> 0 Then
@@ -398,7 +398,7 @@ Partial Public Class parejas
         ayudas.Text = "Cambia el formato de línea para el registro"
     End Sub
 
-    Private Sub Button52_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button52.Move
+    Private Sub Button52_Move(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button52.MouseMove
         ayudas.Text = "Imprimir registro/s  CuniCria.... "
 
     End Sub
