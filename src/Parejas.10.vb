@@ -131,6 +131,7 @@ Partial Public Class parejas
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 fotodelpadre.ImageLocation = OpenFileDialog1.FileName
@@ -147,10 +148,12 @@ Partial Public Class parejas
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 imagenOriginal = New Bitmap(OpenFileDialog1.FileName)
-                imagenEncode = New Bitmap(New Bitmap(OpenFileDialog1.FileName))
+                imagenEncode = New Bitmap(imagenOriginal)
+                imagenOriginal.Dispose()
                 Dim jgpEncoder As System.Drawing.Imaging.ImageCodecInfo = GetEncoder(System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim myEncoder1 As System.Drawing.Imaging.Encoder = System.Drawing.Imaging.Encoder.Quality
                 Dim myEncoderParameters As New System.Drawing.Imaging.EncoderParameters(1)
@@ -163,6 +166,7 @@ Partial Public Class parejas
                 ' startup folder, replacing the previous one, and the picture box shows it from
                 ' that path.
                 imagenEncode.Save(Application.StartupPath & "\Provisional.Jpeg", jgpEncoder, myEncoderParameters)
+                imagenEncode.Dispose()
                 fotodelpadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True
@@ -179,6 +183,7 @@ Partial Public Class parejas
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
                 imagenOriginal = New Bitmap(OpenFileDialog1.FileName)
@@ -198,7 +203,8 @@ Partial Public Class parejas
                 End If
 
                 'Al redimensionar puede producir cierta distorsión.
-                Dim imgNV As New Bitmap(New Bitmap(OpenFileDialog1.FileName), width, height)
+                Dim imgNV As New Bitmap(imagenOriginal, width, height)
+                imagenOriginal.Dispose()
 
 
                 Dim jgpEncoder As System.Drawing.Imaging.ImageCodecInfo = GetEncoder(System.Drawing.Imaging.ImageFormat.Jpeg)
@@ -218,6 +224,7 @@ Partial Public Class parejas
                 myEncoderParameters.Param(0) = myEncoderParameter
 
                 imgNV.Save(Application.StartupPath & "\Provisional.Jpeg", jgpEncoder, myEncoderParameters)
+                imgNV.Dispose()
                 fotodelpadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True
@@ -236,6 +243,7 @@ Partial Public Class parejas
                 OpenFileDialog1.RestoreDirectory = True
                 If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
 
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
 
@@ -263,7 +271,9 @@ Partial Public Class parejas
                     width = 320
                     height = 240
                 End If
-                imageOriginal = New Bitmap(New Bitmap(OpenFileDialog1.FileName), width, height)
+                Using origen As New Bitmap(OpenFileDialog1.FileName)
+                    imageOriginal = New Bitmap(origen, width, height)
+                End Using
                 Dim jgpEncoder As System.Drawing.Imaging.ImageCodecInfo = GetEncoder(System.Drawing.Imaging.ImageFormat.Jpeg)
                 Dim myEncoder1 As System.Drawing.Imaging.Encoder = System.Drawing.Imaging.Encoder.Quality
                 Dim myEncoderParameters As New System.Drawing.Imaging.EncoderParameters(1)
@@ -279,6 +289,7 @@ Partial Public Class parejas
                 myEncoderParameter = New System.Drawing.Imaging.EncoderParameter(myEncoder1, calidad)
                 myEncoderParameters.Param(0) = myEncoderParameter
                 imageOriginal.Save(Application.StartupPath & "\Provisional.Jpeg", jgpEncoder, myEncoderParameters)
+                imageOriginal.Dispose()
                 fotodelpadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
                 Me.Cursor = Cursors.Default
 
@@ -528,6 +539,9 @@ Partial Public Class parejas
             End If
 
         Catch exc As Exception
+            If PictureBox16.Visible = True Then
+                MsgBox(exc.Message, MsgBoxStyle.Information, "CuniCria Error . . .")
+            End If
             Err.Clear()
             Me.Cursor = Cursors.Default
         End Try
