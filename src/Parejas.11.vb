@@ -264,6 +264,8 @@ Partial Public Class parejas
     Private Sub AxMonthView3_DateDblClick(ByVal sender As Object, ByVal e As AxMSComCtl2.DMonthViewEvents_DateDblClickEvent) Handles AxMonthView3.DateDblClick
 
         Try
+            Button56.Enabled = True
+            Button58.Enabled = True
             If TextBox21.BackColor = Color.PaleGreen Then
                 TextBox21.Text = AxMonthView3.Value
                 TextBox20.Text = DateDiff("d", TextBox21.Text, TextBox22.Text) + 1
@@ -274,8 +276,6 @@ Partial Public Class parejas
                 TextBox20.Text = DateDiff("d", TextBox21.Text, TextBox22.Text) + 1
             End If
 
-            Button56.Enabled = True
-            Button58.Enabled = True
         Catch ex As Exception
             Err.Clear()
         End Try
