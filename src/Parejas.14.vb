@@ -265,7 +265,7 @@ Partial Public Class parejas
                 End If
 
                 If Form1.Lgenecarpeta.Checked = True And Me.TabControl2.SelectedIndex = "1" Then
-                    Me.fotodelamadre.DataBindings.Clear()
+                    Me.fotodelpadre.DataBindings.Clear()
                     Me.fotodelamadre.DataBindings.Clear()
 
 
@@ -372,6 +372,7 @@ Partial Public Class parejas
 
             End If
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
