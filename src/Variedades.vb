@@ -128,8 +128,8 @@ Public Class Variedades
     Private Sub Apliiedad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Apliiedad.Click
         ' This keeps the menu open after the click.
         Me.ToolStripDropDownButton1.ShowDropDown()
-        ' Only checking writes to the settings, saving both the flag and the current breed name.
-        ' Unchecking changes just the menu item.
+        ' Checking saves both the flag and the current breed name to the settings.
+        ' Unchecking saves just the flag.
         If Apliiedad.Checked = False Then
             Apliiedad.Checked = True
             SaveSetting("MyApp", "FormSettings", "abripoestex", Apliiedad.Checked)
@@ -137,6 +137,7 @@ Public Class Variedades
 
         ElseIf Apliiedad.Checked = True Then
             Apliiedad.Checked = False
+            SaveSetting("MyApp", "FormSettings", "abripoestex", Apliiedad.Checked)
         End If
 
 
@@ -339,7 +340,8 @@ Public Class Variedades
             End If
 
         Catch ex As Exception
-            ' Any failure in a branch is swallowed, and the dialog stays open with no message.
+            ' Any failure in a branch is shown in a message, and the dialog stays open.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Err.Clear()
         End Try
     End Sub

@@ -452,7 +452,12 @@ Public Class RegistersTests
                          Assert.Equal(80, v.ToolStripTextBox1.Width)
                          v.ToolStripTextBox1.Text = "Be"
                          Assert.Equal(1, v.EspeciesDataGridView.RowCount)
+                         v.Apliiedad.PerformClick()
+                         v.Apliiedad.PerformClick()
                          v.ToolStripButton6.PerformClick()
+                         v.Close()
+                         Support.Raise(main.Button12, "Click")
+                         Assert.False(Forms.Variedades.Apliiedad.Checked)
                      End Sub)
         Assert.Equal("Rex", Stored().Especies.Single()("Especies"))
         Assert.Equal({"La etiqueta razas esta vacía"}, Support.Messages)
