@@ -153,9 +153,9 @@ Partial Public Class Visor
                 Else
                     If (memnto = True) Then
                         ' Example: a 750x1000 print area and a 1000x2000 image give rskal 0.75 and
-                        ' hskal 0.5, so the image is drawn CInt(1000/3*0.5) = 167 by
-                        ' CInt(2000/3*0.5) = 333.
-                        rectsize = New Size(CInt(ImageToPrint.Width / 3 * hskal), CInt(ImageToPrint.Height / 3 * hskal))
+                        ' hskal 0.5, so the image is drawn CInt(1000*0.5) = 500 by
+                        ' CInt(2000*0.5) = 1000.
+                        rectsize = New Size(CInt(ImageToPrint.Width * hskal), CInt(ImageToPrint.Height * hskal))
                     End If
                 End If
 
