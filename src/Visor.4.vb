@@ -273,6 +273,7 @@ Partial Public Class Visor
                 cargarimagen = FotoPictureBox.Image
                 anchoimagen = FotoPictureBox.Image.Width.ToString
                 altoimagen = FotoPictureBox.Image.Height.ToString
+                ToolStripStatusLabel3.Text = "Ancho: " & anchoimagen & "  Alto: " & altoimagen
                 ' Image.Save with only a path re-encodes the in-memory image in its own format,
                 ' not by the ".Jpeg" extension. The size shown is therefore that of this
                 ' re-encoded copy, which can differ from the source file. The copy is overwritten
