@@ -470,11 +470,11 @@ Partial Public Class facturas
             ' IDavesConcurso.
             ConcursoAvesBindingSource.Sort = "IDavesConcurso ASC"
 
-            ' With MoLosCoem checked, an invoice with no lines is first given a block of 18 blank
-            ' rows.
+            ' With MoLosCoem checked, an invoice with no lines is first given a block of 17 blank
+            ' rows, and the add below brings it to 18.
             If Me.ConcursoAvesDataGridView.Rows.Count = 0 Then
                 If MoLosCoem.Checked = True Then
-                    For ContRegresDataBind = 1 To 18
+                    For ContRegresDataBind = 1 To 17
                         ConcursoAvesBindingSource.AddNew()
                     Next
                 End If
@@ -670,6 +670,7 @@ Partial Public Class facturas
         Dim valcelda As TextBox
         valcelda = e.Control
         ' Each cell that enters edit mode gets the key filter below on its editing text box.
+        RemoveHandler valcelda.KeyPress, AddressOf Me.validar_Keypress
         AddHandler valcelda.KeyPress, AddressOf Me.validar_Keypress
 
     End Sub
