@@ -34,6 +34,8 @@ Public Class frmCopy
         End If
 
         Dim sw As New Stopwatch
+        Dim fsSource As IO.FileStream = Nothing
+        Dim fsDestination As IO.FileStream = Nothing
         Try
 
 
@@ -41,10 +43,10 @@ Public Class frmCopy
             sw.Start()
             'abrimos el archivo original
 
-            Dim fsSource As New IO.FileStream(sourcepath, IO.FileMode.Open)
+            fsSource = New IO.FileStream(sourcepath, IO.FileMode.Open)
 
             'creamos el archivo destino
-            Dim fsDestination As New IO.FileStream(destpath, IO.FileMode.CreateNew)
+            fsDestination = New IO.FileStream(destpath, IO.FileMode.CreateNew)
 
             'definimos el progressbar
             pgbcopy.Maximum = fsSource.Length
@@ -127,6 +129,9 @@ Public Class frmCopy
             BindingNavigator1.Enabled = True
 
 
+        Finally
+            If fsSource IsNot Nothing Then fsSource.Dispose()
+            If fsDestination IsNot Nothing Then fsDestination.Dispose()
         End Try
         Me.Cursor = Cursors.Hand
         ' BindingNavigator1.Enabled doubles as the busy flag. FormClosing asks for confirmation
@@ -296,7 +301,7 @@ Public Class frmCopy
             End If
 
         Catch ex As Exception
-
+            MsgBox(Err.Description, vbInformation, "Error . . . ")
         End Try
     End Sub
 
@@ -310,6 +315,7 @@ Public Class frmCopy
         SaveFileDialog1.RestoreDirectory = True
         Try
             If SaveFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
+                guardadirectorio = False
                 Exit Sub
             Else
                 ' Deleted for the same reason: CreateNew fails on an existing file.
@@ -326,7 +332,8 @@ Public Class frmCopy
 
             End If
         Catch ex As Exception
-
+            guardadirectorio = False
+            MsgBox(Err.Description, vbInformation, "Error . . . ")
         End Try
     End Sub
 
@@ -347,12 +354,12 @@ Public Class frmCopy
             Dim rutaBDcarga As String = Application.StartupPath & "\AviCDatos.sdf"
             CompactarArchivo = "AviCDatos.sdf.tmp"
             ' Comprimir los archivos nuevos.
-            Dim engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source = " + rutaBDcarga)
+            Using engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source = " + rutaBDcarga)
             ' Compaction writes to a separate file first. If it throws, the original database has
             ' not been touched yet.
             engine.Compact("Data Source = " + CompactarArchivo)
             ' The engine is released before the original file is deleted and replaced.
-            engine.Dispose()
+            End Using
 
             'borramos el antiguo y renombra el nuevo con el mismo nombre
             IO.File.Delete(rutaBDcarga)
@@ -430,7 +437,7 @@ Public Class frmCopy
             End If
 
         Catch ex As Exception
-
+            MsgBox(Err.Description, vbInformation, "Error . . . ")
         End Try
     End Sub
 
@@ -471,8 +478,8 @@ Public Class frmCopy
 
     Private Sub ComprobarLaBaseDeDatosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComprobarLaBaseDeDatosToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor
-        ' This Data Source is relative, unlike the StartupPath-based paths used elsewhere.
-        Dim engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source =  AviCDatos.sdf")
+        ' This Data Source uses the StartupPath-based path, like the paths used elsewhere.
+        Using engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source = " & Application.StartupPath & "\AviCDatos.sdf")
         If engine.Verify = False Then
             MessageBox.Show("La base de datos tiene errores")
             engine.Repair(Nothing, System.Data.SqlServerCe.RepairOption.RecoverCorruptedRows)
@@ -480,15 +487,17 @@ Public Class frmCopy
         ' The file is checked again after the repair. When the repair succeeds, both messages
         ' appear; when it still fails, no second message is shown.
         If engine.Verify = True Then MessageBox.Show("No se han encontrado errores en la base de datos")
+        End Using
 
         Me.Cursor = Cursors.Default
     End Sub
 
     Private Sub IntentarReparaDirectamenteLaBaseDeDatosToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IntentarReparaDirectamenteLaBaseDeDatosToolStripMenuItem.Click
         Me.Cursor = Cursors.WaitCursor
-        Dim engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source = AviCDatos.sdf")
+        Using engine As New System.Data.SqlServerCe.SqlCeEngine("Data Source = " & Application.StartupPath & "\AviCDatos.sdf")
         ' Repairs without checking first.
         engine.Repair(Nothing, System.Data.SqlServerCe.RepairOption.RecoverCorruptedRows)
+        End Using
 
         Me.Cursor = Cursors.Default
     End Sub
