@@ -122,7 +122,7 @@ Partial Public Class gastos
             ' Reloads the saved table so the grid shows what the database now holds.
             Me.GastosTableAdapter.Fill(Me.AviCDatosDataSet.Gastos)
             ' From here to the end of the procedure every runtime error is skipped. That includes
-            ' a row index past the end after the reload and the sales branch below.
+            ' a row index past the end after the reload.
             On Error Resume Next
             GastosDataGridView.Rows(posicionvolver).Selected = True
             ' Column 3 is fixed as the cell that becomes current.
@@ -142,6 +142,7 @@ Partial Public Class gastos
             On Error Resume Next
             VentasDataGridView.Rows(posicionvolver).Selected = True
             VentasDataGridView.CurrentCell = VentasDataGridView.Rows(posicionvolver).Cells(3)
+            On Error GoTo 0
             ' Form1 has its own Ventas table, which is committed, saved and reloaded here so it
             ' shows the sales just saved.
             Me.Validate()
