@@ -26,10 +26,10 @@ Partial Public Class gastos
                 ' date column. Its top follows the mouse and is then kept inside the grid's
                 ' height.
                 Panel1.Left = GastosDataGridView.Left + GastosDataGridView.RowHeadersWidth + GastosDataGridView.Columns(0).Width + GastosDataGridView.Columns(1).Width
-                Panel1.Top = Control.MousePosition.Y - Panel1.Height
+                Panel1.Top = Panel1.Parent.PointToClient(Control.MousePosition).Y - Panel1.Height
 
                 If Panel1.Top < GastosDataGridView.Top Then Panel1.Top = CInt(GastosDataGridView.Top + GastosDataGridView.ColumnHeadersHeight)
-                If Panel1.Top + Panel1.Height > GastosDataGridView.Top + GastosDataGridView.Height Then Panel1.Top = CInt(GastosDataGridView.Height - Panel1.Height)
+                If Panel1.Top + Panel1.Height > GastosDataGridView.Top + GastosDataGridView.Height Then Panel1.Top = CInt(GastosDataGridView.Top + GastosDataGridView.Height - Panel1.Height)
                 Panel1.Visible = True
             Else
                 Panel1.Visible = False
@@ -70,12 +70,18 @@ Partial Public Class gastos
 
     Private Sub GastosDataGridView_DataError(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles GastosDataGridView.DataError
         MessageBox.Show("Parece que el valor no es correcto, comprueba este dato ó pulsa en la tecla escape <Esc> para dar formato de 0,00", "CuniCria Error . . .", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ' After the message, the cell is reset to "0" so the grid has a value it can accept.
-        GastosDataGridView.CurrentCell.Value = "0"
+        ' After the message, the cell is reset to "0", or emptied in the date column, so the grid
+        ' has a value it can accept.
+        If GastosDataGridView.CurrentCell.ColumnIndex = 1 Then
+            GastosDataGridView.CurrentCell.Value = System.DBNull.Value
+        Else
+            GastosDataGridView.CurrentCell.Value = "0"
+        End If
     End Sub
 
     Private Sub GastosDataGridView_EditingControlShowing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles GastosDataGridView.EditingControlShowing
         Dim validar As TextBox = CType(e.Control, TextBox)
+        RemoveHandler validar.KeyPress, AddressOf Me.validar_Keypress
         AddHandler validar.KeyPress, AddressOf Me.validar_Keypress
     End Sub
 
@@ -219,6 +225,7 @@ Partial Public Class gastos
                 objPPV.Text = "CuniCria, vista preliminar"
                 objPPV.PrintPreviewControl.Zoom = 1.0R
                 objPPV.ShowDialog()
+                objPPV.Dispose()
             End If
 
             ' Every column is made visible again, whatever it was before the preview.
@@ -258,6 +265,7 @@ Partial Public Class gastos
                 objPPV.Text = "CuniCria, vista preliminar"
                 objPPV.PrintPreviewControl.Zoom = 1.0R
                 objPPV.ShowDialog()
+                objPPV.Dispose()
             End If
 
             VentasDataGridView.Columns(0).Visible = True
