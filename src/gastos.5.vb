@@ -150,9 +150,8 @@ Partial Public Class gastos
                 ' on the pickers does not affect the bounds.
                 Me.GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
-                ' Single keeps about seven significant digits, so cents are no longer exact once
-                ' totals reach the hundreds of thousands.
-                Dim total, totalformato As Single
+                ' Decimal keeps the cents exact even when totals reach the hundreds of thousands.
+                Dim total, totalformato As Decimal
 
                 Dim row As DataGridViewRow
                 ' The sum must run after the filter is set: the grid then shows only the rows in
@@ -292,7 +291,7 @@ Partial Public Class gastos
                 On Error Resume Next
                 Me.VentasBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
-                Dim total, totalformato As Single
+                Dim total, totalformato As Decimal
 
                 Dim row As DataGridViewRow
                 For Each row In VentasDataGridView.Rows
@@ -343,10 +342,10 @@ Partial Public Class gastos
             ' ToolStripButton21 being enabled marks unsaved edits. They belong to the tab just
             ' left, so switching to Gastos saves Ventas.
             If ToolStripButton21.Enabled = True Then
-                ' The navigator position is 1-based, so subtracting 1 gives the grid row index. It
+                ' The position of the list just left gives the grid row index. It
                 ' is captured before Fill rebinds the grid, and the same row is reselected
                 ' afterwards.
-                Dim rowpositionx As String = BindingNavigatorPositionItem.Text - 1
+                Dim rowpositionx As String = Me.VentasBindingSource.Position
                 ToolStripButton21.Enabled = False
                 ToolStripStatusLabel5.Text = "Sin cambios"
                 ToolStripStatusLabel5.Enabled = False
@@ -387,22 +386,27 @@ Partial Public Class gastos
             colorporsexo()
 
             If ToolStripButton21.Enabled = True Then
-                Dim rowpositionx As String = BindingNavigatorPositionItem.Text - 1
-                ToolStripButton21.Enabled = False
-                ToolStripStatusLabel5.Text = "Sin cambios"
-                ToolStripStatusLabel5.Enabled = False
+                Dim rowpositionx As String = Me.GastosBindingSource.Position
                 Me.Validate()
                 Me.GastosBindingSource.EndEdit()
 
                 On Error Resume Next
+                Err.Clear()
                 ' UpdateAll writes every changed table in AviCDatosDataSet, but only Gastos is
                 ' refilled afterwards.
                 Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
 
-                Me.GastosTableAdapter.Fill(Me.AviCDatosDataSet.Gastos)
-                On Error Resume Next
-                Me.GastosDataGridView.Rows(rowpositionx).Selected = True
-                Me.GastosDataGridView.CurrentCell = Me.GastosDataGridView.Rows(rowpositionx).Cells(3)
+                If Err.Number <> 0 Then
+                    MsgBox(Err.Description)
+                Else
+                    ToolStripButton21.Enabled = False
+                    ToolStripStatusLabel5.Text = "Sin cambios"
+                    ToolStripStatusLabel5.Enabled = False
+                    Me.GastosTableAdapter.Fill(Me.AviCDatosDataSet.Gastos)
+                    On Error Resume Next
+                    Me.GastosDataGridView.Rows(rowpositionx).Selected = True
+                    Me.GastosDataGridView.CurrentCell = Me.GastosDataGridView.Rows(rowpositionx).Cells(3)
+                End If
             End If
         End If
 
