@@ -136,7 +136,7 @@ Partial Public Class gastos
         SexoToolStripMenuItemasd.ShowDropDown()
         VentasBindingSource.Filter = "Sexo='M'"
         '------------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         ' The filter must already be set here. Only the rows the grid shows after filtering are
         ' added up. Cell 8 is the amount. A row whose cell can't be read is skipped by the resume
         ' below.
@@ -162,7 +162,7 @@ Partial Public Class gastos
         SexoToolStripMenuItemasd.ShowDropDown()
         VentasBindingSource.Filter = "Sexo='H'"
         '------------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total += Val(row.Cells(8).Value)
@@ -202,7 +202,7 @@ Partial Public Class gastos
         End If
 
         '------------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total += Val(row.Cells(8).Value)
@@ -231,7 +231,7 @@ Partial Public Class gastos
         ' This is a prefix match on Año. Empty text keeps every row with a value.
         VentasBindingSource.Filter = "Año LIKE '" & ToolStripTextBox5asd.Text & "%'"
         '------------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total += Val(row.Cells(8).Value)
@@ -273,7 +273,7 @@ Partial Public Class gastos
 
         'totalizador de la cuenta 
         '---------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total += Val(row.Cells(8).Value)
@@ -307,7 +307,7 @@ Partial Public Class gastos
 
         'totalizador de la cuenta 
         '---------para calcular el importe total de las ya filtradas en el datagrid--------
-        Dim total As Single
+        Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total += Val(row.Cells(8).Value)
@@ -361,14 +361,14 @@ Partial Public Class gastos
                 ' For example, a 40 row header plus columns of 60, 100 and 80 puts it 280 to the
                 ' right of the grid's left edge.
                 Panel2.Left = VentasDataGridView.Left + VentasDataGridView.RowHeadersWidth + VentasDataGridView.Columns(0).Width + VentasDataGridView.Columns(1).Width + VentasDataGridView.Columns(2).Width
-                Panel2.Top = Windows.Forms.Control.MousePosition.Y - Panel2.Height
+                Panel2.Top = Panel2.Parent.PointToClient(Windows.Forms.Control.MousePosition).Y - Panel2.Height
                 ' The panel is clamped so it neither covers the column headers nor hangs below the
                 ' grid.
                 If Panel2.Top < VentasDataGridView.Top Then
                     Panel2.Top = VentasDataGridView.Top + VentasDataGridView.ColumnHeadersHeight
                 End If
                 If Panel2.Top + Panel2.Height > VentasDataGridView.Top + VentasDataGridView.Height Then
-                    Panel2.Top = VentasDataGridView.Height - Panel2.Height
+                    Panel2.Top = VentasDataGridView.Top + VentasDataGridView.Height - Panel2.Height
                 End If
                 Panel2.Visible = True
             Else
@@ -437,6 +437,7 @@ Partial Public Class gastos
         ' Every editable column must use a TextBox editor, because the KeyPress handler is
         ' attached through this cast.
         Val = e.Control
+        RemoveHandler Val.KeyPress, AddressOf validarventa_Keypress
         AddHandler Val.KeyPress, AddressOf validarventa_Keypress
     End Sub
     Private Sub validarventa_Keypress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
