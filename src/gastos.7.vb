@@ -124,6 +124,7 @@ Partial Public Class gastos
         ToolStripStatusLabel5.Text = "Hay cambios sin guardar"
         ToolStripStatusLabel5.Enabled = True
         ContextMenuStrip1.Close()
+        colorporsexo()
     End Sub
 
     Private Sub ModoPantallaC_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ModoPantallaC.Click
@@ -177,7 +178,7 @@ Partial Public Class gastos
             On Error Resume Next
             ' DataView filter expressions read #...# date literals as month/day/year whatever the
             ' UI culture is, so the dates are formatted in that fixed pattern.
-            Me.GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+            Me.GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
             Dim Pase As Single
             Dim rowreg As DataGridViewRow
             For Each rowreg In GastosDataGridView.Rows
@@ -215,7 +216,7 @@ Partial Public Class gastos
                 On Error Resume Next
                 ' Uses the same month/day/year literal format as the expenses filter, applied to
                 ' the sales source.
-                Me.VentasBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
+                Me.VentasBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
                 Dim Pase As Single
                 Dim rowreg As DataGridViewRow
                 For Each rowreg In VentasDataGridView.Rows
