@@ -206,7 +206,7 @@ Public Class genotipos
     Private Sub PictureBox9_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PictureBox9.MouseDoubleClick
         Try
             ' Nothing to enlarge until a picture has been loaded for the current entry.
-            If PictureBox9.Image Is Nothing Then Exit Sub
+            If PictureBox9.Image Is Nothing OrElse PictureBox9.Image Is PictureBox9.ErrorImage Then Exit Sub
             visorsolo.PictureBox1.Image = PictureBox9.Image
             visorsolo.Show()
             visorsolo.BringToFront()
