@@ -76,6 +76,12 @@ Partial Public Class parejas
         If TemporadaDataGridView.RowCount <> 0 Then remin = TemporadaDataGridView.CurrentCell.RowIndex
         If ParejasDataGridView.RowCount <> 0 Then remip = ParejasDataGridView.CurrentCell.RowIndex
         If PuestasDataGridView.RowCount <> 0 Then remipp = PuestasDataGridView.CurrentCell.RowIndex
+        Dim filtroTemporada As String = TemporadaBindingSource.Filter
+        Dim filtroPuestas As String = PuestasBindingSource.Filter
+        Dim filtroParejas As String = ParejasBindingSource.Filter
+        Dim ordenParejas As String = ParejasBindingSource.Sort
+        Dim filtroCrias As String = CriasBindingSource.Filter
+        Dim ordenCrias As String = CriasBindingSource.Sort
         If TemporadaDataGridView.RowCount = 0 Then
             DataGridView3.Rows.Clear()
             Me.TextBox8.Text = 0
@@ -247,6 +253,12 @@ Partial Public Class parejas
         DataGridView3.CurrentCell = DataGridView3(0, 0)
         ParejasDataGridView.ScrollBars = ScrollBars.Vertical
         PuestasDataGridView.ScrollBars = ScrollBars.Vertical
+        TemporadaBindingSource.Filter = filtroTemporada
+        PuestasBindingSource.Filter = filtroPuestas
+        ParejasBindingSource.Filter = filtroParejas
+        ParejasBindingSource.Sort = ordenParejas
+        CriasBindingSource.Filter = filtroCrias
+        CriasBindingSource.Sort = ordenCrias
         If TemporadaDataGridView.RowCount <> 0 Then
             TemporadaDataGridView.Rows(remin).Selected = True
             Me.TemporadaDataGridView.CurrentCell = Me.TemporadaDataGridView.Rows(remin).Cells(0)
