@@ -210,12 +210,13 @@ Partial Public Class parejas
                     End If
                 End If
             End If
-            ' Once reached, this handler stays active for the rest of the method, so errors in
-            ' later rows and in the saves below are skipped line by line. An error in the first
+            ' Once reached, this handler stays active for the rest of the loop, so errors in
+            ' later rows are skipped line by line. An error in the first
             ' row's body is still raised.
             On Error Resume Next
 
         Next
+        On Error GoTo ErrorGuardar
         Me.Validate()
 
         ' New adult records are saved before Crias, so registered flags are stored only after the
@@ -232,6 +233,10 @@ Partial Public Class parejas
 
         MsgBox("Finalizado.............   CuniCria  " & Today, MsgBoxStyle.Information)
         Me.Cursor = Cursors.Default
+        Exit Sub
+ErrorGuardar:
+        Me.Cursor = Cursors.Default
+        MsgBox("No se pudieron guardar los datos: " & Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     Private Sub ToolStripMenuItem47_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem47.Click
