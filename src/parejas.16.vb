@@ -336,7 +336,8 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
-            ' Any failure in renumbering or saving is dropped without a message.
+            ' Any failure in renumbering or saving is shown in a message.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
             Err.Clear()
         End Try
     End Sub
