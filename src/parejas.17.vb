@@ -3,8 +3,8 @@ Partial Public Class parejas
 
 
     ''' <summary>
-    ''' Nothing is done when no pair is listed. Any failure, including a failed save, is swallowed
-    ''' without a message.
+    ''' Nothing is done when no pair is listed. Any failure, including a failed save, is shown
+    ''' in a message.
     ''' </summary>
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         If ParejasDataGridView.RowCount = 0 Then
@@ -34,6 +34,7 @@ Partial Public Class parejas
                 My.Computer.Audio.Play(Application.StartupPath & "\Resource\" & "borrar.wav", AudioPlayMode.Background)
             End If
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 
