@@ -3,11 +3,11 @@ Partial Public Class parejas
 
     Private Sub _1nuevoPar200TextBox_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _1nuevoPar200TextBox.MouseDoubleClick
         Try
-            If _1nuevoPar200TextBox.Text.ToString = "" Then
+            If Not IsDate(_1nuevoPar200TextBox.Text.ToString) Then
                 Calendario.AxMonthView1.Value = Today
             Else
-                ' CDate throws on text that isn't a date, so the catch skips Show and no calendar
-                ' appears.
+                ' Only text that is a date reaches CDate; empty or other text opens the calendar
+                ' on today.
                 Calendario.AxMonthView1.Value = CDate(_1nuevoPar200TextBox.Text)
             End If
 
