@@ -55,7 +55,7 @@ Partial Public Class parejas
                         Dim mifotos As String() = Tratamiento1TextBox.Lines
                         ' Resizes the array to exactly three entries, so a box with fewer lines
                         ' still indexes. Missing lines become Nothing, and FileInfo on Nothing
-                        ' throws, leaving Label41 unchanged.
+                        ' throws, so Label41 shows the empty placeholder.
                         ReDim Preserve mifotos(2)
 
                         ' The first line of the text box holds the sire's file path; the dam's is
@@ -92,7 +92,8 @@ Partial Public Class parejas
             End If
         Catch ex As System.Exception
             ' Any failure, such as a missing file, a bad path or a failed save, is discarded, and
-            ' the label keeps its previous text.
+            ' the label shows the empty placeholder.
+            Label41.Text = "X Y - Mb/Kb"
             Err.Clear()
         End Try
         Return 0
@@ -144,6 +145,7 @@ Partial Public Class parejas
                 End If
             End If
         Catch ex As System.Exception
+            Label41.Text = "X Y - Mb/Kb"
             Err.Clear()
         End Try
         Return 0
