@@ -229,7 +229,7 @@ Partial Public Class parejas
             CriasDataGridView.Columns(8).DisplayIndex = 8
             ' Widths follow the form width. For example, a 1040-pixel form gives column 0 1040/26
             ' = 40 and column 6 1040/4.5 = 231.1, rounded to 231. This code needs at least nine
-            ' columns; with fewer, the error is swallowed and nothing is saved.
+            ' columns; with fewer, the error is reported and nothing is saved.
             CriasDataGridView.Columns(0).Width = Me.Width / 26
             CriasDataGridView.Columns(1).Width = Me.Width / 19
             CriasDataGridView.Columns(2).Width = Me.Width / 17.5
@@ -245,7 +245,7 @@ Partial Public Class parejas
             CriasBindingSource.Sort = "IDcrias ASC"
 
             ' The litter's cell 3 takes the offspring row count. If no litter row is current,
-            ' CurrentRow is Nothing, the outer Catch swallows the error, and neither table is
+            ' CurrentRow is Nothing, the outer Catch reports the error, and neither table is
             ' saved.
             PuestasDataGridView.CurrentRow.Cells(3).Value = CriasDataGridView.RowCount
 
@@ -278,6 +278,7 @@ Partial Public Class parejas
             End If
 
         Catch ex As System.Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
