@@ -54,7 +54,10 @@ Partial Public Class parejas
                 OpenFileDialog1.Title = "Insertar imagen del macho"
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
-                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    Me.Cursor = Cursors.Default
+                    Exit Sub
+                End If
                 ' With all three trackbars at zero, the file is shown unchanged, with no scaling
                 ' and no recompression.
                 fotodelamadre.ImageLocation = OpenFileDialog1.FileName
@@ -73,7 +76,8 @@ Partial Public Class parejas
                 If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
                 Dim imagen8 As New Bitmap(OpenFileDialog1.FileName)
-                Dim imagen4 As New Bitmap(New Bitmap(OpenFileDialog1.FileName))
+                Dim imagen4 As New Bitmap(imagen8)
+                imagen8.Dispose()
                 Dim info7 As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
                 Dim calidad6 As Encoder = Encoder.Quality
                 Dim parametro2 As EncoderParameters = New EncoderParameters(1)
@@ -85,6 +89,7 @@ Partial Public Class parejas
                 ' Every processed image is written to the same Provisional.Jpeg in the startup
                 ' folder, so only the most recent result exists there.
                 imagen4.Save(Application.StartupPath & "\Provisional.Jpeg", info7, parametro2)
+                imagen4.Dispose()
                 fotodelamadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
                 PictureBox5.Visible = False
                 PictureBox16.Visible = True
@@ -118,7 +123,8 @@ Partial Public Class parejas
                 End If
 
                 'La reduccion que pide el primer parametro a la funcion bitmap es el tamaño total en pixeles de la imagen
-                Dim imagen6 As New Bitmap(New Bitmap(OpenFileDialog1.FileName), ancho, altura)
+                Dim imagen6 As New Bitmap(imagencomp, ancho, altura)
+                imagencomp.Dispose()
                 'Procedimiento para guardar con calidad
                 Dim info6 As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
                 Dim calidad5 As Encoder = Encoder.Quality
@@ -134,6 +140,7 @@ Partial Public Class parejas
                 calidadparametro2 = New EncoderParameter(calidad5, ca)
                 parametro1.Param(0) = calidadparametro2
                 imagen6.Save(Application.StartupPath & "\Provisional.Jpeg", info6, parametro1)
+                imagen6.Dispose()
 
                 'Referenciamos la imagen que acabamos de guardar y la visualizamos
                 fotodelamadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
@@ -184,7 +191,9 @@ Partial Public Class parejas
 
 
                 'Creamos un objeto bitmap a partir de la imagen
-                Dim imagen3 As New Bitmap(New Bitmap(OpenFileDialog1.FileName), CType(ancho, Integer), CType(alto, Integer))
+                Dim imagenorigen As New Bitmap(OpenFileDialog1.FileName)
+                Dim imagen3 As New Bitmap(imagenorigen, CType(ancho, Integer), CType(alto, Integer))
+                imagenorigen.Dispose()
                 'Procedimiento para guardar con calidad
                 Dim info3 As ImageCodecInfo = GetEncoder(ImageFormat.Jpeg)
                 Dim calidad4 As Encoder = Encoder.Quality
@@ -200,6 +209,7 @@ Partial Public Class parejas
                 calidadparametro1 = New EncoderParameter(calidad4, cal1)
                 parametro.Param(0) = calidadparametro1
                 imagen3.Save(Application.StartupPath & "\Provisional.Jpeg", info3, parametro)
+                imagen3.Dispose()
 
                 fotodelamadre.ImageLocation = Application.StartupPath & "\Provisional.Jpeg"
                 Me.Cursor = Cursors.Default
