@@ -220,7 +220,7 @@ Partial Public Class parejas
         End If
     End Sub
     ''' <summary>
-    ''' Saves pending litter edits and always returns 0. Save errors are silently dropped.
+    ''' Saves pending litter edits and always returns 0. Save errors are shown in a message.
     ''' </summary>
     Public Function buscarprimerafecha() As Integer
         Try
@@ -231,6 +231,7 @@ Partial Public Class parejas
             Me.PuestasBindingSource.EndEdit()
             Me.PuestasTableAdapter.Update(Me.AviCDatosDataSet.Puestas)
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .") ' capturamos otros errores
             Err.Clear()
         End Try
         Return 0
@@ -259,25 +260,26 @@ Partial Public Class parejas
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(ByVal sender As Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Try
-            Dim mybrush As SolidBrush = New SolidBrush(Color.Black) 'creamos una texto negro
+            Using mybrush As SolidBrush = New SolidBrush(Color.Black), myfont As Font = New Font("Arial", 9, FontStyle.Bold) 'creamos una texto negro
 
             If imrpimircriasoparejas = "imprimecrias" Then  'imprimimos la puesta actual
                 ' This needs a current row in both grids. If either is empty the error is caught
                 ' and shown.
-                e.Graphics.DrawString("Pareja: " & ParejasDataGridView.CurrentRow.Cells(0).Value & "    Puesta: " & PuestasDataGridView.CurrentRow.Cells(0).Value, New Font("Arial", 9, FontStyle.Bold), mybrush, 50, 70)
+                e.Graphics.DrawString("Pareja: " & ParejasDataGridView.CurrentRow.Cells(0).Value & "    Puesta: " & PuestasDataGridView.CurrentRow.Cells(0).Value, myfont, mybrush, 50, 70)
             End If
             If imrpimircriasoparejas = "imprimeparejas" Then  'imprimimos la parejas
-                e.Graphics.DrawString("Parejas: ", New Font("Arial", 9, FontStyle.Bold), mybrush, 50, 70)
+                e.Graphics.DrawString("Parejas: ", myfont, mybrush, 50, 70)
             End If
             If imrpimircriasoparejas = "imprimepuestas" Then  'imprimimos la puestas
-                e.Graphics.DrawString("Puestas: ", New Font("Arial", 9, FontStyle.Bold), mybrush, 50, 70)
+                e.Graphics.DrawString("Puestas: ", myfont, mybrush, 50, 70)
             End If
             If imrpimircriasoparejas = "imprimeinforme" Then  'imprimimos el informe de camadas
-                e.Graphics.DrawString("Informe de camadas ", New Font("Arial", 9, FontStyle.Bold), mybrush, 50, 70)
+                e.Graphics.DrawString("Informe de camadas ", myfont, mybrush, 50, 70)
             End If
             If imrpimircriasoparejas = "imprimedatocrias" Then  'imprimimos el informe de crías
-                e.Graphics.DrawString("Informe de crías ", New Font("Arial", 9, FontStyle.Bold), mybrush, 50, 70)
+                e.Graphics.DrawString("Informe de crías ", myfont, mybrush, 50, 70)
             End If
+            End Using
             ' A True result means rows remain. HasMorePages makes the print document raise this
             ' event again for the next page.
             If MyDataGridViewPrinter.DrawDataGridView(e.Graphics) = True Then 'invocamos al datagrid y si quedan mas paginas generamos automaticamente nuevas hojas
@@ -340,6 +342,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .") ' capturamos otros errores
             Err.Clear()
         End Try
     End Sub
