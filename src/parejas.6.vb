@@ -254,9 +254,9 @@ Partial Public Class parejas
         If FechaTextBox.Text.ToString = "" Then
             Calendario.AxMonthView1.Value = Today
         Else
-            ' A non-empty text is converted to a date here. A text that cannot be converted raises
-            ' an error, and this handler has no error handling.
-            Calendario.AxMonthView1.Value = FechaTextBox.Text
+            ' A non-empty text is converted to a date here. A text that cannot be converted is
+            ' skipped, and the calendar opens on whatever date it already showed.
+            If IsDate(FechaTextBox.Text) Then Calendario.AxMonthView1.Value = FechaTextBox.Text
 
         End If
         Calendario.Show()
@@ -330,7 +330,7 @@ Partial Public Class parejas
             AviCDatosDataSet.Tables("Temporada").AcceptChanges()
 
         Catch ex As Exception
-            Err.Clear()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -548,7 +548,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
-            Err.Clear()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
