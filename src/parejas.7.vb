@@ -223,13 +223,18 @@ Partial Public Class parejas
             Me.CriasBindingSource.EndEdit()
             Me.CriasTableAdapter.Update(Me.AviCDatosDataSet.Crias)
             If Form1.ActivaSonido.Checked = True Then
-                My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Catch ex As Exception
+                    Err.Clear()
+                End Try
             End If
             ' This runs only when Update did not throw, so the colours follow what was saved.
             colorporsexo()
         Catch ex As Exception
-            ' Any exception ends the operation without a message. If Update failed, the edited
+            ' Any exception ends the operation with an error message. If Update failed, the edited
             ' cells stay in the DataSet as pending changes.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 
@@ -248,10 +253,15 @@ Partial Public Class parejas
             Me.CriasBindingSource.EndEdit()
             Me.CriasTableAdapter.Update(Me.AviCDatosDataSet.Crias)
             If Form1.ActivaSonido.Checked = True Then
-                My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Catch ex As Exception
+                    Err.Clear()
+                End Try
             End If
             colorporsexo()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 
@@ -271,10 +281,15 @@ Partial Public Class parejas
             Me.CriasBindingSource.EndEdit()
             Me.CriasTableAdapter.Update(Me.AviCDatosDataSet.Crias)
             If Form1.ActivaSonido.Checked = True Then
-                My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Catch ex As Exception
+                    Err.Clear()
+                End Try
             End If
             colorporsexo()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 
@@ -294,10 +309,15 @@ Partial Public Class parejas
             Me.CriasBindingSource.EndEdit()
             Me.CriasTableAdapter.Update(Me.AviCDatosDataSet.Crias)
             If Form1.ActivaSonido.Checked = True Then
-                My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Try
+                    My.Computer.Audio.Play(Application.StartupPath + "\Resource\Operadores.wav", AudioPlayMode.Background)
+                Catch ex As Exception
+                    Err.Clear()
+                End Try
             End If
             colorporsexo()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 
@@ -377,8 +397,9 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
-            ' Any failure ends the command without a message. If Update was the step that failed,
+            ' Any failure ends the command with an error message. If Update was the step that failed,
             ' the marked rows stay pending in the DataSet.
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -427,6 +448,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
@@ -461,6 +483,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
     End Sub
