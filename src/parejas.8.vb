@@ -7,7 +7,7 @@ Partial Public Class parejas
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Writes a code into column 7 of every kit row and saves. Any error ends the method with no
+    ''' Writes a code into column 7 of every kit row and saves. Any error ends the method with a
     ''' message and no save.
     ''' </summary>
     Private Sub ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem28.Click
@@ -82,6 +82,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Err.Clear()
         End Try
     End Sub
@@ -223,6 +224,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Err.Clear()
         End Try
     End Sub
@@ -276,6 +278,7 @@ Partial Public Class parejas
                 End Try
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
             Err.Clear()
         End Try
     End Sub
@@ -450,8 +453,8 @@ Partial Public Class parejas
     End Sub
 
     ''' <summary>
-    ''' Deletes the current kit, then writes the new kit count into the litter's column 3. Unlike
-    ''' the other handlers, an error here is shown to the user.
+    ''' Deletes the current kit, then writes the new kit count into the litter's column 3. An
+    ''' error here is shown to the user.
     ''' </summary>
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         If CriasDataGridView.RowCount = 0 Then
