@@ -338,9 +338,8 @@ Public Class Aaviairo
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Try
             ' Prefix match on Jaula: "12" also matches "120" and "12B". An empty box gives LIKE
-            ' '%', which keeps every row with a non-null Jaula. The catch drops the error raised
-            ' when the typed text makes the expression invalid, for example a single quote.
-            Me.PajarosBindingSource.Filter = "Jaula LIKE '" & TextBox1.Text & "%'"
+            ' '%', which keeps every row with a non-null Jaula.
+            Me.PajarosBindingSource.Filter = "Jaula LIKE '" & TextBox1.Text.Replace("'", "''") & "%'"
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -432,7 +431,7 @@ Public Class Aaviairo
     Private Sub TextBox3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox3.TextChanged
         Try
             ' Same prefix match, on the Pajaro column shown as Conejo.
-            Me.PajarosBindingSource.Filter = "Pajaro LIKE '" & TextBox3.Text & "%'"
+            Me.PajarosBindingSource.Filter = "Pajaro LIKE '" & TextBox3.Text.Replace("'", "''") & "%'"
 
         Catch ex As Exception
             PictureBox1.Image = Nothing
@@ -809,7 +808,7 @@ Public Class Aaviairo
 
     Private Sub PictureBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
         Try
-            If PictureBox1.Image Is Nothing Then Exit Sub
+            If PictureBox1.Image Is Nothing OrElse PictureBox1.Image Is PictureBox1.ErrorImage Then Exit Sub
             ' The viewer gets the same Image object, not a copy.
             visorsolo.PictureBox1.Image = PictureBox1.Image
             visorsolo.Show()
