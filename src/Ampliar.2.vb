@@ -225,7 +225,7 @@ Partial Public Class Ampliar
         Dim st As String
         ' With an empty box the expression becomes LIKE '%', which matches every row with a
         ' non-null Criador.
-        st = "Criador LIKE '" & ToolStripTextBox3.Text & "%'"
+        st = "Criador LIKE '" & ToolStripTextBox3.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem2.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox3.Text
         If ToolStripTextBox3.Text = "" Then
@@ -242,7 +242,7 @@ Partial Public Class Ampliar
     Private Sub ToolStripTextBox4_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox4.TextChanged
         On Error Resume Next
         Dim st As String
-        st = "Pajaro LIKE '" & ToolStripTextBox4.Text & "%'"
+        st = "Pajaro LIKE '" & ToolStripTextBox4.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem3.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox4.Text
         If ToolStripTextBox4.Text = "" Then
@@ -259,7 +259,7 @@ Partial Public Class Ampliar
     Private Sub ToolStripTextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox5.TextChanged
         On Error Resume Next
         Dim st As String
-        st = "Anilla LIKE '" & ToolStripTextBox5.Text & "%'"
+        st = "Anilla LIKE '" & ToolStripTextBox5.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem4.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox5.Text
         If ToolStripTextBox5.Text = "" Then
@@ -303,7 +303,7 @@ Partial Public Class Ampliar
     Private Sub ToolStripTextBox7_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox7.TextChanged
         On Error Resume Next
         Dim st As String
-        st = "Variedad LIKE '" & ToolStripTextBox7.Text & "%'"
+        st = "Variedad LIKE '" & ToolStripTextBox7.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem6.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox7.Text
         If ToolStripTextBox7.Text = "" Then
@@ -320,7 +320,7 @@ Partial Public Class Ampliar
     Private Sub ToolStripTextBox8_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox8.TextChanged
         On Error Resume Next
         Dim st As String
-        st = "Estado LIKE '" & ToolStripTextBox8.Text & "%'"
+        st = "Estado LIKE '" & ToolStripTextBox8.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem7.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox8.Text
         If ToolStripTextBox8.Text = "" Then
@@ -364,7 +364,7 @@ Partial Public Class Ampliar
     Private Sub ToolStripTextBox10_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox10.TextChanged
         On Error Resume Next
         Dim st As String
-        st = "Padres LIKE '" & ToolStripTextBox10.Text & "%'"
+        st = "Padres LIKE '" & ToolStripTextBox10.Text.Replace("'", "''") & "%'"
         Me.PajarosBindingSource.Filter = st
         ToolStripMenuItem9.Text = CStr(PajarosDataGridView.RowCount) & " Registros por: " & ToolStripTextBox10.Text
         If ToolStripTextBox10.Text = "" Then
