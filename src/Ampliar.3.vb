@@ -97,7 +97,8 @@ Partial Public Class Ampliar
         End If
 
         ' The preview opens only when SetupThePrinting returns True. The column and colour restore
-        ' below runs either way.
+        ' below runs either way, also when the preview throws.
+        Try
         If SetupThePrinting() Then
             Dim MyPrintPreviewDialog As New PrintPreviewDialog
             MyPrintPreviewDialog.Document = PrintDocument1
@@ -108,8 +109,10 @@ Partial Public Class Ampliar
             ' Zoom 1 shows the page at 100 percent.
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
 
         End If
+        Finally
         ' Columns 0 to 9 are made visible again whatever they were before the preview. Column 10
         ' is never hidden or shown here.
         PajarosDataGridView.Columns(0).Visible = True
@@ -128,14 +131,17 @@ Partial Public Class Ampliar
             PajarosDataGridView.AlternatingRowsDefaultCellStyle.BackColor = coloraintercambiar
 
         End If
+        End Try
 
         ' segun lo que digan en el menu opciones sonido lanza tal y cual sonido
         If Form1.ActivaSonido.Checked = True Then
-            ' From here to the end of the procedure, any runtime error is skipped, including a
-            ' missing wav file.
-            On Error Resume Next
+            ' A playback error, such as a missing wav file, is skipped.
+            Try
             My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav",
                   AudioPlayMode.Background)
+            Catch ex As Exception
+                Err.Clear()
+            End Try
         End If
 
 
@@ -265,6 +271,11 @@ Partial Public Class Ampliar
         ' The Filter uses DataView expression syntax, so the sex code must be in single quotes.
         ' The other filter handlers use the codes 'H' and 'X' the same way.
         PajarosBindingSource.Filter = "Sexo='M'"
+        If GroupBox1.Visible = True Then
+            If Form1.Lgenecarpeta.Checked = True Then
+                PictureBox1.ImageLocation = CantoTextBox.Text
+            End If
+        End If
         ' colorporsexo is run again after every change to the set or order of rows: filter, sort,
         ' reset or header click.
         colorporsexo()
@@ -272,16 +283,31 @@ Partial Public Class Ampliar
 
     Private Sub ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem23.Click
         PajarosBindingSource.Filter = "Sexo='H'"
+        If GroupBox1.Visible = True Then
+            If Form1.Lgenecarpeta.Checked = True Then
+                PictureBox1.ImageLocation = CantoTextBox.Text
+            End If
+        End If
         colorporsexo()
     End Sub
 
     Private Sub ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem24.Click
         PajarosBindingSource.Filter = "Sexo='X'"
+        If GroupBox1.Visible = True Then
+            If Form1.Lgenecarpeta.Checked = True Then
+                PictureBox1.ImageLocation = CantoTextBox.Text
+            End If
+        End If
         colorporsexo()
     End Sub
 
     Private Sub ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem25.Click
         PajarosBindingSource.RemoveFilter()
+        If GroupBox1.Visible = True Then
+            If Form1.Lgenecarpeta.Checked = True Then
+                PictureBox1.ImageLocation = CantoTextBox.Text
+            End If
+        End If
         colorporsexo()
     End Sub
 
