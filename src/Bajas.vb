@@ -391,7 +391,7 @@ Public Class Bajas
     End Sub
 
     Private Sub PictureBox1_DoubleClick(sender As Object, e As EventArgs) Handles PictureBox1.DoubleClick
-        If PictureBox1.Image Is Nothing Then MsgBox("No existe imagen", MsgBoxStyle.Information) : Exit Sub
+        If PictureBox1.Image Is Nothing OrElse PictureBox1.Image Is PictureBox1.ErrorImage Then MsgBox("No existe imagen", MsgBoxStyle.Information) : Exit Sub
         Try
             visorsolo.PictureBox1.Image = PictureBox1.Image
             visorsolo.Show()
