@@ -170,6 +170,7 @@ testerror:
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1.0
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
 
         CriadoresDataGridView.AlternatingRowsDefaultCellStyle.BackColor = copy
@@ -532,6 +533,7 @@ testerror:
             MyPrintPreviewDialog.Text = "CuniCria, vista preliminar"
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1.0
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
 
         CriadoresDataGridView.AlternatingRowsDefaultCellStyle.BackColor = copy
