@@ -522,7 +522,7 @@ Public Class DialogoParejas
     Private Sub PictureBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.DoubleClick
 
         Try
-            If PictureBox2.Image Is Nothing Then
+            If PictureBox2.Image Is Nothing OrElse PictureBox2.Image Is PictureBox2.ErrorImage Then
             Else
                 ' Opens the image in visorsolo, with its pixel width and height in the title. An
                 ' empty picture does nothing.
@@ -539,7 +539,7 @@ Public Class DialogoParejas
 
     Private Sub PictureBox1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.DoubleClick
         Try
-            If PictureBox1.Image Is Nothing Then
+            If PictureBox1.Image Is Nothing OrElse PictureBox1.Image Is PictureBox1.ErrorImage Then
             Else
                 visorsolo.PictureBox1.Image = PictureBox1.Image
                 visorsolo.Show()
