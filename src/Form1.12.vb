@@ -325,7 +325,7 @@ Partial Public Class Form1
             ' are doubled so the text cannot end the literal. For example, O'Neil becomes
             ' 'O''Neil%'. An empty box gives LIKE '%'.
             PajarosBindingSource.Filter = "Criador LIKE " & _
-            "'" & Replace(ToolStripTextBox8.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox8.Text) & "%'"
             ' RowCount is read right after setting the filter, so the label counts the filtered
             ' rows.
             ToolStripMenuItem31.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox8.Text
@@ -355,7 +355,7 @@ Partial Public Class Form1
             ' Same prefix filter as the breeder box, applied to the Pajaro column. Each search box
             ' replaces the filter, so searches never combine.
             PajarosBindingSource.Filter = "Pajaro LIKE " & _
-            "'" & Replace(ToolStripTextBox9.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox9.Text) & "%'"
             ToolStripMenuItem34.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox9.Text
             If ToolStripTextBox9.Text = "" Then ToolStripMenuItem34.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
@@ -380,7 +380,7 @@ Partial Public Class Form1
         Try
             ' Prefix filter on Anilla, with single quotes doubled as in the breeder search.
             PajarosBindingSource.Filter = "Anilla LIKE " & _
-            "'" & Replace(ToolStripTextBox10.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox10.Text) & "%'"
             ToolStripMenuItem35.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox10.Text
             If ToolStripTextBox10.Text = "" Then ToolStripMenuItem35.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
@@ -405,7 +405,7 @@ Partial Public Class Form1
         Try
             ' Prefix filter on Año. The label says "del año" instead of "por".
             PajarosBindingSource.Filter = "Año LIKE " & _
-            "'" & Replace(ToolStripTextBox11.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox11.Text) & "%'"
             ToolStripMenuItem36.Text = PajarosDataGridView.RowCount & " Registros del año: " & ToolStripTextBox11.Text
             If ToolStripTextBox11.Text = "" Then ToolStripMenuItem36.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
@@ -430,7 +430,7 @@ Partial Public Class Form1
         Try
             ' Prefix filter on Variedad, with single quotes doubled as in the breeder search.
             PajarosBindingSource.Filter = "Variedad LIKE " & _
-            "'" & Replace(ToolStripTextBox12.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox12.Text) & "%'"
             ToolStripMenuItem37.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox12.Text
             If ToolStripTextBox12.Text = "" Then ToolStripMenuItem37.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
@@ -455,7 +455,7 @@ Partial Public Class Form1
         Try
             ' Prefix filter on Estado, with single quotes doubled as in the breeder search.
             PajarosBindingSource.Filter = "Estado LIKE " & _
-            "'" & Replace(ToolStripTextBox13.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox13.Text) & "%'"
             ToolStripMenuItem39.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox13.Text
             If ToolStripTextBox13.Text = "" Then ToolStripMenuItem39.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
@@ -506,7 +506,7 @@ Partial Public Class Form1
         Try
             ' Prefix filter on Padres, with single quotes doubled as in the breeder search.
             PajarosBindingSource.Filter = "Padres LIKE " & _
-            "'" & Replace(ToolStripTextBox15.Text, "'", "''") & "%'"
+            "'" & EscaparLike(ToolStripTextBox15.Text) & "%'"
             ToolStripMenuItem43.Text = PajarosDataGridView.RowCount & " Registros por: " & ToolStripTextBox15.Text
             If ToolStripTextBox15.Text = "" Then ToolStripMenuItem43.Text = ""
             If Lgenecarpeta.Checked = True And ToolStripMenuItem2.Checked = True Then
