@@ -120,6 +120,8 @@ Partial Public Class Form1
                 ' record of which rows were chosen.
                 If r.Selected = True Then
                     r.Cells(1).Style.BackColor = Color.Blue
+                ElseIf r.Cells(1).Style.BackColor = Color.Blue Then
+                    r.Cells(1).Style.BackColor = Color.Empty
                 End If
             Next
 
