@@ -331,7 +331,7 @@ Partial Public Class Form1
         ' With no rows in the grid nothing is shown, even if PictureBox3 still holds an image.
         If PajarosDataGridView.RowCount = 0 Then Exit Sub
         Try
-            If PictureBox3.Image Is Nothing Then Exit Sub
+            If PictureBox3.Image Is Nothing OrElse PictureBox3.Image Is PictureBox3.ErrorImage Then Exit Sub
             visorsolo.PictureBox1.Image = PictureBox3.Image
             visorsolo.Show()
             visorsolo.BringToFront()
@@ -364,10 +364,11 @@ Partial Public Class Form1
         Try
             ' Windows looks up calc.exe through its normal search path, and if it cannot be
             ' started the error is ignored.
-            Dim myProcess As New Process()
-            myProcess.StartInfo.FileName = "calc.exe"
-            myProcess.StartInfo.Arguments = ""
-            myProcess.Start()
+            Using myProcess As New Process()
+                myProcess.StartInfo.FileName = "calc.exe"
+                myProcess.StartInfo.Arguments = ""
+                myProcess.Start()
+            End Using
         Catch ex As Exception
             Err.Clear()
         End Try
@@ -502,8 +503,8 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Shows the current picture's width, height and size in Label4. Any failure, such as no image
-    ''' in folder mode or a missing file at the CantoTextBox path, is swallowed and leaves the
-    ''' previous text in place. The return value is always 0.
+    ''' in folder mode or a missing file at the CantoTextBox path, is swallowed; in folder mode
+    ''' Label4 then shows the empty placeholder. The return value is always 0.
     ''' </summary>
     Function tamañodeimagen() As Integer
         Try
@@ -529,6 +530,7 @@ Partial Public Class Form1
                         Dim tamaño As Image = fotoAve.Image
                         Dim TA As String = fotoAve.Image.Width
                         Dim AL As String = fotoAve.Image.Height
+                        Label4.Text = "Ancho: " & TA & "  Alto: " & AL
                         ' A database image has no file, so it is written to Provisional.Jpeg in
                         ' the startup folder and that file is measured. The file is overwritten on
                         ' every call. Image.Save with only a path does not choose the encoder from
@@ -542,6 +544,7 @@ Partial Public Class Form1
                 End If
             End If
         Catch ex As Exception
+            If Lgenecarpeta.Checked Then Label4.Text = "X Y - Mb/Kb"
             Err.Clear()
         End Try
         Return 0
