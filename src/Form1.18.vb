@@ -302,10 +302,9 @@ Partial Public Class Form1
 
             ' The 25×25 image spans y 563 to 588, so the dashed cut line at 575 runs through its
             ' middle, across x 10 to 810. The line colour follows Label55.BackColor. If
-            ' PictureBox1 had no image when the preview opened, DrawImage throws and the error is
-            ' shown in a message box.
+            ' PictureBox1 had no image when the preview opened, only the line is drawn.
             If CheckBox6.Checked = True Then
-                e.Graphics.DrawImage(ImageToPrint2, 20, 563, 25, 25)
+                If ImageToPrint2 IsNot Nothing Then e.Graphics.DrawImage(ImageToPrint2, 20, 563, 25, 25)
                 e.Graphics.DrawLine(cutPen, 10, 575, 810, 575)
             End If
 
