@@ -337,7 +337,7 @@ Partial Public Class Form1
             Exit Sub
         End If
         Try
-            If PictureBox6.Image Is Nothing Then
+            If PictureBox6.Image Is Nothing OrElse PictureBox6.Image Is PictureBox6.ErrorImage Then
 
             Else
 
