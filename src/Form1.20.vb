@@ -265,7 +265,7 @@ Partial Public Class Form1
         Try
 
 
-            If imagimprime.Image Is Nothing Then
+            If imagimprime.Image Is Nothing OrElse imagimprime.Image Is imagimprime.ErrorImage Then
                 Exit Sub
             End If
 
