@@ -520,6 +520,8 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub AxMonthView1_DateDblClick(ByVal sender As Object, ByVal e As AxMSComCtl2.DMonthViewEvents_DateDblClickEvent) Handles AxMonthView1.DateDblClick
         Try
+            Button56.Enabled = True
+            Button58.Enabled = True
             If TextBox4.BackColor = Color.PaleGreen Then
                 TextBox4.Text = AxMonthView1.Value
                 TextBox5.Text = DateDiff("d", TextBox4.Text, TextBox3.Text) + 1
@@ -528,8 +530,6 @@ Partial Public Class Form1
                 TextBox3.Text = AxMonthView1.Value
                 TextBox5.Text = DateDiff("d", TextBox4.Text, TextBox3.Text) + 1
             End If
-            Button56.Enabled = True
-            Button58.Enabled = True
         Catch ex As Exception
             Err.Clear()
         End Try
