@@ -382,7 +382,7 @@ Partial Public Class Form1
 
 
             ' Matches ring codes that begin with the typed text. An empty box matches every row.
-            Me.PajarosBindingSource.Filter = "Anilla LIKE '" & ToolStripTextBox2.Text.Replace("'", "''") & "%'"
+            Me.PajarosBindingSource.Filter = "Anilla LIKE '" & EscaparLike(ToolStripTextBox2.Text) & "%'"
             If Me.Lgenecarpeta.Checked Then
                 If Me.ToolStripMenuItem2.Checked = True Then
 
