@@ -428,6 +428,7 @@ Partial Public Class Form1
             colorporsexo()
         Catch ex As Exception
 
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
             Exit Sub
         End Try
@@ -451,6 +452,7 @@ Partial Public Class Form1
             colorporsexo()
         Catch ex As Exception
 
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
             Exit Sub
         End Try
@@ -476,6 +478,7 @@ Partial Public Class Form1
             colorporsexo()
         Catch ex As Exception
 
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
             Exit Sub
         End Try
