@@ -184,7 +184,8 @@ Partial Public Class Form1
                 If OpenFileDialog1.ShowDialog = DialogResult.Cancel Then Cursor = Cursors.Default : Exit Sub
 
                 Dim bm As New Bitmap(OpenFileDialog1.FileName)
-                Dim bm2 As New Bitmap(New Bitmap(OpenFileDialog1.FileName))
+                Dim bm2 As New Bitmap(bm)
+                bm.Dispose()
 
                 Dim myImageCodecInfo2 As ImageCodecInfo
 
@@ -199,6 +200,7 @@ Partial Public Class Form1
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
                 bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
+                bm2.Dispose()
 
                 fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 PictureBox5.Visible = False
@@ -232,7 +234,8 @@ Partial Public Class Form1
                     anchom = bm.Width * multi / 100
                 End If
 
-                Dim bm2 As New Bitmap(New Bitmap(OpenFileDialog1.FileName), anchom, altura)
+                Dim bm2 As New Bitmap(bm, anchom, altura)
+                bm.Dispose()
 
                 Dim myImageCodecInfo2 As ImageCodecInfo
 
@@ -256,6 +259,7 @@ Partial Public Class Form1
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
                 bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
+                bm2.Dispose()
 
                 fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 PictureBox5.Visible = False
@@ -301,7 +305,9 @@ Partial Public Class Form1
                     alturay = 240
                 End If
 
-                Dim bm2 As New Bitmap(New Bitmap(OpenFileDialog1.FileName), CInt(Anchox), CInt(alturay))
+                Dim bm As New Bitmap(OpenFileDialog1.FileName)
+                Dim bm2 As New Bitmap(bm, CInt(Anchox), CInt(alturay))
+                bm.Dispose()
 
                 Dim myImageCodecInfo2 As ImageCodecInfo
 
@@ -323,6 +329,7 @@ Partial Public Class Form1
 
                 myEncoderParameters2.Param(0) = myEncoderParameter2
                 bm2.Save(IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"), myImageCodecInfo2, myEncoderParameters2)
+                bm2.Dispose()
 
                 fotoAve.ImageLocation = (IO.Path.Combine(Application.StartupPath, "Provisional.Jpeg"))
                 Cursor = Cursors.Default
