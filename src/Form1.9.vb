@@ -212,7 +212,7 @@ Partial Public Class Form1
         Try
             ' Single quotes are doubled so the filter string stays valid. Typing A'1 gives Jaula
             ' LIKE 'A''1%', a prefix match on the cage.
-            PajarosBindingSource.Filter = "Jaula LIKE '" & ToolStripTextBox3.Text.Replace("'", "''") & "%'"
+            PajarosBindingSource.Filter = "Jaula LIKE '" & EscaparLike(ToolStripTextBox3.Text) & "%'"
             ' Pictures in file mode are not bound. After the filter changes which rows are shown,
             ' the visible picture is reloaded from the path in CantoTextBox.
             If Lgenecarpeta.Checked = True Then
@@ -242,7 +242,7 @@ Partial Public Class Form1
 
     Private Sub ToolStripTextBox4_TextChanged1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox4.TextChanged
         Try
-            PajarosBindingSource.Filter = "Variedad LIKE '" & ToolStripTextBox4.Text.Replace("'", "''") & "%'"
+            PajarosBindingSource.Filter = "Variedad LIKE '" & EscaparLike(ToolStripTextBox4.Text) & "%'"
             If Lgenecarpeta.Checked = True Then
                 If ToolStripMenuItem2.Checked = True Then
                     If TabControl2.SelectedIndex = "0" Then
