@@ -7,7 +7,7 @@ Partial Public Class gastos
     ''' exits, so the previous filter and total stay as they were.
     ''' </summary>
     Private Sub ToolStripMenuItem3_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.TextChanged
-        Dim total As Single
+        Dim total As Decimal
         Dim Rows As DataGridViewRow
         If ToolStripMenuItem1.Checked = False Then
             ' A filter expression that cannot be parsed, for example typed text containing a
@@ -31,7 +31,7 @@ Partial Public Class gastos
         ' skipped.
         For Each Rows In GastosDataGridView.Rows
             On Error Resume Next
-            ' The total is a Single, so large sums keep only about seven significant digits.
+            ' The total is a Decimal, so the cents stay exact even in large sums.
             total = total + Val(Rows.Cells(5).Value)
         Next
         ' The currency text from Form1 is appended only when that option is checked. Format
