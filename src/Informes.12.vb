@@ -213,6 +213,7 @@ L0:
             ' A zoom of 1.0 shows the page at 100 percent.
             MyPrintPreviewDialog.PrintPreviewControl.Zoom = 1.0
             MyPrintPreviewDialog.ShowDialog()
+            MyPrintPreviewDialog.Dispose()
         End If
     End Sub
 
