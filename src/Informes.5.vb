@@ -14,6 +14,7 @@ Partial Public Class Informes
             PajarosBindingSource.RemoveFilter()
             PajarosBindingSource.RemoveSort()
             If Me.PajarosDataGridView.RowCount = 0 Then
+                Me.DataGridView5.Columns.Clear() : Me.DataGridView5.Columns.Add("Columna", "               ")
                 Me.DataGridView5.Rows.Add()
                 Me.DataGridView5.CurrentCell = Me.DataGridView5.CurrentRow.Cells(0)
                 Me.DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
@@ -271,6 +272,7 @@ Partial Public Class Informes
         PajarosBindingSource.RemoveFilter()
         PajarosBindingSource.RemoveSort()
         If Me.PajarosDataGridView.RowCount = 0 Then
+            Me.DataGridView5.Columns.Clear() : Me.DataGridView5.Columns.Add("Columna", "               ")
             Me.DataGridView5.Rows.Add()
             Me.DataGridView5.CurrentCell = Me.DataGridView5.CurrentRow.Cells(0)
             Me.DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
@@ -320,6 +322,7 @@ Partial Public Class Informes
         ' the grid empty even when rabbits exist.
         PajarosBindingSource.Filter = "Estado='Comprado'"
         If Me.PajarosDataGridView.RowCount = 0 Then
+            PajarosBindingSource.RemoveFilter()
             Me.DataGridView5.Rows.Add()
             Me.DataGridView5.CurrentCell = Me.DataGridView5.CurrentRow.Cells(0)
             Me.DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
@@ -383,6 +386,7 @@ Partial Public Class Informes
 
             PajarosBindingSource.MoveNext()
         Next
+        PajarosBindingSource.RemoveFilter()
         ' Total row: the label goes in the sex column and the sum in the price column.
         DataGridView5.Rows.Add()
         Me.DataGridView5.CurrentCell = Me.DataGridView5.Item(0, Me.DataGridView5.CurrentCell.RowIndex + 1)
