@@ -53,6 +53,7 @@ Partial Public Class Informes
             DataGridView5.CurrentCell.Style.Alignment = DataGridViewContentAlignment.BottomCenter
             DataGridView5.CurrentCell.Style.ForeColor = Color.Blue
             DataGridView5.CurrentCell.Value = "No hay registros de ventas"
+            Chart1.Series.Clear()
             ' The exit comes before the wait cursor is set, so the cursor stays unchanged here.
             Exit Sub
         End If
