@@ -468,7 +468,7 @@ Partial Public Class Informes
             DataGridView5.CurrentCell.Style.BackColor = Drawing.Color.Gainsboro
 
             ' The male filter must be removed before the female one is set. The female filter
-            ' stays on after the report ends and is removed at the start of the next run.
+            ' is removed again once the female total is read.
             PajarosBindingSource.RemoveFilter()
             PajarosBindingSource.RemoveSort()
             PajarosBindingSource.Filter = "Sexo='H'"
@@ -496,6 +496,7 @@ Partial Public Class Informes
             DataGridView5.CurrentCell = DataGridView5.CurrentRow.Cells(0)
             DataGridView5.CurrentCell.Style.BackColor = Drawing.Color.YellowGreen
             DataGridView5.CurrentCell.Value = "Total hembras:   " & PajarosDataGridView.RowCount
+            PajarosBindingSource.RemoveFilter()
 
             ' A blank row closes the list.
             DataGridView5.Rows.Add()
