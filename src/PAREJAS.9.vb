@@ -16,6 +16,10 @@ Partial Public Class parejas
         ' Integer holds any row position, so the current rows can be remembered here.
         If ParejasDataGridView.RowCount <> 0 Then Xx = ParejasDataGridView.CurrentCell.RowIndex   'Nº Puntero pareja activa
         If PuestasDataGridView.RowCount <> 0 Then Yy = PuestasDataGridView.CurrentCell.RowIndex
+        Dim filtroParejas As String = ParejasBindingSource.Filter
+        Dim ordenParejas As String = ParejasBindingSource.Sort
+        Dim filtroCrias As String = CriasBindingSource.Filter
+        Dim ordenCrias As String = CriasBindingSource.Sort
 
 
         ' Rows.Add fills cells by column index, so display order is set equal to index to keep the
@@ -224,11 +228,12 @@ Partial Public Class parejas
         ParejasDataGridView.ScrollBars = ScrollBars.Vertical
         PuestasDataGridView.ScrollBars = ScrollBars.Vertical
 
-        ParejasBindingSource.RemoveFilter()
-        ParejasBindingSource.RemoveSort()
-        ' After the loop, pairs are shown sorted by IDparejas ascending before the remembered
+        ' After the loop, the user's filters and sorts are put back before the remembered
         ' positions are restored.
-        ParejasBindingSource.Sort = "IDparejas ASC"
+        ParejasBindingSource.Filter = filtroParejas
+        ParejasBindingSource.Sort = ordenParejas
+        CriasBindingSource.Filter = filtroCrias
+        CriasBindingSource.Sort = ordenCrias
         If ParejasDataGridView.RowCount <> 0 Then
             ParejasDataGridView.Rows(Xx).Selected = True
             ParejasDataGridView.CurrentCell = ParejasDataGridView.Rows(Xx).Cells(0)
@@ -435,6 +440,7 @@ Partial Public Class parejas
                     End Try
                 End If
                 PPV.ShowDialog()               'visualiza la vista preliminar
+                PPV.Dispose()
             End If
         Catch ex As Exception
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .") 'Genera directamente un mensaje de error
@@ -469,6 +475,7 @@ Partial Public Class parejas
                 End If
 
                 PPV.ShowDialog()               'visualiza la vista preliminar
+                PPV.Dispose()
             End If
         Catch ex As Exception
             MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .") 'Genera directamente un mensaje de error
