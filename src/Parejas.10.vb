@@ -356,7 +356,7 @@ Partial Public Class parejas
             End If
             If TabControl2.SelectedIndex = "1" Then
                 If Form1.Lgenecarpeta.Checked = True Then
-                    fotodelamadre.DataBindings.Clear()
+                    fotodelpadre.DataBindings.Clear()
                     fotodelamadre.DataBindings.Clear()
                     Dim nuevona() As String
                     nuevona = Tratamiento1TextBox.Lines
