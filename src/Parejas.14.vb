@@ -179,7 +179,7 @@ Partial Public Class parejas
 
 
         If Form1.Lgenecarpeta.Checked = True And Me.TabControl2.SelectedIndex = "1" Then
-            Me.fotodelamadre.DataBindings.Clear()
+            Me.fotodelpadre.DataBindings.Clear()
             Me.fotodelamadre.DataBindings.Clear()
 
 
