@@ -149,10 +149,10 @@ Public Class Variedades
 
     Private Sub ToolStripTextBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox1.TextChanged
         On Error Resume Next
-        ' This is a prefix match. Text containing a quote makes an invalid expression; the error
-        ' is skipped and the previous filter stays. The first row is made current first: Mono's grid keeps
-        ' showing the old rows when a filter leaves fewer rows than the current position.
-        Me.EspeciesBindingSource.Position = 0 : Me.EspeciesBindingSource.Filter = "Especies LIKE '" & Me.ToolStripTextBox1.Text & "%'"
+        ' This is a prefix match. A quote in the text is doubled so the expression stays valid.
+        ' The first row is made current first: Mono's grid keeps showing the old rows when a
+        ' filter leaves fewer rows than the current position.
+        Me.EspeciesBindingSource.Position = 0 : Me.EspeciesBindingSource.Filter = "Especies LIKE '" & Me.ToolStripTextBox1.Text.Replace("'", "''") & "%'"
 
     End Sub
 
