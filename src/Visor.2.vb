@@ -8,7 +8,8 @@ Partial Public Class Visor
   ''' <summary>
   ''' Shows the photo's width, height and file size in the status bar. The size is measured by
   ''' saving the image to Provisional.Jpeg in the startup folder and reading that file's length, so
-  ''' it is the size of the re-saved file. Any error leaves the status text as it was.
+  ''' it is the size of the re-saved file. When that save fails, the status shows only the width
+  ''' and height.
   ''' </summary>
   Function tamañodeimagen() As Integer
     Dim Altoimagen As String
@@ -28,6 +29,7 @@ Partial Public Class Visor
 
         Anchoimagen = FotoPictureBox.Image.Width.ToString
         Altoimagen = FotoPictureBox.Image.Height.ToString
+        ToolStripStatusLabel3.Text = "Ancho: " & Anchoimagen & "  Alto: " & Altoimagen
 
         bm.Save(Application.StartupPath & "\Provisional.Jpeg")
 
