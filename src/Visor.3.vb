@@ -409,6 +409,7 @@ Partial Public Class Visor
             Dim img As Image = FotoPictureBox.Image
             Dim ancho As String = FotoPictureBox.Image.Width.ToString
             Dim alto As String = FotoPictureBox.Image.Height.ToString
+            ToolStripStatusLabel3.Text = "Ancho: " & ancho & "  Alto: " & alto
             'ruta y nombre temporal para que nos libere
             'Imagen original
             img.Save(Application.StartupPath & "\Provisional.Jpeg")
@@ -600,10 +601,11 @@ Partial Public Class Visor
                 Dim resultado As DialogResult = dlgSave.ShowDialog
                 If resultado = Windows.Forms.DialogResult.OK Then
                     nombreImg = dlgSave.FileName
-                    ' The save format follows the file name ending; a name ending in neither
-                    ' writes no file. The sound plays even when the dialog is cancelled.
-                    If nombreImg.EndsWith("jpg") Then FotoPictureBox.Image.Save(nombreImg, System.Drawing.Imaging.ImageFormat.Jpeg)
-                    If nombreImg.EndsWith("bmp") Then FotoPictureBox.Image.Save(nombreImg, System.Drawing.Imaging.ImageFormat.Bmp)
+                    ' The save format follows the file name ending, whatever its case; a name
+                    ' ending in neither writes no file. The sound plays even when the dialog is
+                    ' cancelled.
+                    If nombreImg.EndsWith("jpg", System.StringComparison.OrdinalIgnoreCase) Then FotoPictureBox.Image.Save(nombreImg, System.Drawing.Imaging.ImageFormat.Jpeg)
+                    If nombreImg.EndsWith("bmp", System.StringComparison.OrdinalIgnoreCase) Then FotoPictureBox.Image.Save(nombreImg, System.Drawing.Imaging.ImageFormat.Bmp)
                 End If
             End If
 
