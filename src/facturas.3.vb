@@ -153,7 +153,7 @@ Partial Public Class facturas
     Private Sub ConcursosDataGridView_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ConcursosDataGridView.MouseUp
         Try
             Dim rowa As DataGridViewRow
-            Dim T As Single = 0
+            Dim T As Decimal = 0
             For Each rowa In Me.ConcursosDataGridView.Rows
                 If rowa.Cells(3).Value IsNot DBNull.Value Then
                     ' Only selected cells in column 3 count, and null cells are skipped. Val reads
