@@ -278,7 +278,7 @@ Partial Public Class facturas
 
     Private Sub ComboBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox2.SelectedIndexChanged
         Dim fecha As String
-        Dim suma As Single
+        Dim suma As Decimal
         Dim rownew2 As DataGridViewRow
         Dim primerDiaMes As DateTime
         Dim ultimoDiaMes As DateTime
