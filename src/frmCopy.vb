@@ -123,6 +123,7 @@ Public Class frmCopy
             ltvLog.Items.Add(lvi)
 
         Catch ex As Exception
+            guardadirectorio = False
             MsgBox(Err.Description, vbInformation, "Error . . . ")
             EstadoCopia.Text = "Error"
             Me.Cursor = Cursors.Hand
