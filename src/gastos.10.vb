@@ -47,7 +47,7 @@ Partial Public Class gastos
     Private Sub PictureBox2_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox2.DoubleClick
         ' Without an image there is nothing to size, so the user is told and the viewer is not
         ' opened.
-        If PictureBox2.Image Is Nothing Then
+        If PictureBox2.Image Is Nothing OrElse PictureBox2.Image Is PictureBox2.ErrorImage Then
             MsgBox("No existe imagen", MsgBoxStyle.Information)
             Exit Sub
         End If
@@ -92,7 +92,7 @@ Partial Public Class gastos
         ' Quotes are doubled to keep the typed text inside the filter's string literal, and the
         ' trailing % makes this a prefix match.
         VentasBindingSource.Filter = "Anilla LIKE '" & ToolStripTextBox4.Text.Replace("'", "''") & "%'"
-        Dim Suma_pv As Single
+        Dim Suma_pv As Decimal
         Dim fila As DataGridViewRow
         ' Runs after the filter is set, so the total covers only the rows left visible. Column 8
         ' is read by position, so reordering the grid columns changes what gets summed.
@@ -129,7 +129,7 @@ Partial Public Class gastos
         ' The filter works as in the ring-number box, but on the breeder column.
         VentasBindingSource.Filter = "criadorpropitario LIKE '" & ToolStripTextBox6.Text.Replace("'", "''") & "%'"
 
-        Dim Suma_pv As Single
+        Dim Suma_pv As Decimal
         Dim fila As DataGridViewRow
         For Each fila In VentasDataGridView.Rows
             On Error Resume Next
@@ -167,7 +167,7 @@ Partial Public Class gastos
         ' The filter works as in the ring-number box, but on the name column.
         VentasBindingSource.Filter = "Nombre LIKE '" & ToolStripTextBox7.Text.Replace("'", "''") & "%'"
 
-        Dim Suma_pv As Single
+        Dim Suma_pv As Decimal
         Dim fila As DataGridViewRow
         For Each fila In VentasDataGridView.Rows
             On Error Resume Next
