@@ -111,9 +111,6 @@ Partial Public Class gastos
             ' is read before Fill, which rebuilds the rows and drops the selection.
             posicionvolver = BindingNavigatorPositionItem.Text - 1
 
-            ToolStripButton21.Enabled = False
-            ToolStripStatusLabel5.Text = "Sin cambios"
-            ToolStripStatusLabel5.Enabled = False
             ' Validate and EndEdit commit the cell being edited into the row, so Update sends it
             ' too.
             Me.Validate()
@@ -121,6 +118,9 @@ Partial Public Class gastos
             Me.GastosTableAdapter.Update(Me.AviCDatosDataSet.Gastos)
             ' Reloads the saved table so the grid shows what the database now holds.
             Me.GastosTableAdapter.Fill(Me.AviCDatosDataSet.Gastos)
+            ToolStripButton21.Enabled = False
+            ToolStripStatusLabel5.Text = "Sin cambios"
+            ToolStripStatusLabel5.Enabled = False
             ' From here to the end of the procedure every runtime error is skipped. That includes
             ' a row index past the end after the reload.
             On Error Resume Next
@@ -132,13 +132,13 @@ Partial Public Class gastos
             Dim posicionvolver As String
             posicionvolver = BindingNavigatorPositionItem.Text - 1
 
-            ToolStripButton21.Enabled = False
-            ToolStripStatusLabel5.Text = "Sin cambios"
-            ToolStripStatusLabel5.Enabled = False
             Me.ValidateChildren()
             Me.VentasBindingSource.EndEdit()
             Me.VentasTableAdapter.Update(Me.AviCDatosDataSet.Ventas)
             Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)
+            ToolStripButton21.Enabled = False
+            ToolStripStatusLabel5.Text = "Sin cambios"
+            ToolStripStatusLabel5.Enabled = False
             On Error Resume Next
             VentasDataGridView.Rows(posicionvolver).Selected = True
             VentasDataGridView.CurrentCell = VentasDataGridView.Rows(posicionvolver).Cells(3)
