@@ -72,10 +72,10 @@ Partial Public Class gastos
         MessageBox.Show("Parece que el valor no es correcto, comprueba este dato ó pulsa en la tecla escape <Esc> para dar formato de 0,00", "CuniCria Error . . .", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' After the message, the cell is reset to "0", or emptied in the date column, so the grid
         ' has a value it can accept.
-        If GastosDataGridView.CurrentCell.ColumnIndex = 1 Then
-            GastosDataGridView.CurrentCell.Value = System.DBNull.Value
+        If e.ColumnIndex = 1 Then
+            GastosDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = System.DBNull.Value
         Else
-            GastosDataGridView.CurrentCell.Value = "0"
+            GastosDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "0"
         End If
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class gastos
 
     Private Sub GastosDataGridView_MouseUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles GastosDataGridView.MouseUp
         Try
-            Dim total As Single
+            Dim total As Decimal
             total = 0
 
             Dim row As DataGridViewRow
@@ -216,28 +216,30 @@ Partial Public Class gastos
             ' it off for printing leaves the screen unchanged.
             If ImpItemcol.Checked = False Then GastosDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.White
 
-            If SetupThePrinting() Then
-                Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
-                objPPV.Document = Me.PrintDocument1
-                Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
-                objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
-                objPPV.Icon = parejas.Icon
-                objPPV.Text = "CuniCria, vista preliminar"
-                objPPV.PrintPreviewControl.Zoom = 1.0R
-                objPPV.ShowDialog()
-                objPPV.Dispose()
-            End If
+            Try
+                If SetupThePrinting() Then
+                    Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
+                    objPPV.Document = Me.PrintDocument1
+                    Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
+                    objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
+                    objPPV.Icon = parejas.Icon
+                    objPPV.Text = "CuniCria, vista preliminar"
+                    objPPV.PrintPreviewControl.Zoom = 1.0R
+                    objPPV.ShowDialog()
+                    objPPV.Dispose()
+                End If
+            Finally
+                ' Every column is made visible again, whatever it was before the preview.
+                GastosDataGridView.Columns(0).Visible = True
+                GastosDataGridView.Columns(1).Visible = True
+                GastosDataGridView.Columns(2).Visible = True
+                GastosDataGridView.Columns(3).Visible = True
+                GastosDataGridView.Columns(4).Visible = True
+                GastosDataGridView.Columns(5).Visible = True
+                GastosDataGridView.Columns(6).Visible = True
 
-            ' Every column is made visible again, whatever it was before the preview.
-            GastosDataGridView.Columns(0).Visible = True
-            GastosDataGridView.Columns(1).Visible = True
-            GastosDataGridView.Columns(2).Visible = True
-            GastosDataGridView.Columns(3).Visible = True
-            GastosDataGridView.Columns(4).Visible = True
-            GastosDataGridView.Columns(5).Visible = True
-            GastosDataGridView.Columns(6).Visible = True
-
-            If ImpItemcol.Checked = False Then GastosDataGridView.AlternatingRowsDefaultCellStyle.BackColor = micolorback
+                If ImpItemcol.Checked = False Then GastosDataGridView.AlternatingRowsDefaultCellStyle.BackColor = micolorback
+            End Try
         End If
 
         If TabControl1.SelectedIndex = "1" Then
@@ -256,34 +258,39 @@ Partial Public Class gastos
             VentasDataGridView.Columns(9).Visible = False
             If ImpItemcol2.Checked = False Then VentasDataGridView.AlternatingRowsDefaultCellStyle.BackColor = Color.White
 
-            If SetupThePrinting() Then
-                Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
-                objPPV.Document = Me.PrintDocument1
-                Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
-                objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
-                objPPV.Icon = parejas.Icon
-                objPPV.Text = "CuniCria, vista preliminar"
-                objPPV.PrintPreviewControl.Zoom = 1.0R
-                objPPV.ShowDialog()
-                objPPV.Dispose()
-            End If
-
-            VentasDataGridView.Columns(0).Visible = True
-            VentasDataGridView.Columns(1).Visible = True
-            VentasDataGridView.Columns(2).Visible = True
-            VentasDataGridView.Columns(3).Visible = True
-            VentasDataGridView.Columns(4).Visible = True
-            VentasDataGridView.Columns(5).Visible = True
-            VentasDataGridView.Columns(6).Visible = True
-            VentasDataGridView.Columns(7).Visible = True
-            VentasDataGridView.Columns(8).Visible = True
-            VentasDataGridView.Columns(9).Visible = True
-            If ImpItemcol2.Checked = False Then VentasDataGridView.AlternatingRowsDefaultCellStyle.BackColor = micolorback
+            Try
+                If SetupThePrinting() Then
+                    Dim objPPV As PrintPreviewDialog = New PrintPreviewDialog
+                    objPPV.Document = Me.PrintDocument1
+                    Me.PrintDocument1.PrintController = New StandardPrintController ' under Mono a later preview is blank if the document keeps the controller an earlier preview set
+                    objPPV.WindowState = System.Windows.Forms.FormWindowState.Maximized
+                    objPPV.Icon = parejas.Icon
+                    objPPV.Text = "CuniCria, vista preliminar"
+                    objPPV.PrintPreviewControl.Zoom = 1.0R
+                    objPPV.ShowDialog()
+                    objPPV.Dispose()
+                End If
+            Finally
+                VentasDataGridView.Columns(0).Visible = True
+                VentasDataGridView.Columns(1).Visible = True
+                VentasDataGridView.Columns(2).Visible = True
+                VentasDataGridView.Columns(3).Visible = True
+                VentasDataGridView.Columns(4).Visible = True
+                VentasDataGridView.Columns(5).Visible = True
+                VentasDataGridView.Columns(6).Visible = True
+                VentasDataGridView.Columns(7).Visible = True
+                VentasDataGridView.Columns(8).Visible = True
+                VentasDataGridView.Columns(9).Visible = True
+                If ImpItemcol2.Checked = False Then VentasDataGridView.AlternatingRowsDefaultCellStyle.BackColor = micolorback
+            End Try
         End If
 
         If (Form1.ActivaSonido.Checked = True) Then
-            On Error Resume Next
-            My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
+            Try
+                My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
+            Catch ex As Exception
+                Err.Clear()
+            End Try
         End If
 
     End Sub
@@ -401,7 +408,7 @@ Partial Public Class gastos
 
 
     Private Sub ToolStripComboBox1_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripComboBox1.TextChanged
-        Dim total As Single
+        Dim total As Decimal
 
         If ToolStripMenuItem1.Checked = False Then
             On Error Resume Next
@@ -449,7 +456,7 @@ Partial Public Class gastos
     End Sub
 
     Private Sub ToolStripTextBox2_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox2.TextChanged
-        Dim total As Single
+        Dim total As Decimal
 
         If ToolStripMenuItem1.Checked = False Then
             On Error Resume Next
@@ -500,7 +507,7 @@ Partial Public Class gastos
     End Sub
 
     Private Sub ToolStripTextBox5_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripTextBox5.TextChanged
-        Dim total As Single
+        Dim total As Decimal
 
         On Error Resume Next
 
@@ -518,7 +525,7 @@ Partial Public Class gastos
         On Error Resume Next
 
         ' The range runs from 1 January to 31 December of the typed year, with both ends included.
-        GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+        GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
         For Each row As DataGridViewRow In GastosDataGridView.Rows
             On Error Resume Next
