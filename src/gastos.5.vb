@@ -148,7 +148,7 @@ Partial Public Class gastos
                 ' Date literals between # signs are read month-first in a filter expression, so 5
                 ' March is written #3/05/yyyy#. The format keeps only the date, so the time of day
                 ' on the pickers does not affect the bounds.
-                Me.GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+                Me.GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
                 ' Decimal keeps the cents exact even when totals reach the hundreds of thousands.
                 Dim total, totalformato As Decimal
@@ -289,7 +289,7 @@ Partial Public Class gastos
             If ToolStripComboBox2.Text <> "Todas las fechas" Then
                 VentasDataGridView.Columns(2).DefaultCellStyle.BackColor = Drawing.Color.LightBlue
                 On Error Resume Next
-                Me.VentasBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
+                Me.VentasBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker1.Value, DateTimePicker2.Value)
 
                 Dim total, totalformato As Decimal
 
@@ -346,15 +346,15 @@ Partial Public Class gastos
                 ' is captured before Fill rebinds the grid, and the same row is reselected
                 ' afterwards.
                 Dim rowpositionx As String = Me.VentasBindingSource.Position
-                ToolStripButton21.Enabled = False
-                ToolStripStatusLabel5.Text = "Sin cambios"
-                ToolStripStatusLabel5.Enabled = False
                 ' Validate commits the cell being edited before EndEdit, so the change reaches the
                 ' DataSet before Update.
                 Me.ValidateChildren()
                 Me.VentasBindingSource.EndEdit()
                 Me.VentasTableAdapter.Update(Me.AviCDatosDataSet.Ventas)
                 Me.VentasTableAdapter.Fill(Me.AviCDatosDataSet.Ventas)
+                ToolStripButton21.Enabled = False
+                ToolStripStatusLabel5.Text = "Sin cambios"
+                ToolStripStatusLabel5.Enabled = False
                 ' If the saved row index no longer exists after the refill, the reselection is
                 ' skipped.
                 On Error Resume Next
