@@ -183,9 +183,9 @@ Partial Public Class gastos
         ' also limited to the date range.
         If ToolStripMenuItem1asd.Checked = False Then
             On Error Resume Next
-            ' A quote in the typed text makes the expression invalid. The error is skipped and the
-            ' previous filter stays in place.
-            VentasBindingSource.Filter = "Criador like '" & ToolStripComboBox1asd.Text & "%'"
+            ' A quote in the typed text is doubled so the expression stays valid and the quote is
+            ' matched literally.
+            VentasBindingSource.Filter = "Criador like '" & ToolStripComboBox1asd.Text.Replace("'", "''") & "%'"
         Else
 
             ' A reversed range exits before filtering, so both the filter and the shown totals
@@ -197,7 +197,7 @@ Partial Public Class gastos
             On Error Resume Next
             ' Both date bounds are inclusive. They are written as short-date strings in the
             ' current culture.
-            VentasBindingSource.Filter = "[Criador] = '" & ToolStripComboBox1asd.Text & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
+            VentasBindingSource.Filter = "[Criador] = '" & ToolStripComboBox1asd.Text.Replace("'", "''") & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
 
         End If
 
@@ -229,7 +229,7 @@ Partial Public Class gastos
     Private Sub ToolStripTextBox5asd_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox5asd.TextChanged
         On Error Resume Next
         ' This is a prefix match on Año. Empty text keeps every row with a value.
-        VentasBindingSource.Filter = "Año LIKE '" & ToolStripTextBox5asd.Text & "%'"
+        VentasBindingSource.Filter = "Año LIKE '" & ToolStripTextBox5asd.Text.Replace("'", "''") & "%'"
         '------------para calcular el importe total de las ya filtradas en el datagrid--------
         Dim total As Double
         For Each row As DataGridViewRow In VentasDataGridView.Rows
@@ -259,7 +259,7 @@ Partial Public Class gastos
     Private Sub ToolStripComboBox2asd_TextChanged(sender As Object, e As EventArgs) Handles ToolStripComboBox2asd.TextChanged
         If ToolStripMenuItem1asd.Checked = False Then
             On Error Resume Next
-            VentasBindingSource.Filter = "Cliente like '" & ToolStripComboBox2asd.Text & "%'"
+            VentasBindingSource.Filter = "Cliente like '" & ToolStripComboBox2asd.Text.Replace("'", "''") & "%'"
         Else
 
             If DateTimePicker1.Value > DateTimePicker2.Value Then
@@ -267,7 +267,7 @@ Partial Public Class gastos
                 Exit Sub
             End If
             On Error Resume Next
-            VentasBindingSource.Filter = "[Cliente] = '" & ToolStripComboBox2asd.Text & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
+            VentasBindingSource.Filter = "[Cliente] = '" & ToolStripComboBox2asd.Text.Replace("'", "''") & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
 
         End If
 
@@ -293,7 +293,7 @@ Partial Public Class gastos
     Private Sub ToolStripTextBox3asd_TextChanged(sender As Object, e As EventArgs) Handles ToolStripTextBox3asd.TextChanged
         If ToolStripMenuItem1asd.Checked = False Then
             On Error Resume Next
-            VentasBindingSource.Filter = "Variedad LIKE '" & ToolStripTextBox3asd.Text & "%'"
+            VentasBindingSource.Filter = "Variedad LIKE '" & ToolStripTextBox3asd.Text.Replace("'", "''") & "%'"
         Else
 
             If DateTimePicker1.Value > DateTimePicker2.Value Then
@@ -301,7 +301,7 @@ Partial Public Class gastos
                 Exit Sub
             End If
             On Error Resume Next
-            VentasBindingSource.Filter = "[Variedad] = '" & ToolStripTextBox3asd.Text & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
+            VentasBindingSource.Filter = "[Variedad] = '" & ToolStripTextBox3asd.Text.Replace("'", "''") & "' and  Fecha >='" & DateTimePicker1.Value.ToShortDateString & "'AND Fecha <= '" & DateTimePicker2.Value.ToShortDateString & "'"
 
         End If
 
@@ -429,8 +429,13 @@ Partial Public Class gastos
     Private Sub VentasDataGridView_DataError(sender As Object, e As DataGridViewDataErrorEventArgs) Handles VentasDataGridView.DataError
         Dim msj As String = "Parece que el valor no es correcto, comprueba este dato ó pulsa en la tecla escape <Esc> para dar formato de 0,00"
         MessageBox.Show(msj, "CuniCria Error . . .", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ' After a rejected value the cell is set to "0", so the row can be left without retyping.
-        VentasDataGridView.CurrentCell.Value = "0"
+        ' After a rejected value the failing cell is set to "0", or emptied in the date column, so
+        ' the row can be left without retyping.
+        If e.ColumnIndex = 2 Then
+            VentasDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = System.DBNull.Value
+        Else
+            VentasDataGridView.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = "0"
+        End If
     End Sub
     Private Sub VentasDataGridView_EditingControlShowing(sender As Object, e As DataGridViewEditingControlShowingEventArgs) Handles VentasDataGridView.EditingControlShowing
         Dim Val As TextBox = Nothing
