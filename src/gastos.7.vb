@@ -66,7 +66,7 @@ Partial Public Class gastos
     End Sub
     Private Sub VentasDataGridView_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles VentasDataGridView.MouseUp
         Try
-            Dim variable As Single = 0
+            Dim variable As Decimal = 0
             For Each Fila As DataGridViewRow In VentasDataGridView.Rows
                 ' DBNull amounts are skipped before summing.
                 If Fila.Cells(8).Value IsNot DBNull.Value Then
@@ -179,7 +179,7 @@ Partial Public Class gastos
             ' DataView filter expressions read #...# date literals as month/day/year whatever the
             ' UI culture is, so the dates are formatted in that fixed pattern.
             Me.GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
-            Dim Pase As Single
+            Dim Pase As Decimal
             Dim rowreg As DataGridViewRow
             For Each rowreg In GastosDataGridView.Rows
                 On Error Resume Next
@@ -217,7 +217,7 @@ Partial Public Class gastos
                 ' Uses the same month/day/year literal format as the expenses filter, applied to
                 ' the sales source.
                 Me.VentasBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", Me.DateTimePicker1.Value, Me.DateTimePicker2.Value)
-                Dim Pase As Single
+                Dim Pase As Decimal
                 Dim rowreg As DataGridViewRow
                 For Each rowreg In VentasDataGridView.Rows
                     On Error Resume Next
