@@ -144,15 +144,15 @@ Partial Public Class gastos
         If ComboBox1.Text <> "Todas las fechas" Then
             ' From the next On Error Resume Next to the end of this procedure, a failing filter,
             ' sum or chart point is skipped and execution carries on. Both totals start at 0.
-            Dim total_gastosx As Single  'Importe total Gastos
-            Dim total_ventasx As Single  'Importe total Ventas
+            Dim total_gastosx As Decimal  'Importe total Gastos
+            Dim total_ventasx As Decimal  'Importe total Ventas
 
             'Sumamos el Importe de cada Gastos
             On Error Resume Next
             ' The dates inside # # in a DataView filter are always read as month/day/year whatever
             ' the Windows culture, hence the fixed M/dd/yyyy: 5 March 2024 becomes #3/05/2024#.
             ' The format drops the time of day, so both bounds are whole dates.
-            GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
+            GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
             ' This loop sums the grid's rows, not the table's, so it only sees what the filter
             ' just above leaves visible. The filter must come first.
             For Each fila_gasto As DataGridViewRow In GastosDataGridView.Rows
@@ -170,7 +170,7 @@ Partial Public Class gastos
             End If
 
             On Error Resume Next
-            VentasBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
+            VentasBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
             For Each fila_venta As DataGridViewRow In VentasDataGridView.Rows
                 On Error Resume Next
                 ' Column 8 is taken by position, as with the expenses grid.
@@ -316,13 +316,13 @@ Partial Public Class gastos
 
         'Sumar columnas de DataGridView despues de un query
 
-        Dim total_gastos As Single  'Importe total Gastos
-        Dim total_ventas As Single  'Importe total Ventas
+        Dim total_gastos As Decimal  'Importe total Gastos
+        Dim total_ventas As Decimal  'Importe total Ventas
 
         'Sumamos el Importe de cada Gastos
         On Error Resume Next
         ' Same month/day/year filter and row summing as in ComboBox1_SelectedIndexChanged.
-        GastosBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
+        GastosBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
         For Each fila_gasto As DataGridViewRow In GastosDataGridView.Rows
             On Error Resume Next
             total_gastos = total_gastos + Val(fila_gasto.Cells(5).Value)
@@ -336,7 +336,7 @@ Partial Public Class gastos
         End If
 
         On Error Resume Next
-        VentasBindingSource.Filter = String.Format("Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
+        VentasBindingSource.Filter = String.Format(System.Globalization.CultureInfo.InvariantCulture, "Fecha >= #{0:M/dd/yyyy}# AND Fecha <= #{1:M/dd/yyyy}#", DateTimePicker3.Value, DateTimePicker4.Value)
         For Each fila_venta As DataGridViewRow In VentasDataGridView.Rows
             On Error Resume Next
             total_ventas = total_ventas + Val(fila_venta.Cells(8).Value)
