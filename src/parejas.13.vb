@@ -312,7 +312,7 @@ ErrorGuardar:
     End Sub
     Private Sub fotodelpadre_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fotodelpadre.DoubleClick
         Try
-            If fotodelpadre.Image Is Nothing Then Exit Sub
+            If fotodelpadre.Image Is Nothing OrElse fotodelpadre.Image Is fotodelpadre.ErrorImage Then Exit Sub
             visorsolo.PictureBox1.Image = fotodelpadre.Image
             visorsolo.Show()
             visorsolo.BringToFront()
@@ -359,7 +359,7 @@ ErrorGuardar:
     End Sub
     Private Sub fotodelamadre_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles fotodelamadre.DoubleClick
         Try
-            If fotodelamadre.Image Is Nothing Then Exit Sub
+            If fotodelamadre.Image Is Nothing OrElse fotodelamadre.Image Is fotodelamadre.ErrorImage Then Exit Sub
 
 
             visorsolo.PictureBox1.Image = fotodelamadre.Image
