@@ -169,7 +169,7 @@ Partial Public Class parejas
             Else
                 Exit Sub
             End If
-            Me.fotodelamadre.DataBindings.Clear()
+            Me.fotodelpadre.DataBindings.Clear()
             Me.fotodelamadre.DataBindings.Clear()
 
             Dim dato() As String = Me.Tratamiento1TextBox.Lines
@@ -207,7 +207,7 @@ Partial Public Class parejas
             Else
                 Exit Sub
             End If
-            Me.fotodelamadre.DataBindings.Clear()
+            Me.fotodelpadre.DataBindings.Clear()
             Me.fotodelamadre.DataBindings.Clear()
 
             Dim dato() As String = Me.Tratamiento1TextBox.Lines
@@ -241,7 +241,7 @@ Partial Public Class parejas
             Else
                 Exit Sub
             End If
-            Me.fotodelamadre.DataBindings.Clear()
+            Me.fotodelpadre.DataBindings.Clear()
             Me.fotodelamadre.DataBindings.Clear()
 
             Dim dato() As String = Me.Tratamiento1TextBox.Lines
@@ -275,7 +275,7 @@ Partial Public Class parejas
             Else
                 Exit Sub
             End If
-            Me.fotodelamadre.DataBindings.Clear()
+            Me.fotodelpadre.DataBindings.Clear()
             Me.fotodelamadre.DataBindings.Clear()
 
             Dim dato() As String = Me.Tratamiento1TextBox.Lines
