@@ -3,7 +3,7 @@ Partial Public Class parejas
 
     Private Sub Button83_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button83.Click
 
-        Dim caminafila As Byte
+        Dim caminafila As Integer
         Dim n_camadasv As Single
         Dim cambiacolor As Boolean
         Dim alojadasv, alojadas As Single
@@ -11,8 +11,7 @@ Partial Public Class parejas
         Dim machosv, hembrasv, desconocidos As Single
         Dim nacidastv, destetadastv, machostv, hembrastv, desconocidostv, muertestv As Single
 
-        ' A Byte holds 0 to 255. A current row index above 255 overflows here, before any error
-        ' handling is set.
+        ' An Integer holds any current row index.
         If PuestasDataGridView.RowCount <> 0 Then caminafila = PuestasDataGridView.CurrentCell.RowIndex
 
         DataGridView3.Columns.Item(0).DisplayIndex = 0
