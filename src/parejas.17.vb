@@ -83,14 +83,14 @@ Partial Public Class parejas
     End Sub
 
     ''' <summary>
-    ''' Opens the shared calendar at the current date, or at today if the box is empty. If the text
-    ''' cannot be parsed, CDate fails before Show, so no calendar appears.
+    ''' Opens the shared calendar at the current date, or at today if the box is empty or its text
+    ''' is not a date.
     ''' </summary>
     Private Sub TextBox41_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TextBox41.MouseDoubleClick
         Try
             If CriasDataGridView.RowCount = 0 Then
             Else
-                If TextBox41.Text.ToString = "" Then
+                If Not IsDate(TextBox41.Text.ToString) Then
                     Calendario.AxMonthView1.Value = Today
                 Else
                     Calendario.AxMonthView1.Value = CDate(TextBox41.Text)
@@ -318,7 +318,7 @@ Partial Public Class parejas
             If CriasDataGridView.RowCount = 0 Then
             Else
 
-                If OvoscopioTextBox.Text.ToString = "" Then
+                If Not IsDate(OvoscopioTextBox.Text.ToString) Then
                     Calendario.AxMonthView1.Value = Today
                 Else
                     Calendario.AxMonthView1.Value = CDate(OvoscopioTextBox.Text)
@@ -368,7 +368,7 @@ Partial Public Class parejas
         Try
             If CriasDataGridView.RowCount = 0 Then
             Else
-                If FechaAnillarTextBox.Text.ToString = "" Then
+                If Not IsDate(FechaAnillarTextBox.Text.ToString) Then
                     Calendario.AxMonthView1.Value = Today
                 Else
                     Calendario.AxMonthView1.Value = CDate(FechaAnillarTextBox.Text)
@@ -411,7 +411,7 @@ Partial Public Class parejas
         Try
             If CriasDataGridView.RowCount = 0 Then
             Else
-                If FechaSalirTextBox.Text.ToString = "" Then
+                If Not IsDate(FechaSalirTextBox.Text.ToString) Then
                     Calendario.AxMonthView1.Value = Today
                 Else
                     Calendario.AxMonthView1.Value = CDate(FechaSalirTextBox.Text)
@@ -456,7 +456,7 @@ Partial Public Class parejas
             If CriasDataGridView.RowCount = 0 Then
             Else
 
-                If Otrodatode_fechaTextBox.Text.ToString = "" Then
+                If Not IsDate(Otrodatode_fechaTextBox.Text.ToString) Then
                     Calendario.AxMonthView1.Value = Today
                 Else
                     Calendario.AxMonthView1.Value = CDate(Otrodatode_fechaTextBox.Text)
