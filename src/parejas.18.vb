@@ -33,7 +33,7 @@ Partial Public Class parejas
 
     Private Sub _2nuevoPar200TextBox_MouseDoubleClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles _2nuevoPar200TextBox.MouseDoubleClick
         Try
-            If _2nuevoPar200TextBox.Text.ToString = "" Then
+            If Not IsDate(_2nuevoPar200TextBox.Text.ToString) Then
                 Calendario.AxMonthView1.Value = Today
             Else
                 Calendario.AxMonthView1.Value = CDate(_2nuevoPar200TextBox.Text)
@@ -162,7 +162,7 @@ Partial Public Class parejas
         If CriasDataGridView.RowCount = Nothing Then Exit Sub
         Try
 
-            If PictureBox4.Image Is Nothing Then Exit Sub
+            If PictureBox4.Image Is Nothing OrElse PictureBox4.Image Is PictureBox4.ErrorImage Then Exit Sub
             ' The viewer receives the same Image object, not a copy.
             visorsolo.PictureBox1.Image = PictureBox4.Image
 
