@@ -73,7 +73,7 @@ Partial Public Class parejas
                 OpenFileDialog1.Title = "Insertar imagen del macho"
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
-                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Me.Cursor = Cursors.Default : Exit Sub
 
                 Dim imagen8 As New Bitmap(OpenFileDialog1.FileName)
                 Dim imagen4 As New Bitmap(imagen8)
@@ -104,7 +104,7 @@ Partial Public Class parejas
                 OpenFileDialog1.Title = "Insertar imagen del macho"
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
-                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
+                If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Me.Cursor = Cursors.Default : Exit Sub
 
                 Dim imagencomp As New Bitmap(OpenFileDialog1.FileName)
 
@@ -158,6 +158,7 @@ Partial Public Class parejas
                 OpenFileDialog1.FileName = "CuniCria"
                 OpenFileDialog1.RestoreDirectory = True
                 If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
+                    Me.Cursor = Cursors.Default
                     Exit Sub
                 End If
 
@@ -388,6 +389,7 @@ Partial Public Class parejas
                     End Try
                 End If
                 printPreviewDialog1.ShowDialog()
+                printPreviewDialog1.Dispose()
             End If
         Catch vex As Exception
             MsgBox(Err.Description() & CStr(Err.Number), MsgBoxStyle.Critical, "CuniCria Error . . .")
