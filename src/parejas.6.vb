@@ -467,7 +467,7 @@ Partial Public Class parejas
 
     ''' <summary>
     ''' Sets only the current cell to null and saves immediately. Any failure, including having no
-    ''' current cell, is dropped without a message.
+    ''' current cell, is shown to the user.
     ''' </summary>
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
         Try
@@ -485,7 +485,7 @@ Partial Public Class parejas
             End If
 
         Catch ex As Exception
-            Err.Clear()
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -494,7 +494,7 @@ Partial Public Class parejas
     End Sub
 
     ''' <summary>
-    ''' Empties columns 0 to 3 of the current row but keeps the row itself. Unlike the single-cell
+    ''' Empties columns 0 to 3 of the current row but keeps the row itself. As with the single-cell
     ''' clear, a failure here is shown to the user.
     ''' </summary>
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
