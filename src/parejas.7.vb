@@ -84,6 +84,7 @@ Partial Public Class parejas
                 ' ShowDialog blocks until the preview is closed, while the sound plays in the
                 ' background.
                 printpreview.ShowDialog()
+                printpreview.Dispose()
             End If
         Catch ex As Exception
             ' Any failure in setup or preview ends here, and the preview is not shown.
