@@ -154,23 +154,8 @@ L0: If Err.Number <> 0 Then MsgBox(Err.Description, MsgBoxStyle.Critical, "Error
         ' so the filter string stays valid and they are matched literally.
         ' For example, "O'N" becomes "Cliente LIKE 'O''N%'". An empty box gives "LIKE '%'", which
         ' still hides rows whose Cliente is null.
-        CientesBindingSource.Filter = "Cliente LIKE '" & EscaparLike(ToolStripTextBox1.Text) & "%'"
+        CientesBindingSource.Filter = "Cliente LIKE '" & Form1.EscaparLike(ToolStripTextBox1.Text) & "%'"
     End Sub
-
-    Private Function EscaparLike(ByVal texto As String) As String
-        Dim sb As New System.Text.StringBuilder()
-        For Each c As Char In texto
-            Select Case c
-                Case "["c, "]"c, "*"c, "%"c
-                    sb.Append("[").Append(c).Append("]")
-                Case "'"c
-                    sb.Append("''")
-                Case Else
-                    sb.Append(c)
-            End Select
-        Next
-        Return sb.ToString()
-    End Function
 
     Private Sub ClienteDataGridView_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles ClienteDataGridView.CellBeginEdit
         ' Any edit started in the grid enables Save.
