@@ -32,10 +32,8 @@ Partial Public Class Informes
         On Error GoTo 0
 
         DataGridView5.Rows.Add()
-        ' The totals go into the row just below the current cell, so the current cell must sit on
-        ' the last filled row before this runs. A cell on the bottom row has no row below it here,
-        ' and the lookup fails.
-        DataGridView5.CurrentCell = DataGridView5.Item(0, DataGridView5.CurrentCell.RowIndex + 1)
+        ' The totals go into the row just added, at the bottom, wherever the current cell is.
+        DataGridView5.CurrentCell = DataGridView5.Item(0, DataGridView5.Rows.Count - 1)
 
 
         ' Each cell below is written by making it current first, so all the writes follow
@@ -61,7 +59,8 @@ Partial Public Class Informes
         DataGridView5.CurrentCell.Value = xfemale
         DataGridView5.CurrentCell.Style.ForeColor = Color.Green
         DataGridView5.CurrentCell.Style.Font = New Font(Me.Font.FontFamily, 10, FontStyle.Bold)
-        ' This leaves the current cell one row below the totals, so that row must already exist.
+        ' This leaves the current cell on a fresh empty row below the totals.
+        DataGridView5.Rows.Add()
         DataGridView5.CurrentCell = DataGridView5.Item(0, DataGridView5.CurrentCell.RowIndex + 1)
 
         Return t
