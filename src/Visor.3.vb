@@ -614,6 +614,7 @@ Partial Public Class Visor
                 My.Computer.Audio.Play(Application.StartupPath & "\Resource\Operadores.wav", AudioPlayMode.Background)
             End If
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear()
         End Try
 

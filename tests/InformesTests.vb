@@ -271,6 +271,10 @@ Public Class InformesTests
                          Assert.Equal(New Size(60, 30), Size(v.FotoPictureBox))
                          v.ToolStripButton6.PerformClick()
                          Assert.Equal(Color.Red.ToArgb(), CType(v.FotoPictureBox.Image, Bitmap).GetPixel(0, 0).ToArgb())
+                         ' /proc is a folder where nothing can be written: the failed save is reported.
+                         Support.Answer(Support.PickFile("/proc/foto.jpg"))
+                         v.ToolStripButton3.PerformClick()
+                         Assert.Single(Support.Messages)
                          For Each file In {a, b}
                              Support.Answer(Support.PickFile(file))
                              v.Button6.PerformClick()
