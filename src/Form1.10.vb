@@ -26,8 +26,8 @@ Partial Public Class Form1
                         sservo = sservo + 1
                     End If
                 Next i
-                TextBox9.Text = CStr(sservo)
             End If
+            TextBox9.Text = CStr(sservo)
 
             ' These assignments convert text to Single implicitly; blank or non-numeric input
             ' throws, the Catch swallows it, and all three result boxes keep their previous

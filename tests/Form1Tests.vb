@@ -455,6 +455,10 @@ Public Class Form1Tests
                          main.TextBox24.Text = "10"
                          main.TextBox23.Text = "21"
                          Assert.Equal("1", main.TextBox9.Text)
+                         main.PajarosDataGridView.ClearSelection()
+                         main.TextBox23.Text = "20"
+                         Assert.Equal("0", main.TextBox9.Text)
+                         main.TextBox23.Text = "21"
                          main.Button3.PerformClick()
                          main.TextBox27.Text = ""
                          main.TabControl2.SelectedTab = main.TabPage20
