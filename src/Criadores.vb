@@ -396,8 +396,16 @@ testerror:
     Private Sub GuardarToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GuardarToolStripMenuItem.Click
         Me.Validate()
         Me.CriadoresBindingSource.EndEdit()
-        On Error Resume Next
-        Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
+        Try
+            ' Refilled, on the same record, as the navigator's Save does, so that a later delete or
+            ' edit of a new row finds it by the ID the database gave it.
+            Dim fila As Integer = CriadoresBindingSource.Position
+            Me.TableAdapterManager.UpdateAll(Me.AviCDatosDataSet)
+            Me.CriadoresTableAdapter.Fill(Me.AviCDatosDataSet.Criadores)
+            CriadoresBindingSource.Position = fila
+        Catch ex As Exception
+            MsgBox(Err.Description, 16, "Error . . . ")
+        End Try
 
     End Sub
 
@@ -405,9 +413,12 @@ testerror:
 
         ' This delete is written to the database at once with the Criadores table adapter. A
         ' delete from the navigator stays pending until Save.
-        CriadoresBindingSource.RemoveCurrent()
-        On Error Resume Next
-        CriadoresTableAdapter.Update(Me.AviCDatosDataSet.Criadores)
+        Try
+            CriadoresBindingSource.RemoveCurrent()
+            CriadoresTableAdapter.Update(Me.AviCDatosDataSet.Criadores)
+        Catch ex As Exception
+            MsgBox(Err.Description, 16, "Error . . . ")
+        End Try
     End Sub
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click

@@ -381,6 +381,10 @@ Public Class RegistersTests
                          c.CriadoresTextBox.Text = "Granja Norte"
                          c.TelefonoTextBox.Text = "600"
                          c.GuardarToolStripMenuItem.PerformClick()
+                         c.NuevoCriadorToolStripMenuItem.PerformClick()
+                         c.CriadoresTextBox.Text = "Granja Este"
+                         c.GuardarToolStripMenuItem.PerformClick()
+                         c.EliminarToolStripMenuItem.PerformClick()
                          c.CriadoresDataGridView.CurrentCell = c.CriadoresDataGridView.Rows(1).Cells(0)
                          Assert.Equal(180, c.buscarcriadores.Width)
                          c.buscarcriadores.Text = "Granja N"
@@ -389,7 +393,9 @@ Public Class RegistersTests
                          Assert.Equal(1, c.CriadoresDataGridView.RowCount)
                          Assert.Equal("1", c.ToolStripLabel3.Text)
                          c.EliminarToolStripMenuItem.PerformClick()
+                         c.EliminarToolStripMenuItem.PerformClick()
                      End Sub)
+        Assert.Single(Support.Messages)
         Assert.Equal({"Granja Norte/600"}, Stored().Criadores.Select(Function(r) r.Criadores & "/" & r.Telefono))
     End Sub
 
