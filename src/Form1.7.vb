@@ -402,6 +402,7 @@ Partial Public Class Form1
             End If
 
         Catch ex As Exception
+            MsgBox(Err.Description & Err.Number, MsgBoxStyle.Critical, "CuniCria Error . . .")
             Err.Clear() : Cursor = Cursors.Default
         End Try
 
