@@ -232,7 +232,7 @@ Public Class GastosTests
         Dim main = Support.Start()
         AddExpense(#3/14/2024#, "Pienso", "Saco", 12.5D)
         AddExpense(#5/2/2023#, "Pienso", "Heno", 7.5D)
-        AddSale(#6/3/2024#, "Ana", "M", 40D)
+        AddSale(#6/3/2024#, "Ana", "M", 300040.01D)
         Dim g = OpenGastos(main, 2)
         Support.OnUi(Sub()
                          ' The totals carry the chosen currency symbol, which need not be the culture's.
@@ -242,7 +242,7 @@ Public Class GastosTests
                          g.Button8.PerformClick()
                          Dim points = g.Chart1.Series(0).Points
                          Assert.Equal({"Ventas", "Gastos", "Diferencia"}, points.Select(Function(p) p.AxisLabel))
-                         Assert.Equal({40.0, 12.5, 27.5}, points.Select(Function(p) p.YValues(0)))
+                         Assert.Equal({300040.01, 12.5, 300027.51}, points.Select(Function(p) p.YValues(0)))
                          Assert.Equal(Color.Green, g.Label7.ForeColor)
                          g.ComboBox1.Text = "Todas las fechas"
                          Assert.Equal(20.0, g.Chart1.Series(0).Points(1).YValues(0))
